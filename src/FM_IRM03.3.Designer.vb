@@ -1,0 +1,55 @@
+Partial Class FM_IRM03
+    Inherits PCBank.FBWCommon.BaseForm
+
+    Public WithEvents ocsc_ToolButton_7 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_6 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_4 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_5 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_9 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_1 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_2 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_0 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton_3 As System.Windows.Forms.Button
+    Public WithEvents ocsc_ToolButton0_0 As System.Windows.Forms.Button
+    Public WithEvents olbl_Torikesi As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_TousyoKaisya As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_18 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_TousyoFurikomi As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_15 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_SousinZyoutai As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label4 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_Furikomi_2 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_Furikomi_1 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_4 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_UketoriKN As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_BranchKN As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_BranchCD As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_BankKN As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_BankCD As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_Kamoku As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_Toriatukai As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_UketoriNo2 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_UketoriNo1 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Image1_1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label2_10 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_28 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_17 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_6 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label5_2 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_FurikomiGaku As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Image1_4 As System.Windows.Forms.PictureBox
+    Public WithEvents Image1_3 As System.Windows.Forms.PictureBox
+    Public WithEvents Image1_2 As System.Windows.Forms.PictureBox
+    Public WithEvents Image1_0 As System.Windows.Forms.PictureBox
+    Public WithEvents Label10 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_InKozaNo As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_16 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_Furikomi_0 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents olbl_FurikomiFunou As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_1 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_2 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_7 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_8 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label2_11 As PCBank.FBWCommon.Controls.ftrLabel
+    Public WithEvents Label11 As PCBank.FBWCommon.Controls.ftrLabel
+End Class
