@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility
-Imports PGD = cdz_Common
+Imports PGD = Fbw_IRKRK.cdz_Common
 Imports FTRLibrary.PCBank.FBWCommon.DB
 Imports PCBank.FBWCommon
 ''' <summary>

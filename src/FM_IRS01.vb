@@ -302,7 +302,7 @@ Friend Class FM_IRS01
         TraceLog.InfoLog(cdz_Common.vgs_UserID, "開始")
 
         '画面のセンタリングを行う
-        Call Me.pfss_Centering(Me)
+        Call pfss_Centering(Me)
 
 		'Visible が変化する時に自動ではコールされない為
 		vms_UpdateFLG = 0

@@ -29,7 +29,7 @@ Module cdz_AcRp
 		Dim Now_Datetime As Date = Now
 		' "@@" pads month, day and hour with a leading space, while minute is zero-padded, so 3
 		' shows as " 3" but minute 7 shows as "07".
-		vro_ArObj.olbl_PrintDate.Value = VB6.Format(Year(Now_Datetime), "0") & "/" & VB6.Format(Month(Now_Datetime), "@@") & "/" & VB6.Format(Day(Now_Datetime), "@@") & " " & VB6.Format(Hour(Now_Datetime), "@@") & ":" & VB6.Format(Minute(Now_Datetime), "00")
+		vro_ArObj.olbl_PrintDate.Value = VB6.Format(Year(Now_Datetime), "0") & "/" & VB6.Format(Month(Now_Datetime), "@@") & "/" & VB6.Format(DateAndTime.Day(Now_Datetime), "@@") & " " & VB6.Format(Hour(Now_Datetime), "@@") & ":" & VB6.Format(Minute(Now_Datetime), "00")
 		
 		'処理状況初期化
 		vgs_PrintErr = False
@@ -95,7 +95,7 @@ Module cdz_AcRp
 		
 	End Sub
 	
-	Public Function pfss_Set_金額編集2(ByRef Wk_Moto As Decimal, ByRef Wk_Len As Integer, ByRef Wk_RightFlg As Integer) As String
+	Public Function pfss_Set_金額編集2(ByRef Wk_Moto As Decimal, ByRef Wk_Len As Integer, Optional ByRef Wk_RightFlg As Integer = 0) As String
 		
         Call DebugLog(vgs_UserID, "開始")
 		
@@ -141,7 +141,7 @@ Module cdz_AcRp
 		
 	End Function
 	
-	Public Function pfss_Set_件数編集2(ByRef Wk_Moto As Integer, ByRef Wk_Len As Integer, ByRef Wk_RightFlg As Integer) As String
+	Public Function pfss_Set_件数編集2(ByRef Wk_Moto As Integer, ByRef Wk_Len As Integer, Optional ByRef Wk_RightFlg As Integer = 0) As String
 		
         Call DebugLog(vgs_UserID, "開始")
 		

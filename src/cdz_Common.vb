@@ -1645,7 +1645,7 @@ NOTINT:                  ' エラー時のジャンプ先
     '          False       … チェックNG
     '   備考:
     '==============================================================================
-    Public Function pffs_CheackTusin(ByRef vrs_Text As String, ByRef vrs_Cheack As Boolean) As Boolean
+    Public Function pffs_CheackTusin(ByRef vrs_Text As String, Optional ByRef vrs_Cheack As Boolean = True) As Boolean
         TraceLog.DebugLog(vgs_UserID, "開始")
         ' Empty input passes when vrs_Cheack is False. Otherwise it must be exactly 6 characters
         ' of the type checked below. pffs_CheackSosin and pffs_CheackShonin apply the same rule
@@ -1693,7 +1693,7 @@ NOTINT:                  ' エラー時のジャンプ先
     '          False       … チェックNG
     '   備考:
     '==============================================================================
-    Public Function pffs_CheackSosin(ByRef vrs_Text As Object, ByRef vrs_Cheack As Boolean) As Boolean
+    Public Function pffs_CheackSosin(ByRef vrs_Text As Object, Optional ByRef vrs_Cheack As Boolean = True) As Boolean
         TraceLog.DebugLog(vgs_UserID, "開始")
         If StringUtils.IsEmpty(vrs_Text) Then
             If vrs_Cheack = True Then '必須チェック

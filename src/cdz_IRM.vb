@@ -2666,4 +2666,8 @@ ZANKOSIN2:
     End Function
 
 
+    'SCAFFOLD: to be written
+    Public Function pffs_GetAnsyo(ByVal vrs_CenterCD As String) As String
+        Throw New NotImplementedException()
+    End Function
 End Module
