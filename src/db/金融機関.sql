@@ -1,0 +1,22 @@
+-- 金融機関.accdb (vgo_KinyuDB): the bank and branch master the bank/branch lookups search
+-- (CDZ_BANK.pffs_BankFind / pffs_BranchFind, the bank search dialog). No banks are shipped: the list is
+-- the bank's data, loaded by whoever installs it. CS業態呼称 and CS呼称 of MSコンスタント.accdb are
+-- linked at start-up.
+
+-- one row per financial institution
+CREATE TABLE "銀行TBL" (
+  "銀行コード" TEXT PRIMARY KEY,        -- 4 digits
+  "銀行名カナ" TEXT,                    -- half-width kana, as in 全銀 data
+  "銀行名漢字" TEXT,
+  "業態コード" TEXT                     -- CS業態呼称.コード
+);
+
+-- one row per branch
+CREATE TABLE "支店TBL" (
+  "銀行コード" TEXT NOT NULL,
+  "支店コード" TEXT NOT NULL,           -- 3 digits
+  "支店名カナ" TEXT,
+  "支店名漢字" TEXT,
+  "呼称コード" TEXT,                    -- CS呼称.コード
+  PRIMARY KEY ("銀行コード", "支店コード")
+);
