@@ -31,11 +31,15 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             Requery()
         End Sub
 
-        ''' <summary>The rows as a DataTable; the same instance across Requery.</summary>
-        Public ReadOnly Property DataSource As DataTable
+        ''' <summary>The rows as a DataTable; the same instance across Requery. Set: a recordset over rows made elsewhere.</summary>
+        Public Property DataSource As DataTable
             Get
                 Return mo_Table
             End Get
+            Set(ByVal value As DataTable)
+                mo_Table = value
+                Position = 0
+            End Set
         End Property
 
         Private ReadOnly Property View As DataView
