@@ -36,7 +36,7 @@ Partial Public Class AR_IR002
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub AR_IR002_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AR_IR002_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         TraceLog.InfoLog(cdz_Common.vgs_UserID, "開始")
         Try
             'レポート定義を設定----------------------------------------------------------

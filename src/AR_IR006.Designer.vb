@@ -7,6 +7,11 @@ Partial Public Class AR_IR006
         MyBase.Dispose(disposing)
     End Sub
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     'メモ: 以下のプロシージャは Component デザイナで必要です。
     'Component デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。

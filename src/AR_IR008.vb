@@ -200,38 +200,38 @@ PROC_EXIT:
                     ' VB6 "m" and "d" drop leading zeros. Space pads each part to two characters
                     ' so the slashes line up, e.g. month 3 and day 5 print as " 3/ 5".
                     otxt_SoushinDay.Value = _
-                    Space(2 - Len(VB6.Format(otxt_SoushinDay, "m"))) _
-                    & VB6.Format(otxt_SoushinDay, "m") _
+                    Space(2 - Len(VB6.Format(otxt_SoushinDay.Text, "m"))) _
+                    & VB6.Format(otxt_SoushinDay.Text, "m") _
                     & "/" & _
-                    Space(2 - Len(VB6.Format(otxt_SoushinDay, "d"))) _
-                    & VB6.Format(otxt_SoushinDay, "d")
+                    Space(2 - Len(VB6.Format(otxt_SoushinDay.Text, "d"))) _
+                    & VB6.Format(otxt_SoushinDay.Text, "d")
                     'ヘッダーラベルに送信日
                     otxt_FurikomiDay.Value = _
-                    Space(2 - Len(VB6.Format(otxt_FurikomiDay, "m"))) _
-                    & VB6.Format(otxt_FurikomiDay, "m") _
+                    Space(2 - Len(VB6.Format(otxt_FurikomiDay.Text, "m"))) _
+                    & VB6.Format(otxt_FurikomiDay.Text, "m") _
                     & "/" & _
-                    Space(2 - Len(VB6.Format(otxt_FurikomiDay, "d"))) _
-                    & VB6.Format(otxt_FurikomiDay, "d")
+                    Space(2 - Len(VB6.Format(otxt_FurikomiDay.Text, "d"))) _
+                    & VB6.Format(otxt_FurikomiDay.Text, "d")
                 ' "yy" always yields two digits, so its padding adds nothing, while month and day
                 ' are padded as above.
                 Case "99" ' 個人地方税納付
                     otxt_SoushinDay.Value = _
-                    Space(2 - Len(VB6.Format(otxt_SoushinDay, "m"))) _
-                    & VB6.Format(otxt_SoushinDay, "m") _
+                    Space(2 - Len(VB6.Format(otxt_SoushinDay.Text, "m"))) _
+                    & VB6.Format(otxt_SoushinDay.Text, "m") _
                     & "/" & _
-                    Space(2 - Len(VB6.Format(otxt_SoushinDay, "d"))) _
-                    & VB6.Format(otxt_SoushinDay, "d")
+                    Space(2 - Len(VB6.Format(otxt_SoushinDay.Text, "d"))) _
+                    & VB6.Format(otxt_SoushinDay.Text, "d")
 
                     'ヘッダーラベルに送信日（納期一覧表の送信日を印字する）
                     otxt_FurikomiDay.Value = _
-                    Space(2 - Len(VB6.Format(otxt_FurikomiDay, "yy"))) _
-                    & VB6.Format(otxt_FurikomiDay, "yy") _
+                    Space(2 - Len(VB6.Format(otxt_FurikomiDay.Text, "yy"))) _
+                    & VB6.Format(otxt_FurikomiDay.Text, "yy") _
                     & "/" & _
-                    Space(2 - Len(VB6.Format(otxt_FurikomiDay, "m"))) _
-                    & VB6.Format(otxt_FurikomiDay, "m") _
+                    Space(2 - Len(VB6.Format(otxt_FurikomiDay.Text, "m"))) _
+                    & VB6.Format(otxt_FurikomiDay.Text, "m") _
                     & "/" & _
-                    Space(2 - Len(VB6.Format(otxt_FurikomiDay, "d"))) _
-                    & VB6.Format(otxt_FurikomiDay, "d")
+                    Space(2 - Len(VB6.Format(otxt_FurikomiDay.Text, "d"))) _
+                    & VB6.Format(otxt_FurikomiDay.Text, "d")
             End Select
 
             ' The totals come from the shared vgs_ values rather than from the data rows, so every
@@ -240,7 +240,7 @@ PROC_EXIT:
             otxt_GoukeiKin.Value = vgs_GoukeiKin            ' 合計金額
 
 
-            otxt_KouzaNum.Value = VB6.Format(otxt_KouzaNum, "########")           ' 口座番号
+            otxt_KouzaNum.Value = VB6.Format(otxt_KouzaNum.Text, "########")           ' 口座番号
 
             'ログ出力
             PCBank.FBWCommon.TraceLog.InfoLog(vgs_UserID, "終了")
