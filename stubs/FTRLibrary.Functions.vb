@@ -36,10 +36,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
             v = JetValue(v)
             Dim s As String = If(style Is Nothing OrElse IsDBNull(style), "", CStr(style))
-            If s = "" AndAlso TypeOf v Is DateTime Then
-                Dim d As DateTime = CDate(v)
-                Return If(d.TimeOfDay = TimeSpan.Zero, d.ToString("yyyy/MM/dd", CultureInfo.InvariantCulture), d.ToString("yyyy/MM/dd H:mm:ss", CultureInfo.InvariantCulture))
-            End If
+            If s = "" AndAlso TypeOf v Is DateTime Then Return JetSql.DisplayDate(CDate(v))
             Return VB6.Format(v, s)
         End Function
     End Module

@@ -293,6 +293,11 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
         End Function
 
+        ''' <summary>A date as Jet gives it as text (the Japanese short date, with the time when it has one).</summary>
+        Friend Shared Function DisplayDate(ByVal d As DateTime) As String
+            Return If(d.TimeOfDay = TimeSpan.Zero, d.ToString("yyyy/MM/dd", CultureInfo.InvariantCulture), d.ToString("yyyy/MM/dd H:mm:ss", CultureInfo.InvariantCulture))
+        End Function
+
         Private Shared ReadOnly DateRx As New Regex("^\s*(\d{1,4})[/\-.](\d{1,2})[/\-.](\d{1,4})(?:\s+(\d{1,2}):(\d{1,2})(?::(\d{1,2}))?\s*(AM|PM|午前|午後)?)?\s*$", RegexOptions.IgnoreCase)
         Private Shared ReadOnly TimeRx As New Regex("^\s*(\d{1,2}):(\d{1,2})(?::(\d{1,2}))?\s*$")
 

@@ -250,6 +250,10 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             End If
             For Each vals As Object() In rows
                 For i As Integer = 0 To n - 1
+                    ' an expression that mixes dates with text (IIf(IsNull(d), "", d)) gives dates as Jet shows them
+                    If types(i) Is GetType(String) AndAlso TypeOf vals(i) Is String AndAlso StoredDate.IsMatch(CStr(vals(i))) AndAlso String.IsNullOrEmpty(r.GetDataTypeName(i)) Then
+                        vals(i) = JetSql.DisplayDate(DateTime.ParseExact(CStr(vals(i)), "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
+                    End If
                     vals(i) = ToColumnType(vals(i), table.Columns(i).DataType)
                 Next
                 table.Rows.Add(vals)
@@ -308,7 +312,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
             If t.IsInstanceOfType(v) Then Return v
             If t Is GetType(String) Then
-                If TypeOf v Is DateTime Then Return JetSql.DateText(CDate(v))
+                If TypeOf v Is DateTime Then Return JetSql.DisplayDate(CDate(v))
                 If TypeOf v Is Byte() Then Return Text.Encoding.UTF8.GetString(CType(v, Byte()))
                 Return Convert.ToString(v, CultureInfo.InvariantCulture)
             End If
