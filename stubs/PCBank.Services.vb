@@ -5,6 +5,7 @@
 '   arguments, with the buttons the callers' use of the answer implies (see MessageService.pnfs_Buttons).
 ' - RirekiLog: the program passes no database, so each history row is one tab-separated UTF-8 line in
 '   RirekiJoho.txt in the TraceLog folder.
+' - AnsiUtils counts Shift_JIS bytes; a double-byte character cut by a byte range becomes one "･" per byte kept.
 Option Strict Off
 Option Explicit On
 
@@ -260,11 +261,15 @@ Namespace Global.PCBank.FBWCommon
     End Class
 
     ''' <summary>
-    ''' Shift_JIS のバイト位置で扱う文字列関数。全角文字の途中で切れる場合、その文字は
-    ''' 範囲にかかるバイト数だけ半角空白に置き換える（バイト長は保ち、半端なバイトや 0x5C の誤一致は出さない）。
+    ''' Shift_JIS のバイト位置で扱う文字列関数。全角文字の途中で切れる場合、その文字は範囲にかかる
+    ''' バイト数だけ「･」（半角中黒。CP932 が読めないバイトに当てる「・」の半角）に置き換える。
+    ''' 呼出元の必要から: 固定長項目はバイト長が保たれ（AnsiLeftB(x &amp; Space(n), n)）、
+    ''' パスの後ろから「\」を探す cdz_IRM は全角の 2 バイト目 0x5C を「\」と取り違えず、
+    ''' cdz_Common.pffs_ChangeEbcdic は全角文字を変換表にない文字として扱える。
     ''' </summary>
     Public Module AnsiUtils
         Private ReadOnly mo_SJIS As Encoding = Encoding.GetEncoding("shift_jis")
+        Private Const cmc_CUT As Char = "･"c
 
         Public Function AnsiLenB(ByVal vvs_Text As String) As Integer
             If vvs_Text Is Nothing Then Return 0
@@ -299,9 +304,9 @@ Namespace Global.PCBank.FBWCommon
                 If lvi_Pos >= lvi_First AndAlso lvi_Pos + lvi_Bytes <= lvi_Last Then
                     lvo_Out.Append(lvs_Char)
                 ElseIf lvi_Pos + lvi_Bytes > lvi_First Then
-                    ' 範囲の端にかかった全角文字: かかったバイト数だけ空白
+                    ' 範囲の端にかかった全角文字: かかったバイト数だけ「･」
                     Dim lvi_In As Long = Math.Min(lvi_Pos + lvi_Bytes, lvi_Last) - Math.Max(lvi_Pos, lvi_First)
-                    lvo_Out.Append(" "c, CInt(lvi_In))
+                    lvo_Out.Append(cmc_CUT, CInt(lvi_In))
                 End If
                 lvi_Pos += lvi_Bytes
                 i += lvi_Chars

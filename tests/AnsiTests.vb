@@ -12,6 +12,12 @@ Public Class AnsiTests
     End Sub
 
     <Test>
+    Public Sub VersionGoesToEbcdicByteByByteAndDoubleByteIsRefused()
+        Assert.AreEqual("E5F14BF081" & New String("0"c, 10), cdz_Common.pffs_ChangeEbcdic("V1.0ｱ", 20))
+        Assert.AreEqual("", cdz_Common.pffs_ChangeEbcdic("V１", 20))
+    End Sub
+
+    <Test>
     Public Sub TotalsReportRecordIsReadByBytePosition()
         ' 依頼人名 (bytes 31-70) holds double-byte characters; the bank code after it stays at bytes 71-74.
         Dim lvs_Name As String = "ｶ)ﾐﾂｲ商事" & Space(40 - 9)
