@@ -192,7 +192,6 @@ Module FileSend
 
     Private RirekiInfo As strRirekiInfo 'ログ書込み用構造体
 
-    Public Declare Function scramble Lib "SCRAMBLE.DLL" (ByVal pFileName As String, ByVal usOffset As Integer, ByVal usKubun As Integer) As Integer
 
 
     ''' <summary>

@@ -9,8 +9,6 @@ Module cdz_Common
     '　機能：モジュール定数　定義
     '　備考：
     '-------------------------------------------------------------------------------
-    Public Declare Function pffd_Ansyo Lib "pffd_jr1.dll" (ByVal pDateTime As String, ByVal pTohoCode As String, ByVal pFileName As String, ByVal usKubun As Integer) As Integer
-    Public Declare Function pffd_Mask Lib "pffd_jr2.dll" (ByVal pDateTime As String, ByVal pTohoCode As String, ByVal pFileName As String, ByVal usByte As Integer) As Integer
 
     '-------------------------------------------------------------------------------
     '　機能：Win32 API　定義
