@@ -2666,8 +2666,34 @@ ZANKOSIN2:
     End Function
 
 
-    'SCAFFOLD: to be written
+    '==============================================================================
+    '   機能： 当方センター確認コードの通信暗証を取得する
+    '   引数： vrs_CenterCD … 当方センター確認コード
+    '   戻値： 通信暗証（登録がない、または読めない場合は ""）
+    '   備考: FM_IRS01 が Security.Encrypt と EBICDIC で 総振らくらくヘッダ.通信暗証 に保存したものを、
+    '         同じキーで復号する。同じコードのヘッダが複数ある場合は最後に保存されたもの
+    '==============================================================================
     Public Function pffs_GetAnsyo(ByVal vrs_CenterCD As String) As String
-        Throw New NotImplementedException()
+        TraceLog.DebugLog(vgs_UserID, "開始")
+
+        Dim vl_Ansyo As Object = Nothing
+        Dim vl_RS As Recordset
+
+        pffs_GetAnsyo = ""
+        Try
+            vgo_QD = vgo_IRDB.ViewsCommand("Q_IKM_S通信暗証")
+            vgo_QD.set_Parameters("PARAM1", vrs_CenterCD)
+            vl_RS = vgo_QD.Execute
+            If vl_RS.RecordCount > 0 Then
+                Call EBICDIC.pfss_fromRSToVariant(vl_RS, "通信暗証", vl_Ansyo)
+                Call Security.Decrypt(vl_Ansyo, "YOUR_ENCRYPTION_KEY")
+                pffs_GetAnsyo = vl_Ansyo
+            End If
+            vl_RS.Close()
+        Catch ex As Exception
+            TraceLog.ErrorLog(vgs_UserID, ex)
+        End Try
+
+        TraceLog.DebugLog(vgs_UserID, "終了")
     End Function
 End Module
