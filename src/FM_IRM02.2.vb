@@ -75,7 +75,7 @@ Partial Friend Class FM_IRM02
     ''' 詳細情報画面を表示する（更新画面）
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub pnss_M2_Edit()
+    Private Sub pnss_M2_Edit() Handles m_M2_Edit.Click
         '関数名    : pnss_M2_Edit()
         '機能      : 詳細情報画面を表示する（更新画面）
         '返り値    : 無し
@@ -108,7 +108,7 @@ Partial Friend Class FM_IRM02
     ''' 検索ダイアログを開く
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub pnss_M2_Search()
+    Private Sub pnss_M2_Search() Handles m_M2_Search.Click
         '関数名    : pnss_M2_Search()
         '機能      : 検索ダイアログを開
         '返り値    : 戻り値の説明
@@ -135,7 +135,7 @@ Partial Friend Class FM_IRM02
     ''' ソートダイアログを開く
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub pnss_M2_Sort()
+    Private Sub pnss_M2_Sort() Handles m_M2_Sort.Click
         '関数名    : pnss_M2_Sort()
         '機能      : ソートダイアログを開
         '返り値    : 戻り値の説明

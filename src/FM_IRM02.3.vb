@@ -65,7 +65,7 @@ Partial Friend Class FM_IRM02
     '　引数１　　：　なし
     '　戻り値　　：　なし
     '==========================================================================================
-    Private Sub pnss_End()
+    Private Sub pnss_End() Handles m_End.Click
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
         ' Close processing runs before the automatic backup, and both finish before the
@@ -559,7 +559,7 @@ Partial Friend Class FM_IRM02
     '　引数１　　：　なし
     '　戻り値　　：　なし
     '==========================================================================================
-    Public Sub pnss_M2_PickUp()
+    Public Sub pnss_M2_PickUp() Handles m_M2_PickUp.Click
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
         Dim vms_i As Integer
         Dim vmd_Takin_Suii As Decimal
@@ -640,7 +640,7 @@ Partial Friend Class FM_IRM02
     '　戻り値　　：　なし
     '==========================================================================================
     '挿入 2016.10.20	Start 不具合修正_No.4 端数データ作成リスト作成方法変更
-    Public Sub pnss_M2_SendData()
+    Public Sub pnss_M2_SendData() Handles m_M2_WaitView.Click
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
         ' The flag is set before the dialog opens and is not reset here.
@@ -659,7 +659,7 @@ Partial Friend Class FM_IRM02
     '　戻り値　　：　なし
     '==========================================================================================
     '挿入 2016.10.20	Start 不具合修正_No.4 端数データ作成リスト作成方法変更
-    Public Sub pnss_M2_Syougou()
+    Public Sub pnss_M2_Syougou() Handles m_M2_Zandaka.Click
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
         vms_IRS24FLG = 1 '1読み込み、0通常、2端数外部データ読み込み
