@@ -271,23 +271,20 @@ Partial Friend Class FM_IRM02
     End Sub
 
     '==========================================================================================
-    '　処理概要　：　不突合情報の表示（不突合金額があるときのみ表示）
+    '　処理概要　：　不突合情報の表示
     '　引数１　　：　なし
     '　戻り値　　：　なし
     '==========================================================================================
     Private Sub pnss_不突合表示()
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
-        Dim lwi_Idx As Integer
-        Dim lwb_Futotu As Boolean
 
-        lwb_Futotu = Not IsDBNull(rec_JOHO.Fields("不突合金額").Value) AndAlso rec_JOHO.Fields("不突合金額").Value <> 0
-        If lwb_Futotu Then
-            olbl_Futotu(1).Text = IIf(IsDBNull(rec_JOHO.Fields("内容").Value), "", rec_JOHO.Fields("内容").Value)
+        ' 内容 is CS不突合有無.内容, the only unaliased 内容 column of rec_JOHO.
+        olbl_Futotu(1).Text = IIf(IsDBNull(rec_JOHO.Fields("内容").Value), "", rec_JOHO.Fields("内容").Value)
+        If IsDBNull(rec_JOHO.Fields("不突合金額").Value) = False Then
             olbl_Futotu(3).Text = VB6.Format(rec_JOHO.Fields("不突合金額").Value, "#,##0")
+        Else
+            olbl_Futotu(3).Text = ""
         End If
-        For lwi_Idx = 0 To 3
-            olbl_Futotu(lwi_Idx).Visible = lwb_Futotu
-        Next
 
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
     End Sub
