@@ -144,8 +144,8 @@ Friend Class FM_IRS04
                 fm_SakuSei.fm_IRS15_Start()
 
             Case 1
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
 
             Case Else
 
