@@ -167,15 +167,16 @@ Partial Friend Class FM_IRM03
 	Private Sub pnss_HeadUpdate()
 		TraceLog.DebugLog(vgs_UserID, "開始")
 
-		Dim vls_SQL As String
+		Dim vlo_QD As FTRLibrary.PCBank.FBWCommon.DB.Command
 		Dim vlo_Kensu As FTRLibrary.PCBank.FBWCommon.DB.Recordset
+		Dim vlo_Head As FTRLibrary.PCBank.FBWCommon.DB.Recordset
 		'訂正方法別件数（添字 1:再振込 2:組戻し 3:手作業 4:保留）
 		Dim vli_Kensu(4) As Integer
 		Dim vli_Goukei As Integer
 
-		vls_SQL = "SELECT 訂正方法, COUNT(*) AS 件数 FROM 総振らくらくデータ "
-		vls_SQL = vls_SQL & "WHERE HEAD_ID = " & cdz_IRM.vgs_FileNO & " GROUP BY 訂正方法"
-		vlo_Kensu = vgo_IRDB.Execute(vls_SQL)
+		vlo_QD = vgo_IRDB.ViewsCommand("Q_IRM03_S訂正方法別件数")
+		vlo_QD.set_Parameters("PARAM1", cdz_IRM.vgs_FileNO)
+		vlo_Kensu = vlo_QD.Execute
 
 		vli_Goukei = 0
 		Do While Not vlo_Kensu.EOF
@@ -190,23 +191,24 @@ Partial Friend Class FM_IRM03
 		Loop
 		vlo_Kensu.Close()
 
-		vls_SQL = "UPDATE 総振らくらくヘッダ SET "
-		vls_SQL = vls_SQL & "再振込件数 = " & vli_Kensu(1)
-		vls_SQL = vls_SQL & ", 組戻し件数 = " & vli_Kensu(2)
-		vls_SQL = vls_SQL & ", 手作業件数 = " & vli_Kensu(3)
-		vls_SQL = vls_SQL & ", 保留件数 = " & vli_Kensu(4)
-		vls_SQL = vls_SQL & ", 合計件数 = " & vli_Goukei
-		vls_SQL = vls_SQL & " WHERE HEAD_ID = " & cdz_IRM.vgs_FileNO
+		vlo_Head = vgo_IRDB.Execute("総振らくらくヘッダ")
+		vlo_Head.Find("HEAD_ID=" & cdz_IRM.vgs_FileNO, 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
 
 		Try
 			vgo_IRDB.BeginTrans()
-			vgo_IRDB.ExecuteNonQuery(vls_SQL, True)
+			vlo_Head.Fields("再振込件数").Value = vli_Kensu(1)
+			vlo_Head.Fields("組戻し件数").Value = vli_Kensu(2)
+			vlo_Head.Fields("手作業件数").Value = vli_Kensu(3)
+			vlo_Head.Fields("保留件数").Value = vli_Kensu(4)
+			vlo_Head.Fields("合計件数").Value = vli_Goukei
+			vlo_Head.Update()
 			vgo_IRDB.CommitTrans()
 		Catch ex As Exception
 			TraceLog.ErrorLog(vgs_UserID, ex)
 			vgo_IRDB.RollbackTrans()
 			Throw ex
 		End Try
+		vlo_Head.Close()
 
 		TraceLog.DebugLog(vgs_UserID, "終了")
 	End Sub
@@ -217,13 +219,11 @@ Partial Friend Class FM_IRM03
 	Private Sub pnss_合計情報取得()
 		TraceLog.DebugLog(vgs_UserID, "開始")
 
-		Dim vls_SQL As String
+		Dim vlo_QD As FTRLibrary.PCBank.FBWCommon.DB.Command
 
-		vls_SQL = "SELECT HEAD_ID, 依頼人コード, 依頼人名カナ, 仕向支店コード, 仕向支店名カナ, 預金種目, 口座番号, "
-		vls_SQL = vls_SQL & "再振込件数, 組戻し件数, 手作業件数, 保留件数, 合計件数, ソート順Ｄ, CSらくらく科目.内容 AS 科目 "
-		vls_SQL = vls_SQL & "FROM 総振らくらくヘッダ INNER JOIN CSらくらく科目 ON 総振らくらくヘッダ.預金種目 = CSらくらく科目.コード "
-		vls_SQL = vls_SQL & "WHERE HEAD_ID = " & cdz_IRM.vgs_FileNO
-		rec_JOHO = vgo_IRDB.Execute(vls_SQL)
+		vlo_QD = vgo_IRDB.ViewsCommand("Q_IRM03_S合計情報")
+		vlo_QD.set_Parameters("PARAM1", cdz_IRM.vgs_FileNO)
+		rec_JOHO = vlo_QD.Execute
 		odat_Joho_M21.DataSource = rec_JOHO.DataSource
 
 		'返却資金入金口座情報の表示
