@@ -35,6 +35,8 @@ Public Module TestEnvironment
             If Directory.Exists(Path.Combine(Folder, dir)) Then Directory.Delete(Path.Combine(Folder, dir), True)
             Directory.CreateDirectory(Path.Combine(Folder, dir))
         Next
+        ' SYSTEMS\ (INI ProgramPath) is where the program runs zengin.exe.
+        If File.Exists(Path.Combine(Folder, "zengin.exe")) Then File.Copy(Path.Combine(Folder, "zengin.exe"), Path.Combine(Folder, "SYSTEMS", "zengin.exe"))
         For Each sqlFile As String In Directory.GetFiles(Path.Combine(Folder, "db"), "*.sql")
             Using conn As New SqliteConnection("Data Source=" & DbFile(Path.GetFileNameWithoutExtension(sqlFile)))
                 conn.Open()

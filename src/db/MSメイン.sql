@@ -20,6 +20,12 @@ CREATE TABLE "通信情報TBL" (
   "通信モード３" INTEGER, "有無３" INTEGER, "使用の有無３" INTEGER, "電話番号３" TEXT
 );
 
+-- the two host centres of CS三井住友センター; the codes and numbers are the bank's, set at installation
+INSERT INTO "通信情報TBL" ("銀行センター確認コード", "センター識別", "相手センター名", "使用通信モード", "使用電話番号", "データ圧縮機能有無", "連続受信可能回数", "ブロッキングサイズ")
+VALUES ('00000000000001', 1, 'センター１', 1, '0000000000', 0, '00', 2048);
+INSERT INTO "通信情報TBL" ("銀行センター確認コード", "センター識別", "相手センター名", "使用通信モード", "使用電話番号", "データ圧縮機能有無", "連続受信可能回数", "ブロッキングサイズ")
+VALUES ('00000000000002', 2, 'センター２', 1, '0000000000', 0, '00', 2048);
+
 -- inquiry result: one header per requester (FM_IRM06: INSERT, then @@IDENTITY, then the trailer's UPDATE)
 CREATE TABLE "Ｗ振込ＨＴTBL" (
   "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
