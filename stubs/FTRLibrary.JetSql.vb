@@ -615,13 +615,14 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
                 End If
             Next
             ' Columns that come more than once are named Table.column.
+            Dim counts As New Dictionary(Of String, Integer)
             For n As Integer = 0 To items.Count - 1
-                If Not isRef(n) OrElse quals(n) Is Nothing Then Continue For
-                Dim count As Integer = 0
-                For m As Integer = 0 To items.Count - 1
-                    If names(m) IsNot Nothing AndAlso SchemaInfo.Key(names(m)) = SchemaInfo.Key(names(n)) Then count += 1
-                Next
-                If count > 1 Then names(n) = quals(n) & "." & names(n)
+                If names(n) Is Nothing Then Continue For
+                Dim k As String = SchemaInfo.Key(names(n))
+                counts(k) = If(counts.ContainsKey(k), counts(k), 0) + 1
+            Next
+            For n As Integer = 0 To items.Count - 1
+                If isRef(n) AndAlso quals(n) IsNot Nothing AndAlso counts(SchemaInfo.Key(names(n))) > 1 Then names(n) = quals(n) & "." & names(n)
             Next
 
             ' ORDER BY at this level: a bare name that an alias hides is the table's column.
