@@ -230,8 +230,10 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
                 rows.Add(vals)
             End While
             Dim types(n - 1) As Type
+            Dim decls(n - 1) As String
             For i As Integer = 0 To n - 1
-                types(i) = ColumnType(r.GetDataTypeName(i), rows, i)
+                decls(i) = r.GetDataTypeName(i)
+                types(i) = ColumnType(decls(i), rows, i)
             Next
             table.BeginLoadData()
             table.Clear()
@@ -251,7 +253,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             For Each vals As Object() In rows
                 For i As Integer = 0 To n - 1
                     ' an expression that mixes dates with text (IIf(IsNull(d), "", d)) gives dates as Jet shows them
-                    If types(i) Is GetType(String) AndAlso TypeOf vals(i) Is String AndAlso StoredDate.IsMatch(CStr(vals(i))) AndAlso String.IsNullOrEmpty(r.GetDataTypeName(i)) Then
+                    If types(i) Is GetType(String) AndAlso TypeOf vals(i) Is String AndAlso StoredDate.IsMatch(CStr(vals(i))) AndAlso String.IsNullOrEmpty(decls(i)) Then
                         vals(i) = JetSql.DisplayDate(DateTime.ParseExact(CStr(vals(i)), "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
                     End If
                     vals(i) = ToColumnType(vals(i), table.Columns(i).DataType)
