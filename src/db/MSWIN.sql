@@ -183,3 +183,8 @@ SELECT [ID], [依頼人名カナ], [依頼人コード],
        [データ合計件数], [合計金額]
 FROM [Ｗ振込ＨＴTBL]
 WHERE [ID] = PARAM1;
+
+-- PARAM1: センター識別
+CREATE VIEW "Q_IKM5_S通信情報取得" AS
+SELECT [相手センター名], [銀行センター確認コード], [使用電話番号] FROM [通信情報TBL]
+WHERE [センター識別] = PARAM1;

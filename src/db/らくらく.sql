@@ -173,3 +173,23 @@ INSERT INTO "CS送信状態" VALUES (9, '送信中');
 CREATE TABLE "CS不突合有無" ("コード" INTEGER PRIMARY KEY, "内容" TEXT);
 INSERT INTO "CS不突合有無" VALUES (0, '');
 INSERT INTO "CS不突合有無" VALUES (1, '不突合');
+
+-- saved queries
+-- PARAM1: our centre code; the 通信暗証 saved last for it (FM_IRS01 keeps it on the header, encrypted)
+CREATE VIEW "Q_IKM_S通信暗証" AS
+SELECT [通信暗証] FROM [総振らくらくヘッダ]
+WHERE [当方センター確認コード] = PARAM1 AND [通信暗証] IS NOT NULL
+ORDER BY [作成日] DESC;
+
+-- PARAM1: HEAD_ID; the header with its account type's name
+CREATE VIEW "Q_IRM03_S合計情報" AS
+SELECT [HEAD_ID], [依頼人コード], [依頼人名カナ], [仕向支店コード], [仕向支店名カナ], [預金種目], [口座番号],
+       [再振込件数], [組戻し件数], [手作業件数], [保留件数], [合計件数], [ソート順Ｄ], [CSらくらく科目].[内容] AS [科目]
+FROM [総振らくらくヘッダ] INNER JOIN [CSらくらく科目] ON [総振らくらくヘッダ].[預金種目] = [CSらくらく科目].[コード]
+WHERE [HEAD_ID] = PARAM1;
+
+-- PARAM1: HEAD_ID; the number of details per 訂正方法
+CREATE VIEW "Q_IRM03_S訂正方法別件数" AS
+SELECT [訂正方法], Count(*) AS [件数] FROM [総振らくらくデータ]
+WHERE [HEAD_ID] = PARAM1
+GROUP BY [訂正方法];
