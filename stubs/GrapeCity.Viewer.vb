@@ -35,6 +35,7 @@ Namespace Global.GrapeCity.ActiveReports.Viewer.Win
             mo_Pages.Multiline = True
             mo_Pages.ReadOnly = True
             mo_Pages.WordWrap = False
+            mo_Pages.TabStop = False
             mo_Pages.ScrollBars = System.Windows.Forms.ScrollBars.Both
             mo_Pages.Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9)
             mo_Pages.Dock = System.Windows.Forms.DockStyle.Fill
@@ -59,6 +60,7 @@ Namespace Global.GrapeCity.ActiveReports.Viewer.Win
 
         Private Sub pnss_Show()
             mo_Pages.Text = If(mo_Document Is Nothing, "", mo_Document.ToText())
+            mo_Pages.Select(0, 0)
         End Sub
     End Class
 End Namespace
