@@ -191,8 +191,8 @@ Namespace Global.PCBank.FBWCommon
 
         Public Sub New()
             DialogParts.pfss_Setup(Me, "口座選択", 640, 360)
-            odbg_Kouza = DialogParts.pffs_Grid(Me, 10, 10, 620, 295, "銀行コード:銀行:60", "銀行名カナ:銀行名:130", "支店コード:支店:50", _
-                                               "支店名カナ:支店名:130", "預金種目:科目:50", "口座番号:口座番号:90", "口座名義カナ:口座名義:220")
+            odbg_Kouza = DialogParts.pffs_Grid(Me, 10, 10, 620, 295, "銀行コード:銀行:50", "銀行名カナ:銀行名:110", "支店コード:支店:45", _
+                                               "支店名カナ:支店名:110", "預金種目:科目:40", "口座番号:口座番号:80", "口座名義カナ:口座名義:165")
             Dim lvo_OK As Button = DialogParts.pffs_Button(Me, "選択", 410, 318)
             Dim lvo_Cancel As Button = DialogParts.pffs_Button(Me, "取消", 520, 318)
             AddHandler lvo_OK.Click, Sub() pnss_Select()

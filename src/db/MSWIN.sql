@@ -55,7 +55,8 @@ INSERT INTO "CS三井住友センター" VALUES (2, 'センター２', '1', 2);
 CREATE TABLE "口座名義TBL" (
   "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
   "銀行センター確認コード" TEXT,
-  "当方センター確認コード" TEXT
+  "当方センター確認コード" TEXT,
+  "銀行コード" TEXT, "銀行名カナ" TEXT, "支店コード" TEXT, "支店名カナ" TEXT, "預金種目" INTEGER, "口座番号" TEXT, "口座名義カナ" TEXT  -- the account picker FMZ_0003
 );
 
 -- deposit types (全銀)
