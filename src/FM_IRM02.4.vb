@@ -190,9 +190,9 @@ Partial Friend Class FM_IRM02
         lws_SQL &= "FROM ((総振らくらくデータ LEFT JOIN CS振込不能事由 ON 総振らくらくデータ.振込不能事由 = CS振込不能事由.コード) "
         lws_SQL &= "LEFT JOIN CSらくらく科目（振込先） ON 総振らくらくデータ.預金種目 = CSらくらく科目（振込先）.コード) "
         lws_SQL &= "LEFT JOIN CS送信状態 ON 総振らくらくデータ.送信状態 = CS送信状態.コード "
-        lws_SQL &= "WHERE 総振らくらくデータ.HEAD_ID = " & cdz_IRM.vgs_FileNO
+        lws_SQL &= "WHERE 総振らくらくデータ.HEAD_ID = PARAM1"
 
-        vmo_RS_Origin = cdz_IRM.vgo_IRDB.Execute(lws_SQL)
+        vmo_RS_Origin = cdz_IRM.vgo_IRDB.Execute(lws_SQL, New Dictionary(Of String, Object) From {{"PARAM1", cdz_IRM.vgs_FileNO}})
 
         ' The saved order ソート順Ｄ is applied before the grid is bound.
         Call pnss_Sort()
@@ -297,7 +297,6 @@ Partial Friend Class FM_IRM02
     Private Sub pnss_M2_Delete() Handles m_M2_Delete.Click
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
         Dim lwo_Row As DataGridViewRow
-        Dim lws_SQL As String
 
         '未選択チェック
         If odbg_Meisai_M2.SelectedRows.Count = 0 Then
@@ -341,7 +340,6 @@ Partial Friend Class FM_IRM02
             Exit Sub
         End If
 
-        lws_SQL = "DELETE FROM 総振らくらくデータ WHERE DATA_ID = " & CStr(lwo_Row.Cells("DATA_ID").Value)
         Try
             '処理ログ更新
             With RirekiInfo
@@ -355,7 +353,8 @@ Partial Friend Class FM_IRM02
 
             '削除処理実行（ヘッダーの件数も同じトランザクションで再算出）
             cdz_IRM.vgo_IRDB.BeginTrans()
-            cdz_IRM.vgo_IRDB.ExecuteNonQuery(lws_SQL, True)
+            cdz_IRM.vgo_IRDB.ExecuteNonQuery("DELETE FROM 総振らくらくデータ WHERE DATA_ID = PARAM1", True, _
+                                             New Dictionary(Of String, Object) From {{"PARAM1", lwo_Row.Cells("DATA_ID").Value}})
             Call pnss_HeadUpdate()
             cdz_IRM.vgo_IRDB.CommitTrans()
 
@@ -389,8 +388,9 @@ Partial Friend Class FM_IRM02
         Dim lwo_Cnt As FTRLibrary.PCBank.FBWCommon.DB.Recordset
         Dim lwo_Head As FTRLibrary.PCBank.FBWCommon.DB.Recordset
         Dim lwi_Cnt(4) As Integer
+        Dim lwo_Param As New Dictionary(Of String, Object) From {{"PARAM1", cdz_IRM.vgs_FileNO}}
 
-        lwo_Cnt = cdz_IRM.vgo_IRDB.Execute("SELECT 訂正方法, COUNT(*) AS 件数 FROM 総振らくらくデータ WHERE HEAD_ID = " & cdz_IRM.vgs_FileNO & " GROUP BY 訂正方法")
+        lwo_Cnt = cdz_IRM.vgo_IRDB.Execute("SELECT 訂正方法, COUNT(*) AS 件数 FROM 総振らくらくデータ WHERE HEAD_ID = PARAM1 GROUP BY 訂正方法", lwo_Param)
         Do While Not lwo_Cnt.EOF
             ' Index 0 holds the total; 1 to 4 are 再振込, 組戻し, 手作業 and 保留.
             If Not IsDBNull(lwo_Cnt.Fields("訂正方法").Value) AndAlso lwo_Cnt.Fields("訂正方法").Value >= 1 AndAlso lwo_Cnt.Fields("訂正方法").Value <= 4 Then
@@ -401,7 +401,7 @@ Partial Friend Class FM_IRM02
         Loop
         lwo_Cnt.Close()
 
-        lwo_Head = cdz_IRM.vgo_IRDB.Execute("SELECT * FROM 総振らくらくヘッダ WHERE HEAD_ID = " & cdz_IRM.vgs_FileNO)
+        lwo_Head = cdz_IRM.vgo_IRDB.Execute("SELECT * FROM 総振らくらくヘッダ WHERE HEAD_ID = PARAM1", lwo_Param)
         lwo_Head.Fields("再振込件数").Value = lwi_Cnt(1)
         lwo_Head.Fields("組戻し件数").Value = lwi_Cnt(2)
         lwo_Head.Fields("手作業件数").Value = lwi_Cnt(3)
