@@ -549,6 +549,8 @@ Partial Friend Class FM_IRM02
             ' setDetailData reads vmo_RS_Origin and not the grid. It assumes the grid rows and
             ' recordset records are in the same order.
             vmo_RS_Origin.RecordPostion = e.RowIndex
+            ' Mono raises SelectionChanged before RowEnter, so the details are read again here.
+            Call setDetailData()
         End If
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
     End Sub

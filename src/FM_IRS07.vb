@@ -178,8 +178,8 @@ Friend Class FM_IRS07
                 Call pnss_S22_Del()
 
             Case 3                      '閉じる
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
 
         End Select
 

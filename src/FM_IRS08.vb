@@ -88,8 +88,8 @@ Partial Friend Class FM_IRS08
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
         Select Case vms_I
             Case 0 '閉じる
-                Dispose()
                 Me.Close()
+                Dispose()
         End Select
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
 

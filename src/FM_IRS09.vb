@@ -168,8 +168,8 @@ Friend Class FM_IRS09
                 GridRequery()
 
             Case 3
-                Me.Dispose()
                 Me.Close()
+                Me.Dispose()
         End Select
 
         TraceLog.DebugLog(vgs_UserID, "終了")
