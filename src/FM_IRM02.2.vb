@@ -65,6 +65,8 @@ Partial Friend Class FM_IRM02
 
         'フォーム終了チェック用フラグをONにする
         closeBtn = True
+        ' Mono ignores Close on a disabled form, so the form is enabled again just before it closes.
+        Me.Enabled = True
         '起動元を閉じる
         Me.Close()
 
