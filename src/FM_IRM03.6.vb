@@ -33,7 +33,8 @@ Partial Friend Class FM_IRM03
 			' The send-state label must be set before the correction method below, because the
 			' correction-method handler reads it to lock a sent detail.
 			olbl_SousinZyoutai.Text = IIf(IsDBNull(.Fields("状態").Value), "", .Fields("状態").Value)
-			olbl_TousyoKaisya.Text = IIf(IsDBNull(.Fields("当初会社コード").Value), "", .Fields("当初会社コード").Value)
+			' The detail query selects 当初会社コード twice, so Jet names the column Table.column.
+			olbl_TousyoKaisya.Text = IIf(IsDBNull(.Fields("総振らくらくデータ.当初会社コード").Value), "", .Fields("総振らくらくデータ.当初会社コード").Value)
 			olbl_TousyoFurikomi.Text = IIf(IsDBNull(.Fields("前振込").Value), "", .Fields("前振込").Value)
 
 			'受取人
