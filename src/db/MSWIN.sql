@@ -55,7 +55,8 @@ INSERT INTO "CS三井住友センター" VALUES (2, 'センター２', '1', 2);
 CREATE TABLE "口座名義TBL" (
   "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
   "銀行センター確認コード" TEXT,
-  "当方センター確認コード" TEXT
+  "当方センター確認コード" TEXT,
+  "銀行コード" TEXT, "銀行名カナ" TEXT, "支店コード" TEXT, "支店名カナ" TEXT, "預金種目" INTEGER, "口座番号" TEXT, "口座名義カナ" TEXT  -- the account picker FMZ_0003
 );
 
 -- deposit types (全銀)
@@ -183,3 +184,8 @@ SELECT [ID], [依頼人名カナ], [依頼人コード],
        [データ合計件数], [合計金額]
 FROM [Ｗ振込ＨＴTBL]
 WHERE [ID] = PARAM1;
+
+-- PARAM1: センター識別
+CREATE VIEW "Q_IKM5_S通信情報取得" AS
+SELECT [相手センター名], [銀行センター確認コード], [使用電話番号] FROM [通信情報TBL]
+WHERE [センター識別] = PARAM1;
