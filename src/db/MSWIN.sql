@@ -19,8 +19,8 @@ CREATE TABLE "共通TBL" (
   "ポート３" TEXT, "モデム３" TEXT, "ダイヤル選択３" TEXT, "外線発信番号３" TEXT,
   "ポート４" TEXT, "モデム４" TEXT, "ダイヤル選択４" TEXT, "外線発信番号４" TEXT
 );
-INSERT INTO "共通TBL" ("ログインユーザＩＤ", "セキュリティー使用有無", "管理者キー使用有無", "ダイアル形式")
-VALUES ('', '0', 0, 'トーン');
+INSERT INTO "共通TBL" ("ログインユーザＩＤ", "セキュリティー使用有無", "管理者キー使用有無", "ダイアル形式", "ポート１", "モデム１", "ダイヤル選択１")
+VALUES ('', '0', 0, 'トーン', '1', '3', '1');            -- port 1 is the one F020 is made for (ダイヤル選択 is a number there)
 
 -- users' rights when security is on: 6 flags 新規/作成/確認/送信/照会/報告, e.g. '111111'
 CREATE TABLE "暗証番号TBL" (
