@@ -316,6 +316,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             If t Is GetType(String) Then
                 If TypeOf v Is DateTime Then Return JetSql.DisplayDate(CDate(v))
                 If TypeOf v Is Byte() Then Return Text.Encoding.UTF8.GetString(CType(v, Byte()))
+                If TypeOf v Is Char() Then Return New String(CType(v, Char()))      ' a fixed-length field, as CStr takes it
                 Return Convert.ToString(v, CultureInfo.InvariantCulture)
             End If
             If TypeOf v Is String AndAlso CStr(v).Trim() = "" Then Return DBNull.Value
