@@ -474,7 +474,7 @@ InputCheck_Err:
         ' pnfs_MemoGet uses.
         ws_SQL = "SELECT First(HEAD_ID) AS HEAD_IDの先頭, 依頼人コード From 総振らくらくヘッダ "
         ' Single quotes are doubled so the text stays inside the SQL string literal.
-        ws_SQL = ws_SQL & "WHERE 当方センター確認コード = '" & Replace(ocbo_Toho.Text, "'", "''") & "' and 依頼人コード <> NULL"
+        ws_SQL = ws_SQL & "WHERE 当方センター確認コード = '" & Replace(ocbo_Toho.Text, "'", "''") & "' and 依頼人コード Is Not Null"
         ws_SQL = ws_SQL & " group by 依頼人コード"
         ws_SQL = ws_SQL & " order by 依頼人コード"
         wo_Recordset = vgo_IRDB.Execute(ws_SQL)

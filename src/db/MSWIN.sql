@@ -86,8 +86,8 @@ CREATE TABLE "ファイル制御ファイル名TBL" (
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (211, '00000211', NULL, '1', '0');   -- らくらく訂正データ送信
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (212, '00000212', NULL, '1', '0');   -- 照会（全明細）
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (213, '00000213', NULL, '1', '0');   -- 照会（合計）
-INSERT INTO "ファイル制御ファイル名TBL" VALUES (214, '00000214', NULL, '1', '0');   -- 合計報告受信
-INSERT INTO "ファイル制御ファイル名TBL" VALUES (215, '00000215', NULL, '1', '0');   -- 合計報告承認送信
+INSERT INTO "ファイル制御ファイル名TBL" VALUES (214, '00000214', '01', '1', '0');   -- 合計報告受信 (FM_IRM08 gives no cycle)
+INSERT INTO "ファイル制御ファイル名TBL" VALUES (215, '00000215', '01', '1', '0');   -- 合計報告承認送信 (nor FM_IRM09, FM_IRM10)
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (217, '00000217', NULL, '1', '0');   -- 振込不能データ受信
 
 -- one row per host call (CommLog)
