@@ -359,4 +359,30 @@ Public Class CommTests
         Assert.AreEqual({"214 通信正常", "215 通信正常"}, CommLog())
         StringAssert.Contains("FM_IRM10" & vbTab & "140" & vbTab & "0", History())
     End Sub
+
+    ' --- the stored 通信暗証: FM_IRS01 keeps it encrypted on the header, the communication screens fill it in
+
+    <Test>
+    Public Sub StoredPinFillsTheInquiryScreen()
+        Sql("らくらく", "INSERT INTO 総振らくらくヘッダ (HEAD_ID, 当方センター確認コード, 銀行センター確認コード, 仕向銀行コード, 仕向支店コード, 預金種目, 口座番号, ソート順Ｄ) VALUES (1, @p0, @p1, '0009', '100', 1, '1234567', 0)", cs_Toho, cs_Bank)
+        cdz_IRM.vgs_FileNO = 1
+        Dim s1 As New FM_IRS01
+        s1.Show()
+        Application.DoEvents()
+        s1.otxt_IraiName.Text = "ABC SHOJI"
+        s1.otxt_KaisyaCode.Text = "1234567890"
+        s1.otxt_TusinAnsyo.Text = "246810"
+        s1.ocsc_ToolButton_0.PerformClick()
+        s1.Dispose()
+        Dim stored As Object = Sql("らくらく", "SELECT 通信暗証 FROM 総振らくらくヘッダ").Rows(0)(0)
+        Assert.IsInstanceOf(Of Byte())(stored)
+        Assert.IsFalse(Text.Encoding.ASCII.GetString(CType(stored, Byte())).Contains("246810"))
+
+        Dim m6 As FM_IRM06 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM06
+        m6.Show()
+        Application.DoEvents()
+        m6.ocbo_Center.SelectedIndex = 0
+        m6.ocbo_TouCenter.SelectedIndex = 0
+        Assert.AreEqual("246810", m6.otxt_TsuushinPass.Text)
+    End Sub
 End Class
