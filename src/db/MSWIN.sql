@@ -19,8 +19,8 @@ CREATE TABLE "共通TBL" (
   "ポート３" TEXT, "モデム３" TEXT, "ダイヤル選択３" TEXT, "外線発信番号３" TEXT,
   "ポート４" TEXT, "モデム４" TEXT, "ダイヤル選択４" TEXT, "外線発信番号４" TEXT
 );
-INSERT INTO "共通TBL" ("ログインユーザＩＤ", "セキュリティー使用有無", "管理者キー使用有無", "ダイアル形式")
-VALUES ('', '0', 0, 'トーン');
+INSERT INTO "共通TBL" ("ログインユーザＩＤ", "セキュリティー使用有無", "管理者キー使用有無", "ダイアル形式", "ポート１", "モデム１", "ダイヤル選択１")
+VALUES ('', '0', 0, 'トーン', '1', '3', '1');            -- port 1 is the one F020 is made for (ダイヤル選択 is a number there)
 
 -- users' rights when security is on: 6 flags 新規/作成/確認/送信/照会/報告, e.g. '111111'
 CREATE TABLE "暗証番号TBL" (
@@ -87,8 +87,8 @@ CREATE TABLE "ファイル制御ファイル名TBL" (
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (211, '00000211', NULL, '1', '0');   -- らくらく訂正データ送信
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (212, '00000212', NULL, '1', '0');   -- 照会（全明細）
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (213, '00000213', NULL, '1', '0');   -- 照会（合計）
-INSERT INTO "ファイル制御ファイル名TBL" VALUES (214, '00000214', NULL, '1', '0');   -- 合計報告受信
-INSERT INTO "ファイル制御ファイル名TBL" VALUES (215, '00000215', NULL, '1', '0');   -- 合計報告承認送信
+INSERT INTO "ファイル制御ファイル名TBL" VALUES (214, '00000214', '01', '1', '0');   -- 合計報告受信 (FM_IRM08 gives no cycle)
+INSERT INTO "ファイル制御ファイル名TBL" VALUES (215, '00000215', '01', '1', '0');   -- 合計報告承認送信 (nor FM_IRM09, FM_IRM10)
 INSERT INTO "ファイル制御ファイル名TBL" VALUES (217, '00000217', NULL, '1', '0');   -- 振込不能データ受信
 
 -- one row per host call (CommLog)
