@@ -356,7 +356,7 @@ Partial Friend Class FM_IRM02
             cdz_IRM.vgo_IRDB.BeginTrans()
             cdz_IRM.vgo_IRDB.ExecuteNonQuery("DELETE FROM 総振らくらくデータ WHERE DATA_ID = PARAM1", True, _
                                              New Dictionary(Of String, Object) From {{"PARAM1", lwo_Row.Cells("DATA_ID").Value}})
-            Call pnss_HeadUpdate()
+            Call cdz_IRM.pfss_HeadUpdate()
             cdz_IRM.vgo_IRDB.CommitTrans()
 
             RirekiInfo.ResultID = "0"
@@ -375,41 +375,6 @@ Partial Friend Class FM_IRM02
         hideFlg = True
         Call GridRequery()
         hideFlg = False
-
-        TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
-    End Sub
-
-    '==========================================================================================
-    '　処理概要　：　ヘッダーの訂正方法別件数・合計件数の再算出
-    '　引数１　　：　なし
-    '　戻り値　　：　なし
-    '==========================================================================================
-    Private Sub pnss_HeadUpdate()
-        TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
-        Dim lwo_Cnt As FTRLibrary.PCBank.FBWCommon.DB.Recordset
-        Dim lwo_Head As FTRLibrary.PCBank.FBWCommon.DB.Recordset
-        Dim lwi_Cnt(4) As Integer
-        Dim lwo_Param As New Dictionary(Of String, Object) From {{"PARAM1", cdz_IRM.vgs_FileNO}}
-
-        lwo_Cnt = cdz_IRM.vgo_IRDB.Execute("SELECT 訂正方法, COUNT(*) AS 件数 FROM 総振らくらくデータ WHERE HEAD_ID = PARAM1 GROUP BY 訂正方法", lwo_Param)
-        Do While Not lwo_Cnt.EOF
-            ' Index 0 holds the total; 1 to 4 are 再振込, 組戻し, 手作業 and 保留.
-            If Not IsDBNull(lwo_Cnt.Fields("訂正方法").Value) AndAlso lwo_Cnt.Fields("訂正方法").Value >= 1 AndAlso lwo_Cnt.Fields("訂正方法").Value <= 4 Then
-                lwi_Cnt(lwo_Cnt.Fields("訂正方法").Value) += lwo_Cnt.Fields("件数").Value
-            End If
-            lwi_Cnt(0) += lwo_Cnt.Fields("件数").Value
-            lwo_Cnt.MoveNext()
-        Loop
-        lwo_Cnt.Close()
-
-        lwo_Head = cdz_IRM.vgo_IRDB.Execute("SELECT * FROM 総振らくらくヘッダ WHERE HEAD_ID = PARAM1", lwo_Param)
-        lwo_Head.Fields("再振込件数").Value = lwi_Cnt(1)
-        lwo_Head.Fields("組戻し件数").Value = lwi_Cnt(2)
-        lwo_Head.Fields("手作業件数").Value = lwi_Cnt(3)
-        lwo_Head.Fields("保留件数").Value = lwi_Cnt(4)
-        lwo_Head.Fields("合計件数").Value = lwi_Cnt(0)
-        lwo_Head.Update()
-        lwo_Head.Close()
 
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
     End Sub

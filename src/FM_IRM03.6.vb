@@ -163,53 +163,20 @@ Partial Friend Class FM_IRM03
 	End Function
 
 	''' <summary>
-	''' 総振らくらくヘッダの訂正方法別件数・合計件数を明細から再算出する
+	''' 総振らくらくヘッダの訂正方法別件数・合計件数を明細から再算出する（cdz_IRM.pfss_HeadUpdate を１つのトランザクションで）
 	''' </summary>
 	Private Sub pnss_HeadUpdate()
 		TraceLog.DebugLog(vgs_UserID, "開始")
 
-		Dim vlo_QD As FTRLibrary.PCBank.FBWCommon.DB.Command
-		Dim vlo_Kensu As FTRLibrary.PCBank.FBWCommon.DB.Recordset
-		Dim vlo_Head As FTRLibrary.PCBank.FBWCommon.DB.Recordset
-		'訂正方法別件数（添字 1:再振込 2:組戻し 3:手作業 4:保留）
-		Dim vli_Kensu(4) As Integer
-		Dim vli_Goukei As Integer
-
-		vlo_QD = vgo_IRDB.ViewsCommand("Q_IRM03_S訂正方法別件数")
-		vlo_QD.set_Parameters("PARAM1", cdz_IRM.vgs_FileNO)
-		vlo_Kensu = vlo_QD.Execute
-
-		vli_Goukei = 0
-		Do While Not vlo_Kensu.EOF
-			' Cancelled details were received as 保留 and are counted by their method like the rest.
-			If Not IsDBNull(vlo_Kensu.Fields("訂正方法").Value) Then
-				If vlo_Kensu.Fields("訂正方法").Value >= 1 And vlo_Kensu.Fields("訂正方法").Value <= 4 Then
-					vli_Kensu(vlo_Kensu.Fields("訂正方法").Value) = vlo_Kensu.Fields("件数").Value
-				End If
-			End If
-			vli_Goukei = vli_Goukei + vlo_Kensu.Fields("件数").Value
-			vlo_Kensu.MoveNext()
-		Loop
-		vlo_Kensu.Close()
-
-		vlo_Head = vgo_IRDB.Execute("総振らくらくヘッダ")
-		vlo_Head.Find("HEAD_ID=" & cdz_IRM.vgs_FileNO, 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
-
 		Try
 			vgo_IRDB.BeginTrans()
-			vlo_Head.Fields("再振込件数").Value = vli_Kensu(1)
-			vlo_Head.Fields("組戻し件数").Value = vli_Kensu(2)
-			vlo_Head.Fields("手作業件数").Value = vli_Kensu(3)
-			vlo_Head.Fields("保留件数").Value = vli_Kensu(4)
-			vlo_Head.Fields("合計件数").Value = vli_Goukei
-			vlo_Head.Update()
+			Call cdz_IRM.pfss_HeadUpdate()
 			vgo_IRDB.CommitTrans()
 		Catch ex As Exception
 			TraceLog.ErrorLog(vgs_UserID, ex)
 			vgo_IRDB.RollbackTrans()
 			Throw ex
 		End Try
-		vlo_Head.Close()
 
 		TraceLog.DebugLog(vgs_UserID, "終了")
 	End Sub

@@ -2696,4 +2696,49 @@ ZANKOSIN2:
 
         TraceLog.DebugLog(vgs_UserID, "終了")
     End Function
+
+    '==============================================================================
+    '   機能： 総振らくらくヘッダ（vgs_FileNO）の訂正方法別件数・合計件数を明細から再算出する
+    '   引数： なし
+    '   戻値： なし
+    '   備考: トランザクションは呼出元が開く（FM_IRM02 は明細の削除と同じトランザクション、
+    '         FM_IRM03 は再算出だけのトランザクション）
+    '==============================================================================
+    Public Sub pfss_HeadUpdate()
+        TraceLog.DebugLog(vgs_UserID, "開始")
+
+        Dim vl_Kensu As Recordset
+        Dim vl_Head As Recordset
+        '訂正方法別件数（添字 1:再振込 2:組戻し 3:手作業 4:保留）
+        Dim vl_Cnt(4) As Integer
+        Dim vl_Goukei As Integer
+
+        vgo_QD = vgo_IRDB.ViewsCommand("Q_IRM03_S訂正方法別件数")
+        vgo_QD.set_Parameters("PARAM1", vgs_FileNO)
+        vl_Kensu = vgo_QD.Execute
+
+        vl_Goukei = 0
+        Do While Not vl_Kensu.EOF
+            ' Cancelled details were received as 保留 and are counted by their method like the rest.
+            If Not IsDBNull(vl_Kensu.Fields("訂正方法").Value) Then
+                If vl_Kensu.Fields("訂正方法").Value >= 1 And vl_Kensu.Fields("訂正方法").Value <= 4 Then
+                    vl_Cnt(vl_Kensu.Fields("訂正方法").Value) = vl_Kensu.Fields("件数").Value
+                End If
+            End If
+            vl_Goukei = vl_Goukei + vl_Kensu.Fields("件数").Value
+            vl_Kensu.MoveNext()
+        Loop
+        vl_Kensu.Close()
+
+        vl_Head = vgo_IRDB.Execute("SELECT * FROM 総振らくらくヘッダ WHERE HEAD_ID = PARAM1", New Dictionary(Of String, Object) From {{"PARAM1", vgs_FileNO}})
+        vl_Head.Fields("再振込件数").Value = vl_Cnt(1)
+        vl_Head.Fields("組戻し件数").Value = vl_Cnt(2)
+        vl_Head.Fields("手作業件数").Value = vl_Cnt(3)
+        vl_Head.Fields("保留件数").Value = vl_Cnt(4)
+        vl_Head.Fields("合計件数").Value = vl_Goukei
+        vl_Head.Update()
+        vl_Head.Close()
+
+        TraceLog.DebugLog(vgs_UserID, "終了")
+    End Sub
 End Module
