@@ -32,11 +32,19 @@ Module Kernel32
                 End If
             Next
         End If
+        Return pnfs_ToBuffer(value, lpReturnedString, nSize)
+    End Function
+
+    ''' <summary>
+    ''' An "A" entry point's output: value cut to nSize - 1 ANSI bytes, written into the caller's buffer and
+    ''' ended with Chr(0) (the rest of a preallocated buffer too). Returns the number of bytes copied.
+    ''' </summary>
+    Private Function pnfs_ToBuffer(ByVal value As String, ByRef buffer As String, ByVal nSize As Integer) As Integer
         Dim sjis As Encoding = Encoding.GetEncoding("shift_jis")
         Dim bytes As Byte() = sjis.GetBytes(value)
         Dim count As Integer = Math.Min(bytes.Length, Math.Max(nSize - 1, 0))
         Dim copied As String = sjis.GetString(bytes, 0, count)
-        lpReturnedString = copied & New String(Chr(0), Math.Max(If(lpReturnedString, "").Length - copied.Length, 1))
+        buffer = copied & New String(Chr(0), Math.Max(If(buffer, "").Length - copied.Length, 1))
         Return count
     End Function
 
@@ -52,12 +60,7 @@ Module Kernel32
     ''' lpFileName. Returns the number of bytes copied.
     ''' </summary>
     Public Function GetModuleFileName(ByVal hModule As Integer, ByRef lpFileName As String, ByVal nSize As Integer) As Integer
-        Dim sjis As Encoding = Encoding.GetEncoding("shift_jis")
-        Dim bytes As Byte() = sjis.GetBytes(Reflection.Assembly.GetEntryAssembly().Location)
-        Dim count As Integer = Math.Min(bytes.Length, Math.Max(nSize - 1, 0))
-        Dim copied As String = sjis.GetString(bytes, 0, count)
-        lpFileName = copied & New String(Chr(0), Math.Max(If(lpFileName, "").Length - copied.Length, 1))
-        Return count
+        Return pnfs_ToBuffer(Reflection.Assembly.GetEntryAssembly().Location, lpFileName, nSize)
     End Function
 
     ''' <summary>
