@@ -270,12 +270,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             Dim d As String = If(decl, "").ToUpperInvariant()
             If d.Contains("DATE") OrElse d.Contains("TIME") Then Return GetType(DateTime)
             If d.Contains("CURRENCY") OrElse d.Contains("MONEY") OrElse d.Contains("DEC") OrElse d.Contains("NUMERIC") Then Return GetType(Decimal)
-            If d.Contains("INT") Then
-                For Each v As Object() In rows
-                    If TypeOf v(i) Is Long AndAlso (CLng(v(i)) > Integer.MaxValue OrElse CLng(v(i)) < Integer.MinValue) Then Return GetType(Long)
-                Next
-                Return GetType(Integer)
-            End If
+            If d.Contains("INT") Then Return IntegerType(rows, i)
             If d.Contains("REAL") OrElse d.Contains("DOUB") OrElse d.Contains("FLOA") Then Return GetType(Double)
             If d.Contains("BLOB") OrElse d.Contains("BINARY") Then Return GetType(Byte())
             If d.Contains("CHAR") OrElse d.Contains("TEXT") OrElse d.Contains("CLOB") Then Return GetType(String)
@@ -300,13 +295,16 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             Next
             If seen Is Nothing Then Return GetType(String)
             If seen Is GetType(String) AndAlso allDates Then Return GetType(DateTime)
-            If seen Is GetType(Long) Then
-                For Each v As Object() In rows
-                    If TypeOf v(i) Is Long AndAlso (CLng(v(i)) > Integer.MaxValue OrElse CLng(v(i)) < Integer.MinValue) Then Return GetType(Long)
-                Next
-                Return GetType(Integer)
-            End If
+            If seen Is GetType(Long) Then Return IntegerType(rows, i)
             Return seen
+        End Function
+
+        ''' <summary>Integer, or Long when a value of column i is beyond Integer.</summary>
+        Private Shared Function IntegerType(ByVal rows As List(Of Object()), ByVal i As Integer) As Type
+            For Each v As Object() In rows
+                If TypeOf v(i) Is Long AndAlso (CLng(v(i)) > Integer.MaxValue OrElse CLng(v(i)) < Integer.MinValue) Then Return GetType(Long)
+            Next
+            Return GetType(Integer)
         End Function
 
         ''' <summary>A value converted to a column's type the way Jet converts on assignment; "" to a number or date is Null.</summary>
