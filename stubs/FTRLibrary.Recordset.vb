@@ -221,11 +221,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             While r.Read()
                 Dim vals(n - 1) As Object
                 For i As Integer = 0 To n - 1
-                    Try
-                        vals(i) = r.GetValue(i)
-                    Catch ex As Exception
-                        vals(i) = DBNull.Value
-                    End Try
+                    vals(i) = ReadValue(r, i)
                 Next
                 rows.Add(vals)
             End While
@@ -263,6 +259,15 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
             table.EndLoadData()
             table.AcceptChanges()
         End Sub
+
+        ''' <summary>Column i of the reader's row; a value SQLite cannot hand over as its declared type is Null.</summary>
+        Private Shared Function ReadValue(ByVal r As SqliteDataReader, ByVal i As Integer) As Object
+            Try
+                Return r.GetValue(i)
+            Catch ex As Exception
+                Return DBNull.Value
+            End Try
+        End Function
 
         Private Shared ReadOnly StoredDate As New Text.RegularExpressions.Regex("^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}$")
 
@@ -421,13 +426,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
                             For i As Integer = 0 To r.FieldCount - 1
                                 Dim dc As DataColumn = TryColumn(r.GetName(i))
                                 If dc Is Nothing Then Continue For
-                                Dim v As Object
-                                Try
-                                    v = r.GetValue(i)
-                                Catch ex As Exception
-                                    v = DBNull.Value
-                                End Try
-                                row(dc) = ToColumnType(v, dc.DataType)
+                                row(dc) = ToColumnType(ReadValue(r, i), dc.DataType)
                             Next
                         End If
                     End Using
