@@ -15,7 +15,7 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
         Public Shared Sub pfss_fromRSToVariant(ByVal vro_RS As Object, ByVal vrs_Field As String, ByRef vrs_Value As Object)
             Dim v As Object = vro_RS.Fields(vrs_Field).Value
             If TypeOf v Is Byte() Then
-                vrs_Value = BitConverter.ToString(DirectCast(v, Byte())).Replace("-", "")
+                vrs_Value = pnfs_ToHex(DirectCast(v, Byte()))
             Else
                 vrs_Value = v
             End If
@@ -30,13 +30,22 @@ Namespace Global.FTRLibrary.PCBank.FBWCommon.DB
                 vro_RS.Fields(vrs_Field).Value = DBNull.Value
                 Exit Sub
             End If
-            Dim hex As String = CStr(vrs_Value)
-            Dim bytes(hex.Length \ 2 - 1) As Byte
-            For i As Integer = 0 To bytes.Length - 1
-                bytes(i) = Convert.ToByte(hex.Substring(i * 2, 2), 16)
-            Next
-            vro_RS.Fields(vrs_Field).Value = bytes
+            vro_RS.Fields(vrs_Field).Value = pnfs_FromHex(CStr(vrs_Value))
         End Sub
+
+        ''' <summary>Bytes as hex digits, two a byte (the text form Security.Encrypt gives too).</summary>
+        Friend Shared Function pnfs_ToHex(ByVal vro_Bytes As Byte()) As String
+            Return BitConverter.ToString(vro_Bytes).Replace("-", "")
+        End Function
+
+        ''' <summary>The bytes that hex digits stand for.</summary>
+        Friend Shared Function pnfs_FromHex(ByVal vrs_Hex As String) As Byte()
+            Dim bytes(vrs_Hex.Length \ 2 - 1) As Byte
+            For i As Integer = 0 To bytes.Length - 1
+                bytes(i) = Convert.ToByte(vrs_Hex.Substring(i * 2, 2), 16)
+            Next
+            Return bytes
+        End Function
 
     End Class
 End Namespace

@@ -8,6 +8,7 @@ Option Explicit On
 
 Imports System.Security.Cryptography
 Imports System.Text
+Imports DB = FTRLibrary.PCBank.FBWCommon.DB
 
 Namespace Global.PCBank.FBWCommon
     Public Class Security
@@ -18,17 +19,13 @@ Namespace Global.PCBank.FBWCommon
                 aes.GenerateIV()
                 Dim plain As Byte() = Encoding.GetEncoding("shift_jis").GetBytes(CStr(vrs_Data))
                 Dim cipher As Byte() = aes.CreateEncryptor().TransformFinalBlock(plain, 0, plain.Length)
-                vrs_Data = BitConverter.ToString(aes.IV).Replace("-", "") & BitConverter.ToString(cipher).Replace("-", "")
+                vrs_Data = DB.EBICDIC.pnfs_ToHex(aes.IV) & DB.EBICDIC.pnfs_ToHex(cipher)
             End Using
         End Sub
 
         ''' <summary>Decrypts vrs_Data (hex digits from Encrypt with the same key) in place back to the text.</summary>
         Public Shared Sub Decrypt(ByRef vrs_Data As Object, ByVal vrs_Key As String)
-            Dim hex As String = CStr(vrs_Data)
-            Dim bytes(hex.Length \ 2 - 1) As Byte
-            For i As Integer = 0 To bytes.Length - 1
-                bytes(i) = Convert.ToByte(hex.Substring(i * 2, 2), 16)
-            Next
+            Dim bytes As Byte() = DB.EBICDIC.pnfs_FromHex(CStr(vrs_Data))
             Using aes As Aes = pnfs_Aes(vrs_Key)
                 aes.IV = bytes.Take(16).ToArray()
                 Dim plain As Byte() = aes.CreateDecryptor().TransformFinalBlock(bytes, 16, bytes.Length - 16)
