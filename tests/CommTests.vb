@@ -8,8 +8,6 @@ Imports PCBank.FBWCommon
 Public Class CommTests
     Private Const cs_Bank As String = "00000000000001"      ' センター１ (通信情報TBL)
     Private Const cs_Toho As String = "00000000012345"
-    Private ReadOnly mo_Timers As New List(Of Timer)
-    Private mo_DialogError As Exception
 
     <SetUp>
     Public Sub NewCenter()
@@ -18,20 +16,11 @@ Public Class CommTests
         StartProgram()
         MessageService.TestAnswer = Function(n) MsgBoxResult.Yes
         MessageService.Shown.Clear()
-        mo_DialogError = Nothing
     End Sub
 
     <TearDown>
-    Public Sub CloseScreens()
-        For Each t As Timer In mo_Timers
-            t.Dispose()
-        Next
-        mo_Timers.Clear()
-        MessageService.TestAnswer = Nothing
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Namespace = "Fbw_IRKRK").ToList()
-            f.Dispose()
-        Next
-        If mo_DialogError IsNot Nothing Then Assert.Fail("in a dialog: " & mo_DialogError.ToString())
+    Public Sub TearDown()
+        CloseScreens()
     End Sub
 
     ''' <summary>A fixed-width field: text left-aligned and cut, a number zero-filled.</summary>
@@ -63,31 +52,6 @@ Public Class CommTests
     Private Shared Function CommLog() As String()
         Return Sql("MSWIN", "SELECT サービス名 || ' ' || 通信結果 FROM 通信履歴TBL ORDER BY ID").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
     End Function
-
-    ''' <summary>Runs act on the dialog of type T once it is shown (its modal loop runs the timer).</summary>
-    Private Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        mo_Timers.Add(tm)
-        AddHandler tm.Tick, Sub()
-                                Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                If dlg Is Nothing Then Return
-                                tm.Stop()
-                                Try
-                                    act(dlg)
-                                Catch ex As Exception
-                                    If mo_DialogError Is Nothing Then mo_DialogError = ex
-                                    dlg.Hide()
-                                End Try
-                            End Sub
-        tm.Start()
-    End Sub
-
-    Private Shared Sub Pick(ByVal g As DataGridView, ByVal row As Integer)
-        g.CurrentCell = Nothing
-        g.CurrentCell = g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index)
-        g.ClearSelection()
-        g.Rows(row).Selected = True
-    End Sub
 
     Private Shared Function Cells(ByVal r As DataGridViewRow, ByVal ParamArray names() As String) As String()
         Return names.Select(Function(n) CStr(r.Cells(n).FormattedValue)).ToArray()

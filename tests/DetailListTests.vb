@@ -6,9 +6,6 @@ Imports PCBank.FBWCommon
 ' FM_IRS10). Account HEAD_ID 1 has four details; each test drives the program's own screens and reads らくらく.
 <TestFixture>
 Public Class DetailListTests
-    Private ReadOnly mo_Timers As New List(Of Windows.Forms.Timer)
-    Private mo_DialogError As Exception
-
     <SetUp>
     Public Sub NewAccount()
         NewDatabases()
@@ -22,23 +19,13 @@ Public Class DetailListTests
         StartProgram()
         MessageService.TestAnswer = Function(n) MsgBoxResult.Yes
         MessageService.Shown.Clear()
-        mo_DialogError = Nothing
         cdz_IRM.vgs_FileNO = 1
         cdz_IRM.vgs_SerialNO = 0
     End Sub
 
     <TearDown>
-    Public Sub CloseScreens()
-        For Each t As Windows.Forms.Timer In mo_Timers
-            t.Dispose()
-        Next
-        mo_Timers.Clear()
-        MessageService.TestAnswer = Nothing
-        ' the program's screens; the stand-in dialogs (FM_IRM02's shared sort dialog) stay
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Namespace = "Fbw_IRKRK").ToList()
-            f.Dispose()
-        Next
-        If mo_DialogError IsNot Nothing Then Assert.Fail("in a dialog: " & mo_DialogError.ToString())
+    Public Sub TearDown()
+        CloseScreens()
     End Sub
 
     ' 訂正方法 1 再振込, 3 手作業, 4 保留; not in a send file
@@ -58,14 +45,6 @@ Public Class DetailListTests
         Return f
     End Function
 
-    Private Shared Sub Pick(ByVal g As DataGridView, ByVal ParamArray rows() As Integer)
-        g.CurrentCell = g.Rows(rows(0)).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index)
-        g.ClearSelection()
-        For Each r As Integer In rows
-            g.Rows(r).Selected = True
-        Next
-    End Sub
-
     Private Shared Function Ids(ByVal f As FM_IRM02) As Integer()
         Return f.odbg_Meisai_M2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("DATA_ID").Value)).ToArray()
     End Function
@@ -77,24 +56,6 @@ Public Class DetailListTests
     Private Shared Function Count(ByVal where As String) As Integer
         Return CInt(Sql("らくらく", "SELECT count(*) FROM " & where).Rows(0)(0))
     End Function
-
-    ''' <summary>Runs act on the dialog of type T once it is shown (its modal loop runs the timer).</summary>
-    Private Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Windows.Forms.Timer With {.Interval = 50}
-        mo_Timers.Add(tm)
-        AddHandler tm.Tick, Sub()
-                                Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                If dlg Is Nothing Then Return
-                                tm.Stop()
-                                Try
-                                    act(dlg)
-                                Catch ex As Exception
-                                    If mo_DialogError Is Nothing Then mo_DialogError = ex
-                                    If Not dlg.IsDisposed Then dlg.DialogResult = DialogResult.Cancel
-                                End Try
-                            End Sub
-        tm.Start()
-    End Sub
 
     <Test>
     Public Sub BrowseFromTheAccountListShowsTheDetailsInTheSavedOrder()

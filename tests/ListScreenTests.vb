@@ -8,9 +8,6 @@ Imports PCBank.FBWCommon
 ' files 10 (確認待ち, details 1 and 2) and 11 (送信可, detail 4), the manual detail 3 and the cancelled detail 5.
 <TestFixture>
 Public Class ListScreenTests
-    Private ReadOnly mo_Timers As New List(Of Timer)
-    Private mo_DialogError As Exception
-
     <DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
     End Function
     <DllImport("libX11.so.6")> Private Shared Function XDefaultRootWindow(ByVal display As IntPtr) As IntPtr
@@ -46,23 +43,14 @@ Public Class ListScreenTests
         AddDetail(5, 2, "ｷｬﾝｾﾙ", 100, 0, 0, Nothing)
         Sql("らくらく", "UPDATE 総振らくらくデータ SET 取消区分 = 9 WHERE DATA_ID = 5")
         MessageService.TestAnswer = Function(n) If(n >= 4000 AndAlso n < 5000, MsgBoxResult.Yes, MsgBoxResult.Ok)
-        mo_DialogError = Nothing
         ' as in a new process: no account or send file chosen yet
         cdz_IRM.vgs_FileNO = 0
         cdz_IRM.vgs_SousinNO = 0
     End Sub
 
     <TearDown>
-    Public Sub CloseScreens()
-        For Each t As Timer In mo_Timers
-            t.Dispose()
-        Next
-        mo_Timers.Clear()
-        MessageService.TestAnswer = Nothing
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Namespace = "Fbw_IRKRK").ToList()
-            f.Dispose()
-        Next
-        If mo_DialogError IsNot Nothing Then Assert.Fail("in a dialog: " & mo_DialogError.ToString())
+    Public Sub TearDown()
+        CloseScreens()
     End Sub
 
     ' 訂正方法 1 再振込, 2 組戻し, 3 手作業
@@ -84,13 +72,6 @@ Public Class ListScreenTests
         Return f
     End Function
 
-    ''' <summary>Clicks row (the current cell moves there and the row is selected), as the user does.</summary>
-    Private Shared Sub Pick(ByVal g As DataGridView, ByVal row As Integer)
-        g.CurrentCell = g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index)
-        g.ClearSelection()
-        g.Rows(row).Selected = True
-    End Sub
-
     ''' <summary>
     ''' The window manager's part when the user clicks on a window: makes f the active window (Form.ActiveForm),
     ''' which FM_IRM04 asks before it takes a row. Xvfb here has no window manager.
@@ -106,24 +87,6 @@ Public Class ListScreenTests
             Threading.Thread.Sleep(10)
         Next
         Assert.Fail("not active: " & f.Name)
-    End Sub
-
-    ''' <summary>Runs act on the first visible form of type T that match accepts once the program shows it modally.</summary>
-    Private Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal match As Func(Of T, Boolean) = Nothing)
-        Dim tm As New Timer With {.Interval = 50}
-        mo_Timers.Add(tm)
-        AddHandler tm.Tick, Sub()
-                                Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (match Is Nothing OrElse match(x)))
-                                If dlg Is Nothing Then Return
-                                tm.Stop()
-                                Try
-                                    act(dlg)
-                                Catch ex As Exception
-                                    If mo_DialogError Is Nothing Then mo_DialogError = ex
-                                    If Not dlg.IsDisposed Then dlg.DialogResult = DialogResult.Cancel
-                                End Try
-                            End Sub
-        tm.Start()
     End Sub
 
     ''' <summary>In the save dialog fm_irs15 opens (title ファイル指定): the file type (1-based filter) and name, then save.</summary>

@@ -95,4 +95,56 @@ Public Module TestEnvironment
         cdz_IRM.pfss_IR_Syoki()
         cdz_Common3.pfss_OpenKinyuDB()
     End Sub
+
+    Private ReadOnly mo_Timers As New List(Of Timer)
+    Private mo_DialogError As Exception
+
+    ''' <summary>
+    ''' Runs act on the first visible form of type T that match accepts once the program shows it modally (its
+    ''' modal loop runs the timer). An exception in act ends that dialog; CloseScreens then fails the test.
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal match As Func(Of T, Boolean) = Nothing)
+        Dim tm As New Timer With {.Interval = 50}
+        mo_Timers.Add(tm)
+        AddHandler tm.Tick, Sub()
+                                Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (match Is Nothing OrElse match(x)))
+                                If dlg Is Nothing Then Return
+                                tm.Stop()
+                                Try
+                                    act(dlg)
+                                Catch ex As Exception
+                                    If mo_DialogError Is Nothing Then mo_DialogError = ex
+                                    If Not dlg.IsDisposed Then dlg.DialogResult = DialogResult.Cancel
+                                End Try
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ''' <summary>
+    ''' After a test that shows screens: stops WhenShown's timers, drops the message answers, disposes the
+    ''' program's screens (the stand-in dialogs, such as FM_IRM02's shared sort dialog, stay) and fails the test
+    ''' when an act of WhenShown threw.
+    ''' </summary>
+    Public Sub CloseScreens()
+        For Each t As Timer In mo_Timers
+            t.Dispose()
+        Next
+        mo_Timers.Clear()
+        PCBank.FBWCommon.MessageService.TestAnswer = Nothing
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Namespace = "Fbw_IRKRK").ToList()
+            f.Dispose()
+        Next
+        Dim err As Exception = mo_DialogError
+        mo_DialogError = Nothing
+        If err IsNot Nothing Then Assert.Fail("in a dialog: " & err.ToString())
+    End Sub
+
+    ''' <summary>Clicks rows (the current cell moves to the first and they are selected), as the user does.</summary>
+    Public Sub Pick(ByVal g As DataGridView, ByVal ParamArray rows() As Integer)
+        g.CurrentCell = g.Rows(rows(0)).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index)
+        g.ClearSelection()
+        For Each r As Integer In rows
+            g.Rows(r).Selected = True
+        Next
+    End Sub
 End Module
