@@ -32,21 +32,6 @@ Public Class CorrectionTests
         Return f
     End Function
 
-    ''' <summary>Once a dialog of type T is shown (modally, by the program), act on it as the user would.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                For Each d As Form In Application.OpenForms
-                                    If TypeOf d Is T AndAlso d.Visible Then
-                                        tm.Stop()
-                                        act(CType(d, T))
-                                        Exit For
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
-    End Sub
-
     Private Shared Sub Click(ByVal d As Form, ByVal text As String)
         d.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
     End Sub
@@ -62,18 +47,18 @@ Public Class CorrectionTests
 
     <TearDown>
     Public Sub TearDown()
+        CloseScreens()
         Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM03 = Nothing
-        MessageService.TestAnswer = Nothing
     End Sub
 
     <Test>
     Public Sub ReTransferWithBankSearchSavesTheDetailAndRecountsTheAccount()
         Dim f As FM_IRM03 = Open(1, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 50000)
         f.ocbo_Teisei.SelectedIndex = 0
-        OnDialog(Of FMZ_0007)(Sub(d)
-                                  d.Controls.OfType(Of TextBox)().First().Text = "0009"
-                                  Click(d, "決定")
-                              End Sub)
+        WhenShown(Of FMZ_0007)(Sub(d)
+                                   d.Controls.OfType(Of TextBox)().First().Text = "0009"
+                                   Click(d, "決定")
+                               End Sub)
         f.ocsc_ToolButton_9.PerformClick()
         f.otxt_UketoriKN.Text = "ﾔﾏﾀﾞ ｼﾞﾛｳ"
         f.otxt_InKozaNo.Text = "123"
@@ -92,7 +77,7 @@ Public Class CorrectionTests
         Dim f As FM_IRM03 = Open(1, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 50000)
         Sql("MSWIN", "INSERT INTO 口座名義TBL (銀行コード, 銀行名カナ, 支店コード, 支店名カナ, 預金種目, 口座番号, 口座名義カナ) VALUES ('0009', 'ﾐﾂｲｽﾐﾄﾓ', '397', 'ｺｳｼﾞﾏﾁ', 2, '7777777', 'ｶ)ﾄﾘﾋｷｻｷ')")
         f.ocbo_Teisei.SelectedIndex = 1
-        OnDialog(Of FMZ_0003)(Sub(d) Click(d, "選択"))
+        WhenShown(Of FMZ_0003)(Sub(d) Click(d, "選択"))
         f.ocmd_Koza.PerformClick()
         f.ocsc_ToolButton_0.PerformClick()
 
@@ -106,10 +91,10 @@ Public Class CorrectionTests
     Public Sub ManualOnBetsudanAccountWritesTheReconciliation()
         Dim f As FM_IRM03 = Open(9, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 30000)
         f.ocbo_Teisei.SelectedIndex = 2
-        OnDialog(Of FMZ_0002)(Sub(d)
-                                  d.Controls.OfType(Of MonthCalendar)().First().SetDate(#3/5/2024#)
-                                  Click(d, "決定")
-                              End Sub)
+        WhenShown(Of FMZ_0002)(Sub(d)
+                                   d.Controls.OfType(Of MonthCalendar)().First().SetDate(#3/5/2024#)
+                                   Click(d, "決定")
+                               End Sub)
         f.ocsc_ToolButton_8.PerformClick()
         f.ocsc_ToolButton_0.PerformClick()
 
@@ -138,12 +123,12 @@ Public Class CorrectionTests
     <Test>
     Public Sub SearchShowsTheFoundDetail()
         Dim f As FM_IRM03 = Open(1, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 50000, "ｽｽﾞｷ ﾊﾅｺ", 30000)
-        OnDialog(Of FMZ_0006)(Sub(d)
-                                  d.ocbo_jyoken.SelectedIndex = 0
-                                  d.otxt_Pattern.Text = "ｽｽﾞｷ"
-                                  d.ocsc_ToolButton_0.PerformClick()
-                                  d.ocsc_ToolButton_3.PerformClick()
-                              End Sub)
+        WhenShown(Of FMZ_0006)(Sub(d)
+                                   d.ocbo_jyoken.SelectedIndex = 0
+                                   d.otxt_Pattern.Text = "ｽｽﾞｷ"
+                                   d.ocsc_ToolButton_0.PerformClick()
+                                   d.ocsc_ToolButton_3.PerformClick()
+                               End Sub)
         f.ocsc_ToolButton_3.PerformClick()
 
         Assert.AreEqual("ｽｽﾞｷ ﾊﾅｺ", f.otxt_UketoriKN.Text)
