@@ -253,6 +253,7 @@ Partial Friend Class FM_IRM02
 
         Dim lwi_SortType As Integer
         Dim stSQL As String
+        Dim lwi_Idx As Integer
 
         TraceLog.DebugLog(vgs_UserID, "開始")
 
@@ -295,8 +296,35 @@ Partial Friend Class FM_IRM02
 
         'RSをデータグリッドに関連付け
         odat_Meisai_M2.DataSource = vmo_RS_Origin.DataSource
-        ' The row chosen before the sort is selected again (the first row when it is gone) and shown.
-        Call pnss_RowSelect()
+        '戻った時、常に一番目を選択している状態
+        lwi_Idx = vmo_RS_Origin.Find("DATA_ID=" & CStr(vgs_SerialNO), 0, SearchDirectionEnum.Forward)
+        ' Find may return a negative or out-of-range index when the last selected DATA_ID is not
+        ' in the sorted set, for example after deletion. The first row is then used.
+        If lwi_Idx < 0 OrElse lwi_Idx >= vmo_RS_Origin.RecordCount Then
+            lwi_Idx = 0
+            vmo_RS_Origin.MoveFirst()
+        End If
+
+        'カレント行を選択解除
+        If Me.odbg_Meisai_M2.SelectedRows.Count <> 0 Then
+            ' Existing selections are cleared first so that only the restored row ends up
+            ' selected.
+            For Each row As DataGridViewRow In Me.odbg_Meisai_M2.SelectedRows
+                row.Selected = False
+            Next row
+        End If
+
+        'すべてのレコードが削除された時のチェック
+        If Not vmo_RS_Origin.EOF Then
+            ' This only runs when a record exists, because Rows(lwi_Idx) would fail on an empty
+            ' grid.
+            odbg_Meisai_M2.Rows(lwi_Idx).Selected = True
+            odbg_Meisai_M2.CurrentCell = odbg_Meisai_M2.Rows(lwi_Idx).Cells(0)
+            ' Storing the selected DATA_ID lets the next return to this screen reselect the same
+            ' row.
+            vgs_SerialNO = CInt(odbg_Meisai_M2.Rows(lwi_Idx).Cells("DATA_ID").Value)
+
+        End If
 
         TraceLog.DebugLog(vgs_UserID, "終了")
 
