@@ -291,8 +291,38 @@ Partial Friend Class FM_IRM02
         ' reads the next time the dialog opens.
         rec_JOHO.Requery()
         rec_JOHO.MoveFirst()
-        ' The saved order, now in rec_JOHO, is applied as the screen's load applies it.
-        Call pnss_Sort()
+        ' Every order ends with DATA_ID so rows with equal keys keep a fixed order. A value
+        ' outside 0 to 8 leaves the previous Sort in place.
+        Select Case lwi_SortType
+            Case 0
+                'ソート順：データID
+                vmo_RS_Origin.Sort = "[DATA_ID]"
+            Case 1
+                'ソート順：被仕向銀行コード
+                vmo_RS_Origin.Sort = "[被仕向銀行コード],[被仕向支店コード],[受取人名ソートカナ],[DATA_ID]"
+            Case 2
+                'ソート順：受取人番号1
+                vmo_RS_Origin.Sort = "[被仕向銀行コード],[被仕向支店コード],[受取人番号1],[DATA_ID]"
+            Case 3
+                'ソート順：受取人番号2
+                vmo_RS_Origin.Sort = "[被仕向銀行コード],[被仕向支店コード],[受取人番号2],[DATA_ID]"
+            Case 4
+                'ソート順：受取人名ソートカナ
+                vmo_RS_Origin.Sort = "[受取人名ソートカナ],[DATA_ID]"
+            Case 5
+                'ソート順：受取人番号1
+                vmo_RS_Origin.Sort = "[受取人番号1],[DATA_ID]"
+            Case 6
+                'ソート順：受取人番号2
+                vmo_RS_Origin.Sort = "[受取人番号2],[DATA_ID]"
+            Case 7
+                ' Rows are grouped by correction method, then by status.
+                vmo_RS_Origin.Sort = "[訂正方法],[状態],[DATA_ID]"
+
+            Case 8
+                'ソート順：当初会社コード
+                vmo_RS_Origin.Sort = "[当初会社コード],[DATA_ID]"
+        End Select
 
         'RSをデータグリッドに関連付け
         odat_Meisai_M2.DataSource = vmo_RS_Origin.DataSource

@@ -209,8 +209,7 @@ Partial Friend Class FM_IRM02
     Private Sub pnss_Sort()
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
-        ' Every order ends with DATA_ID so rows with equal keys keep a fixed order. A value outside
-        ' 0 to 8 leaves the Sort as it is. pnss_ReturnSort applies a newly saved order here too.
+        ' The same orders as pnss_ReturnSort. A value outside 0 to 8 leaves the query's order.
         Select Case rec_JOHO.Fields("ソート順Ｄ").Value
             Case 0                                                  ' 作成順(実データ順)
                 vmo_RS_Origin.Sort = "[DATA_ID]"
