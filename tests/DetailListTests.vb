@@ -238,15 +238,18 @@ Public Class DetailListTests
         Sql("らくらく", ins, #1/10/2025#, "合計", 99, 0)
     End Sub
 
+    ' FM_IRS09: the first day chosen, 削除, then 閉じる
+    Private Shared Sub DeleteFirstDay(d As FM_IRS09)
+        Pick(d.odbg_Zan, 0)
+        d.ocsc_ToolButton_0.PerformClick()
+        d.ocsc_ToolButton_3.PerformClick()
+    End Sub
+
     <Test>
     Public Sub BalanceReconciliationDeletesOneDay()
         AddReconciliationDay(-5000)
         Dim f As FM_IRM02 = OpenList()
-        WhenShown(Of FM_IRS09)(Sub(d)
-                                   Pick(d.odbg_Zan, 0)
-                                   d.ocsc_ToolButton_0.PerformClick()
-                                   d.ocsc_ToolButton_3.PerformClick()
-                               End Sub)
+        WhenShown(Of FM_IRS09)(AddressOf DeleteFirstDay)
         f.ocsc_ToolButton_6.PerformClick()
 
         Assert.AreEqual({4057}, MessageService.Shown.ToArray())
@@ -259,11 +262,7 @@ Public Class DetailListTests
     Public Sub BalanceReconciliationKeepsADayWhoseDifferencesDoNotCancel()
         AddReconciliationDay(-3000)
         Dim f As FM_IRM02 = OpenList()
-        WhenShown(Of FM_IRS09)(Sub(d)
-                                   Pick(d.odbg_Zan, 0)
-                                   d.ocsc_ToolButton_0.PerformClick()
-                                   d.ocsc_ToolButton_3.PerformClick()
-                               End Sub)
+        WhenShown(Of FM_IRS09)(AddressOf DeleteFirstDay)
         f.m_M2_Zandaka.PerformClick()
 
         Assert.AreEqual({2084}, MessageService.Shown.ToArray())
