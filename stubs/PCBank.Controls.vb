@@ -20,6 +20,16 @@ Namespace Global.PCBank.FBWCommon
             vro_Form.Left = lvo_Area.Left + Math.Max((lvo_Area.Width - vro_Form.Width) \ 2, 0)
             vro_Form.Top = lvo_Area.Top + Math.Max((lvo_Area.Height - vro_Form.Height) \ 2, 0)
         End Sub
+
+        ''' <summary>
+        ''' 画面が Me.Hide() でモーダル表示を終えたとき、呼んだ画面を使用可に戻す（Windows では隠すだけで戻る）。
+        ''' Mono の ShowDialog は他の画面を使用不可にし、DialogResult が決まって閉じたときにだけ戻すので、隠すだけで
+        ''' 終えた画面の DialogResult を Cancel にする。
+        ''' </summary>
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Me.Modal AndAlso Not Me.Visible AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
+        End Sub
     End Class
 End Namespace
 

@@ -168,7 +168,7 @@ Public Class CommTests
         m4.Dispose()
         Assert.AreEqual(2, CInt(Sql("らくらく", "SELECT 送信状態 FROM 総振らくらく送信ヘッダ").Rows(0)(0)))
 
-        ' 詳細: FM_IRS11 (on Mono the list stays disabled after that dialog hides, so the send uses a new list)
+        ' 詳細: FM_IRS11, then the send from the same list
         Dim m5 As New FM_IRM05
         m5.Show()
         Application.DoEvents()
@@ -179,13 +179,8 @@ Public Class CommTests
                                    d.ocsc_ToolButton_0.PerformClick()
                                End Sub)
         m5.ocsc_ToolButton_1.PerformClick()
-        m5.Dispose()
         Assert.AreEqual({"2", "25,000", " 3/21"}, shown)
-
-        m5 = New FM_IRM05
-        m5.Show()
-        Application.DoEvents()
-        Pick(m5.odbg_Ichiran_M4, 0)
+        Assert.IsTrue(m5.Enabled, "the list takes input again after 詳細")
         m5.otxt_TsuushinPass.Text = "123456"
         m5.otxt_SoushinPass.Text = "654321"
         m5.otxt_CycleCD.Text = "01"

@@ -3,8 +3,8 @@ Imports PCBank.FBWCommon
 Imports Fbw_IRKRK
 
 ''' <summary>
-''' 帳票：データベースに行を置き、各画面が呼ぶ cdz_IRM / cdz_GRM の印刷処理を呼んで、プリンタ（FBW_PRINT_DIR の
-''' ファイル）に出た頁を読む。
+''' 帳票：データベースに行を置き、各画面が呼ぶ cdz_IRM / cdz_GRM の印刷処理を呼んで（訂正前後A4 は一覧の印刷から）、
+''' プリンタ（FBW_PRINT_DIR のファイル）に出た頁を読む。
 ''' </summary>
 <TestFixture>
 Public Class ReportTests
@@ -21,7 +21,7 @@ Public Class ReportTests
 
     <TearDown>
     Public Sub TearDown()
-        MessageService.TestAnswer = Nothing
+        CloseScreens()
         Environment.SetEnvironmentVariable("FBW_PRINT_DIR", Nothing)
     End Sub
 
@@ -58,7 +58,26 @@ Public Class ReportTests
     Public Sub 訂正前後A4()
         不能明細(30)
         StartProgram()
-        cdz_IRM.pfss_IR1_Update(New Form, 1, " 総振らくらくデータ.DATA_ID", "", 0)
+        ' 一覧の印刷 → FM_IRS05（訂正前後、A4、再振込）で OK、もう一度印刷 → 取消。どちらのあとも一覧は使える。
+        Dim m1 As New FM_IRM01
+        m1.Show()
+        Application.DoEvents()
+        Dim wi_Shown As Integer = 0
+        WhenShown(Of FM_IRS05)(Sub(d)
+                                   wi_Shown += 1
+                                   d.ochk_Kubun_1.Checked = True
+                                   d.ocsc_ToolButton_0.PerformClick()
+                               End Sub)
+        m1.ocsc_ToolButton_2.PerformClick()
+        Assert.IsTrue(m1.Enabled, "印刷のあとの一覧")
+        WhenShown(Of FM_IRS05)(Sub(d)
+                                   wi_Shown += 1
+                                   d.ocsc_ToolButton_1.PerformClick()
+                               End Sub)
+        m1.ocsc_ToolButton_2.PerformClick()
+        Assert.IsTrue(m1.Enabled, "取消のあとの一覧")
+        Assert.AreEqual(2, wi_Shown, "印刷画面の表示")
+        CloseScreens()
         Dim ws_Pages As String() = Printed(30, 14)
         StringAssert.Contains("# A4 Landscape", ws_Pages(0))
         StringAssert.Contains("otxt_GinkouCode=0009" & vbTab & "otxt_Ginkou=ﾐﾂｲｽﾐﾄﾓ", ws_Pages(1))
