@@ -29,13 +29,13 @@ Public Class CommTests
         Return Format(v, New String("0"c, n))
     End Function
 
-    ''' <summary>The host's answer file for control file name ctl, records of width characters.</summary>
+    ''' <summary>The host's answer file for control file name ctl, records of width characters, in Shift_JIS.</summary>
     Private Shared Sub HostAnswer(ByVal ctl As String, ByVal width As Integer, ByVal ParamArray recs() As String)
         For Each r As String In recs
             Assert.AreEqual(width, r.Length, r)
         Next
         Directory.CreateDirectory(Path.Combine(Folder, "SYSTEMS", "HOST"))
-        File.WriteAllText(Path.Combine(Folder, "SYSTEMS", "HOST", ctl), String.Join(vbCrLf, recs) & vbCrLf)
+        File.WriteAllText(Path.Combine(Folder, "SYSTEMS", "HOST", ctl), String.Join(vbCrLf, recs) & vbCrLf, ShiftJis)
     End Sub
 
     ''' <summary>The files the host keeps from send services.</summary>
@@ -61,8 +61,8 @@ Public Class CommTests
 
     Private Shared Sub Answer217()
         HostAnswer("000002170110", 200,
-            "1" & "21" & "0" & "1234567890" & F("ABC SHOJI", 40) & "0315" & "0009" & F("SMBC", 15) & "100" & F("HONTEN", 15) & "9" & "1234567" & Space(97),
-            "21" & "1234567890" & "20240315" & "0001" & F("MIZUHO", 15) & "200" & F("SHITEN", 15) & "0314" & "1" & "7654321" & F("TANAKA TARO", 30) & F(15000, 10) & "0" & Space(20) & "7" & "0" & "01" & "1" & F(85000, 14) & "0" & Space(50),
+            "1" & "21" & "0" & "1234567890" & F("ｴｰﾋﾞｰｼｰ ｼｮｳｼﾞ", 40) & "0315" & "0009" & F("SMBC", 15) & "100" & F("HONTEN", 15) & "9" & "1234567" & Space(97),
+            "21" & "1234567890" & "20240315" & "0001" & F("MIZUHO", 15) & "200" & F("SHITEN", 15) & "0314" & "1" & "7654321" & F("ﾀﾅｶ ﾀﾛｳ", 30) & F(15000, 10) & "0" & Space(20) & "7" & "0" & "01" & "1" & F(85000, 14) & "0" & Space(50),
             "22" & "20240316" & F(3000, 12) & "1" & F(82000, 14) & "0" & Space(111) & "1" & Space(50),
             "8" & F(1, 6) & F(15000, 12) & F(0, 6) & F(0, 12) & F(1, 6) & F(3000, 12) & "1" & F(82000, 14) & F(3, 7) & Space(123),
             "9" & Space(199))
@@ -90,7 +90,7 @@ Public Class CommTests
         Dim hd As DataRow = Sql("らくらく", "SELECT * FROM 総振らくらくヘッダ").Rows.Cast(Of DataRow).Single()
         Assert.AreEqual({cs_Toho, cs_Bank, "100", "9", "1234567", "1", "1"}, {hd("当方センター確認コード"), hd("銀行センター確認コード"), hd("仕向支店コード"), CStr(hd("預金種目")), hd("口座番号"), CStr(hd("合計件数")), CStr(hd("保留件数"))})
         Dim dt As DataRow = Sql("らくらく", "SELECT * FROM 総振らくらくデータ").Rows.Cast(Of DataRow).Single()
-        Assert.AreEqual({"保留", "TANAKA TARO", "7654321", "15000"}, {dt("訂正方法表示文言"), dt("受取人名カナ"), dt("口座番号"), CStr(CDec(dt("振込金額")))})
+        Assert.AreEqual({"保留", "ﾀﾅｶ ﾀﾛｳ", "7654321", "15000"}, {dt("訂正方法表示文言"), dt("受取人名カナ"), dt("口座番号"), CStr(CDec(dt("振込金額")))})
         ' 別段 account (預金種目 9): the deposit and the withdrawal go to the reconciliation tables
         Assert.AreEqual("15000", CStr(CDec(Sql("らくらく", "SELECT ＰＣ残高 FROM 総振残高照合 WHERE 金額種類コード = 1 AND 日付 LIKE '2024-03-15%'").Rows(0)(0))))
         Assert.AreEqual("82000", CStr(CDec(Sql("らくらく", "SELECT 銀行残高 FROM 総振残高照合 WHERE 金額種類コード = 3 AND 日付 LIKE '2024-03-16%'").Rows(0)(0))))
@@ -154,7 +154,7 @@ Public Class CommTests
             "VALUES (1, 1, @p0, @p1, 1, '1234567890', 'ABC SHOJI', '0009', 'SMBC', '100', 'HONTEN', '1234567', 1, @p2, @p2, 2, 25000)", cs_Bank, cs_Toho, New Date(2024, 3, 21))
         Dim ins As String = "INSERT INTO 総振らくらくデータ (HEAD_ID, 訂正方法, 被仕向銀行コード, 被仕向銀行名カナ, 被仕向支店コード, 被仕向支店名カナ, 預金種目, 口座番号, 受取人名カナ, 振込金額, 受取人番号１, 受取人番号２, 送信HEAD_ID, 送信状態) " &
             "VALUES (1, 1, '0001', 'MIZUHO', @p0, 'SHITEN', 1, @p1, @p2, @p3, '', '', 1, 1)"
-        Sql("らくらく", ins, "200", "7654321", "TANAKA TARO", 15000)
+        Sql("らくらく", ins, "200", "7654321", "ｽｽﾞｷ ｲﾁﾛｳ", 15000)
         Sql("らくらく", ins, "300", "1111111", "SATO HANAKO", 10000)
         cdz_IRM.vgs_FileNO = 1
 
@@ -199,9 +199,10 @@ Public Class CommTests
         Dim sent As String() = HostSent()
         Assert.AreEqual(1, sent.Length)
         StringAssert.StartsWith("000002110110_", Path.GetFileName(sent(0)))
-        Dim recs As String() = File.ReadAllText(sent(0)).Split({vbCrLf}, StringSplitOptions.None)
+        Dim recs As String() = File.ReadAllText(sent(0), ShiftJis).Split({vbCrLf}, StringSplitOptions.None)
+        Assert.AreEqual({120, 120, 120, 120, 120}, recs.Take(5).Select(Function(r) ShiftJis.GetByteCount(r)).ToArray(), "120 bytes a record, a kana one byte")
         StringAssert.StartsWith("12101234567890ABC SHOJI", recs(0))
-        StringAssert.StartsWith("20001MIZUHO         200SHITEN         000017654321TANAKA TARO", recs(1))
+        StringAssert.StartsWith("20001MIZUHO         200SHITEN         000017654321ｽｽﾞｷ ｲﾁﾛｳ", recs(1))
         StringAssert.StartsWith("20001MIZUHO         300SHITEN         000011111111SATO HANAKO", recs(2))
         StringAssert.StartsWith("8000002000000025000", recs(3))
         StringAssert.StartsWith("9", recs(4))

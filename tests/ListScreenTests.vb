@@ -235,15 +235,15 @@ Public Class ListScreenTests
         Assert.AreEqual(3, rows)
         Assert.AreEqual({7245, 6033, 6033}, MessageService.Shown.ToArray())
         Assert.IsFalse(File.Exists(Path.Combine(Folder, "SYSTEMS", "send.csv")))
-        ' send file 11: header (依頼人, 取組日 0306, 仕向 bank/branch/type/account), its one detail, trailer, end; 120 characters each
-        Dim send As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "send.txt"))
+        ' send file 11: header (依頼人, 取組日 0306, 仕向 bank/branch/type/account), its one detail, trailer, end; 120 Shift_JIS bytes each
+        Dim send As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "send.txt"), ShiftJis)
         Assert.AreEqual(4, send.Length)
-        Assert.IsTrue(send.All(Function(l) l.Length = 120))
+        Assert.IsTrue(send.All(Function(l) ShiftJis.GetByteCount(l) = 120))
         Assert.AreEqual("12101234567890ｶ)ﾃｽﾄ" & Space(35) & "03060009ﾐﾂｲｽﾐﾄﾓ" & Space(8) & "100ｼﾃﾝ" & Space(12) & "10001234", send(0).TrimEnd())
         Assert.AreEqual("20005ﾐﾂﾋﾞｼ" & Space(10) & "010ｵｵｻｶ" & Space(11) & "000014444444ﾀﾅｶ" & Space(27) & "00000050000A4" & Space(8) & "B" & Space(9) & "7", send(1).TrimEnd())
         Assert.AreEqual({"8000001000000005000", "9"}, {send(2).TrimEnd(), send(3).TrimEnd()})
         ' the manual detail 3: the account's header with its 振込日 (0310), the detail alone
-        Dim manual As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "manual.dat"))
+        Dim manual As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "manual.dat"), ShiftJis)
         Assert.AreEqual(4, manual.Length)
         Assert.AreEqual("0310", manual(0).Substring(54, 4))
         Assert.IsTrue(manual(1).StartsWith("20005ﾐﾂﾋﾞｼ") AndAlso manual(1).Contains("3333333ｻﾄｳ"))
@@ -265,7 +265,7 @@ Public Class ListScreenTests
 
         Assert.AreEqual({6033}, MessageService.Shown.ToArray())
         ' the four details of account 1 in input order, not the cancelled one; each line: 21, the account, then the detail
-        Dim lines As String()() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "account.csv")).Select(Function(l) l.Split(","c)).ToArray()
+        Dim lines As String()() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "account.csv"), ShiftJis).Select(Function(l) l.Split(","c)).ToArray()
         Assert.AreEqual(4, lines.Length)
         Assert.AreEqual({"21", "0009", "ﾐﾂｲｽﾐﾄﾓ", "100", "ｼﾃﾝ", "1", "普通", "0001234", "ｶ)ﾃｽﾄ", "1234567890", "C000000001"}, lines(0).Take(11).ToArray())
         Assert.AreEqual({"ﾔﾏﾀﾞ", "ｽｽﾞｷ", "ｻﾄｳ", "ﾀﾅｶ"}, lines.Select(Function(l) l(28)).ToArray())

@@ -16,6 +16,9 @@ Public Module TestEnvironment
         End Get
     End Property
 
+    ''' <summary>Shift_JIS: the encoding of the host's files, FSEND and the exports (a half-width kana is one byte).</summary>
+    Public ReadOnly Property ShiftJis As Text.Encoding = Text.Encoding.GetEncoding(932)
+
     ''' <summary>The file of a database by its name: "らくらく", "MSWIN", "MSメイン", "MSコンスタント", "金融機関".</summary>
     Public Function DbFile(ByVal name As String) As String
         Return Path.Combine(Folder, "DATA", name & ".accdb")
