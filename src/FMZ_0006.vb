@@ -127,9 +127,7 @@ Friend Class FMZ_0006
 		' 機能説明
 		'デリゲート元 : ocsc_ToolButton
 		' 機能修正履歴:
-		' Ends the modal dialog through DialogResult: it is hidden, not disposed, as Hide did, and Mono
-		' re-enables the calling screen only when a dialog ends this way.
-		Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+		Call Me.Hide()
         Call PCBank.FBWCommon.TraceLog.DebugLog(vgs_UserID, "終了")
 	End Sub
 	
