@@ -394,7 +394,7 @@ Public Class ListScreenTests
 
         ' らくらく.BAK beside the file: a 256-byte header "FBWIN,らくらく.accdb,<size>" (Shift_JIS, zero-filled), then the file
         Dim bak As Byte() = File.ReadAllBytes(Path.Combine(Folder, "DATA", "らくらく.BAK"))
-        Dim head As Byte() = Text.Encoding.GetEncoding(932).GetBytes("FBWIN,らくらく.accdb," & db.Length)
+        Dim head As Byte() = ShiftJis.GetBytes("FBWIN,らくらく.accdb," & db.Length)
         Assert.AreEqual(head, bak.Take(head.Length).ToArray())
         Assert.IsTrue(bak.Skip(head.Length).Take(256 - head.Length).All(Function(b) b = 0))
         Assert.AreEqual(db, bak.Skip(256).ToArray())

@@ -87,7 +87,7 @@ Public Module TestEnvironment
     ''' </summary>
     Public Sub StartProgram()
         ' pfss_Syoki ends the process when the command line (here the test runner's) is shorter than 12 bytes.
-        If Text.Encoding.GetEncoding(932).GetByteCount(Interaction.Command()) < 12 Then
+        If ShiftJis.GetByteCount(Interaction.Command()) < 12 Then
             Assert.Fail("The test runner's command line is shorter than the 12 bytes the program's start asks for: " & Interaction.Command())
         End If
         Threading.Thread.CurrentThread.CurrentCulture = New NewCultureInfo("ja-JP")
