@@ -70,7 +70,7 @@ Module cdz_Common2
         Dim lvs_ErrMsg As String = "コード：" & vvs_ErrNo & vbCrLf & vbCrLf
         lvs_ErrMsg = lvs_ErrMsg & "予期せぬエラーが発生しました。" & vbCrLf
         lvs_ErrMsg = lvs_ErrMsg & "（" & ErrorToString(vvs_ErrNo) & "）"
-        MessageService.DispMsg("予期せぬエラーが発生しました" _
+        MessageService.DispMsg(lvs_ErrMsg _
                                , 16)
         TraceLog.DebugLog(vgs_UserID, "終了")
     End Sub
