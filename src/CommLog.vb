@@ -695,6 +695,10 @@ Module CommLog
 
             TraceLog.ErrorLog(vgs_UserID, ex)
             SetCOMM_LogInfo = False
+            Try
+                rs.Close()
+            Catch
+            End Try
 
         End Try
 
@@ -811,6 +815,9 @@ Module CommLog
                 Case 216, 226, 236, 256, 291, 292, 293, 294, 295, 296, 297, 298
                     wKind = 1
                     wFlag = 0
+                Case Else
+                    wKind = 1
+                    wFlag = 0
             End Select
             ' A batch ended by its trailer is logged now, and the next call resumes at 98 from
             ' wTotalLen, so a file holding three batches writes three rows.
@@ -828,6 +835,9 @@ Module CommLog
                 If Login = False Then
                     ' Leaving here stops at the failed batch; rows already written for earlier
                     ' batches remain in the table.
+                    If wFlag = 98 Then
+                        FileClose(wFileNo)
+                    End If
                     GoTo ErrorHandle1
                 End If
             End If
