@@ -178,7 +178,7 @@ Friend Class FMZ_0006
 
         ' Each % typed by the user is wrapped in brackets, the LIKE form for a literal percent
         ' sign, so only the % appended below acts as a wildcard.
-        pfsl_SS = Replace(otxt_Pattern.Text, "%", "[%]") ' 検索文字 と 団体検索用 検索文字
+        pfsl_SS = Replace(Replace(otxt_Pattern.Text, "%", "[%]"), "'", "''") ' 検索文字 と 団体検索用 検索文字
 
         Select Case ocbo_jyoken.SelectedIndex
             Case 0
@@ -220,7 +220,7 @@ Friend Class FMZ_0006
         End Select
 
         ' 一覧表示用 != 0は外貨にて表示 それ以外（元）表示
-        If pfsl_RS.EOF = True Then
+        If pfsl_RS.EOF = True OrElse pfsl_RS.BOF = True Then
 
             retint = PCBank.FBWCommon.MessageService.DispMsg(7112, "") '該当データは存在しない旨表示
 
