@@ -440,6 +440,7 @@ Friend Class FM_IRM01
 		'振込不能情報参照画面の先頭ﾍｯﾀﾞﾌｧｲﾙ以外を操作した場合
 		If cdz_IRM.vgs_KanriKeyFLG = 1 Then
 			cdz_IRM.vgs_KanriKeyFLG = 0
+			hideFlg = False
 			
 			TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
 			Exit Sub
@@ -1205,7 +1206,7 @@ Friend Class FM_IRM01
 			Call RirekiLog.pfss_RirekiJoho(RirekiInfo)
 			
 			MsgBox(ErrorToString())
-			cdz_Common.vgo_DB.RollbackTrans()
+			cdz_IRM.vgo_IRDB.RollbackTrans()
 			
 		End Try
 		
