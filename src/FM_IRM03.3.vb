@@ -289,7 +289,7 @@ Partial Class FM_IRM03
                 'エラーログ出力
                 TraceLog.ErrorLog(vgs_UserID, ex)
                 '処理ログ更新
-                vgo_DB.RollbackTrans()
+                vgo_IRDB.RollbackTrans()
                 ' The failure is logged with result "9" and the exception is rethrown. The cursor
                 ' restore and redisplay below do not run.
                 RirekiInfo.ResultID = "9"
