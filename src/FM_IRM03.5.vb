@@ -130,9 +130,10 @@ Partial Friend Class FM_IRM03
                 ws_SQL = ws_SQL & " and 日付 = #" & VB6.Format(vms_Hiduke, "yyyy/mm/dd") & "# AND 金額種類コード = 1"
                 rs_ZandakaRecordSet = vgo_IRDB.Execute(ws_SQL)
 
-                If rs_ZandakaRecordSet.Fields("PC件数").Value = 0 And _
+                If rs_ZandakaRecordSet.RecordCount = 0 OrElse _
+                    (rs_ZandakaRecordSet.Fields("PC件数").Value = 0 And _
                     rs_ZandakaRecordSet.Fields("PC残高").Value = 0 And _
-                    rs_ZandakaRecordSet.Fields("銀行残高").Value = 0 Then
+                    (IsDBNull(rs_ZandakaRecordSet.Fields("銀行残高").Value) OrElse rs_ZandakaRecordSet.Fields("銀行残高").Value = 0)) Then
                     '件数残高共に金額種類0のみにあるとき
 
                     ws_SQL = "select * from 総振残高照合 where HEAD_ID = " & CStr(vms_HDNumber)
