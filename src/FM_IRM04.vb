@@ -72,7 +72,7 @@ Partial Friend Class FM_IRM04
 				' necessarily the highlighted grid row.
 				If rec_kakunin("状態").Value = "送信可" Then
 					'送信可なので（ボタン名：確認解除、ファイルを送信不許可にする）
-					ossc_OK.Text = "送信解除(&N)"
+					ossc_OK.Text = "確認解除(&N)"
 				Else
 					'送信可でないので（ボタン名：確認、ファイルを送信可にする）
 					ossc_OK.Text = "確認(&O)"
@@ -729,6 +729,8 @@ Partial Friend Class FM_IRM04
 			TraceLog.ErrorLog(vgs_UserID, oExcept)
 			MsgBox(ErrorToString())
 			vgo_IRDB.RollbackTrans()
+			'再描画
+			Call pnss_ReadData()
 			TraceLog.InfoLog(vgs_UserID, "終了")
 			Exit Sub
 		End Try
@@ -805,7 +807,7 @@ Partial Friend Class FM_IRM04
 		If iRet = MsgBoxResult.Yes Then
 			'削除処理実行
 			Try
-				vgo_DB.BeginTrans()
+				vgo_IRDB.BeginTrans()
 				
 				' IDs are read from the grid cells, not from rec_kakunin; afterwards vgs_SousinNO
 				' holds the last released ID.
@@ -825,11 +827,11 @@ Partial Friend Class FM_IRM04
 							  " WHERE 送信HEAD_ID = " & vgs_SousinNO
 					Call pnss_DBExecIR(vls_SQL)
 				Next 
-				vgo_DB.CommitTrans()
+				vgo_IRDB.CommitTrans()
 			Catch oExcept As System.Exception
 				TraceLog.ErrorLog(vgs_UserID, oExcept)
 				MsgBox(ErrorToString())
-				vgo_DB.RollbackTrans()
+				vgo_IRDB.RollbackTrans()
 				TraceLog.DebugLog(vgs_UserID, "終了")
 				Exit Sub
 			End Try
