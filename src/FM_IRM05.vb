@@ -232,8 +232,8 @@ Friend Class FM_IRM05
 	''' <summary>
 	''' Sets 送信状態 to 9 on the header of every selected row, with one transaction per row. Errors
 	''' jump to L0, which stores Err.Number in vmlDBError and resumes at the next statement, so the
-	''' check after Update sees the failure. The first failure rolls back that row, shows message
-	''' 2060 and stops the loop. Rows handled before it stay committed.
+	''' check after Update sees the failure. A failure rolls back that row, shows message
+	''' 2060 and the loop goes on with the next row. Rows updated without error stay committed.
 	''' </summary>
 	Private Sub pnss_処理状態更新()
 		
@@ -265,10 +265,12 @@ Friend Class FM_IRM05
 					If vmlDBError <> 0 Then
 						'// エラー発生
 						vgo_IRDB.RollbackTrans()
-						vmlRet = MessageService.DispMsg(2060, New String() {CStr(vmlDBError), CStr(HeadId)})
-						Exit For
+						Call MessageService.DispMsg(2060, New String() {CStr(vmlDBError), CStr(HeadId)})
+						vmlDBError = 0
+						Err.Clear()
+					Else
+						vgo_IRDB.CommitTrans()
 					End If
-					vgo_IRDB.CommitTrans()
 				End If
 				
 			Next 
@@ -658,6 +660,7 @@ L0:
 		End If
 		
 		'銀行側センターコード設定
+		rec_Ichiran.RecordPostion = odbg_Ichiran_M4.SelectedRows(0).Index
 		CenterCodeKakunin = rec_Ichiran.Fields("銀行センター確認コード").Value
 		CenterCodeTouho = rec_Ichiran.Fields("当方センター確認コード").Value & ""
 		
