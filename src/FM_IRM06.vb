@@ -250,6 +250,7 @@ ErrorHandle:
 
         ' Ver1.1.6 List9
         vgo_MainDB.RollbackTrans()
+        vgo_MainDB.Dispose()
         ' Ver1.1.6 20040203
 
         TraceLog.ErrorLog(vgs_UserID, Err.Description)
@@ -718,6 +719,7 @@ ErrorHandle:
             vlo_RS.MoveFirst()
             vls_KouzaG = vlo_RS.Fields("内容").Value
         End If
+        vlo_RS.Close()
 
         '履歴情報セット
         With RirekiInfo
