@@ -99,9 +99,11 @@ Friend Class FM_IRM07
 			' read it by name.
 			wk_WHERE = wk_WHERE & VB6.Format(odbg_Ichiran_IRM51.SelectedRows(i).Cells("ID").Value)
 		Next i
-		wk_WHERE = " Ｗ振込ＨＴTBL.ID in (" & wk_WHERE & ") "
+		If wk_WHERE <> "" Then
+			wk_WHERE = " Ｗ振込ＨＴTBL.ID in (" & wk_WHERE & ") "
 
-		Call cdz_IRM.pfss_IK2_Update(Me, wk_WHERE)
+			Call cdz_IRM.pfss_IK2_Update(Me, wk_WHERE)
+		End If
 
 		PCBank.FBWCommon.TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
 	End Sub
