@@ -201,7 +201,7 @@ Friend Class FM_IRM09
                 ' Pads the entered number to the two-character form of 番号. For example, "1"
                 ' becomes "001" and is cut to "01". On a match, the recordset is left on that row,
                 ' and ocsc_Access_Click reads it.
-                Call vmo_Ichiran.Find(" 番号 = '" & AnsiUtils.AnsiRightB("00" & otxt_DataNo.Text, 2) & "'", 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
+                Call vmo_Ichiran.Find(" 番号 = '" & Replace(AnsiUtils.AnsiRightB("00" & otxt_DataNo.Text, 2), "'", "''") & "'", 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
                 If vmo_Ichiran.EOF Then
                     Dim intMsgNo As Short = 9467
                     Call pfss_ErrMsg(intMsgNo)
@@ -253,12 +253,15 @@ Friend Class FM_IRM09
         Me.Enabled = False
 
         Dim Index As Integer = 0
-        Call ocsc_Access_Click(Index)
+        Try
+            Call ocsc_Access_Click(Index)
+        Finally
 
         Me.ocsc_Access_0.Enabled = True
         Me.ossc_ToMeisai_0.Enabled = True
         Me.ossc_ToSyokai_0.Enabled = True
         Me.Enabled = True
+        End Try
 
         TraceLog.InfoLog(vgs_UserID, "終了")
     End Sub
@@ -503,6 +506,7 @@ Friend Class FM_IRM09
         'レコードセットを生成
         Call pnfs_MakeQuery()
 
+        Try
         '既存のテーブルから一覧にあてはめる
         Call pnss_AddIchiran()
 
@@ -510,8 +514,10 @@ Friend Class FM_IRM09
         '承認状況の判別
         Call pnss_SyoninHanbetu()
 
-        vmo_rsGoukei.Close()
-        vmo_rsSumi.Close()
+        Finally
+            vmo_rsGoukei.Close()
+            vmo_rsSumi.Close()
+        End Try
 
         ' Requery picks up the 承認状況 values written by pnss_SyoninHanbetu before binding.
         vmo_Ichiran.Requery()
@@ -687,12 +693,13 @@ Friend Class FM_IRM09
                 vms_Cnt = vms_Cnt + 1
                 vmo_rsGoukei.MoveNext()
             Loop
-            rs.Close()
             vgo_DB.CommitTrans()
         Catch ex As Exception
             TraceLog.ErrorLog(vgs_UserID, ex)
             vgo_DB.RollbackTrans()
             Throw ex
+        Finally
+            rs.Close()
         End Try
         TraceLog.DebugLog(vgs_UserID, "終了")
 
@@ -786,8 +793,8 @@ Friend Class FM_IRM09
 
     End Sub
     ''' <summary>
-    ''' The three delete results and the pnfs_SetHokoku2 result are not checked. The return value
-    ''' comes only from pnfs_SetTusin2.
+    ''' The three delete results are not checked. The return value is False when pnfs_SetHokoku2
+    ''' fails, and otherwise comes from pnfs_SetTusin2.
     ''' </summary>
     Private Function pnss_SyoninIrai2(ByRef SendCode As Integer) As Boolean
         TraceLog.DebugLog(vgs_UserID, "開始")
@@ -801,6 +808,11 @@ Friend Class FM_IRM09
 
         'ホストHOKOKU作成
         result = pnfs_SetHokoku2()
+        If result = False Then
+            pnss_SyoninIrai2 = False
+            TraceLog.DebugLog(vgs_UserID, "終了")
+            Exit Function
+        End If
 
         '通信ファイル書き込み
         result = pnfs_SetTusin2(SendCode)
