@@ -27,7 +27,13 @@ Partial Friend Class FM_IRM10
 		pnfs_MakeQuery()
 		
 		'承認・却下明細作成
-		pnfs_AddMeisai()
+		Try
+		  pnfs_AddMeisai()
+		Catch
+		  vmo_rsGouMei.Close()
+		  vmo_rsHokoku.Close()
+		  Throw
+		End Try
 		
 		'未承認・既承認を集計し、ラベルに表示
     With vmo_rsHokoku
@@ -349,13 +355,14 @@ Partial Friend Class FM_IRM10
 
     '集信送信実行
     Dim RtnCode As Boolean
-    ' RtnCode is overwritten by each step, so only the result of pnfs_SetTusin3 reaches the
-    ' caller. The old files are deleted before the report and send steps run.
+    ' The delete results are overwritten (a missing file gives False); the send runs only when
+    ' the report file was written, so a failure of either reaches the caller. The old files
+    ' are deleted before the report and send steps run.
     RtnCode = pffs_DeleteIraiFile()
     RtnCode = pffs_DeleteTusinFile()
     RtnCode = pffs_DeleteStatusFile()
     RtnCode = pnfs_SetHokoku3()
-    RtnCode = pnfs_SetTusin3(SendCode)
+    RtnCode = RtnCode AndAlso pnfs_SetTusin3(SendCode)
 
     ' On failure, focus returns to the approval password box so it can be re-entered.
     If Not RtnCode Then
