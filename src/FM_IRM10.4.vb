@@ -241,6 +241,11 @@ Partial Friend Class FM_IRM10
         'ログ
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
+        '行選択
+        odbg_Meisai.Rows(e.RowIndex).Selected = True
+        '現在位置へ設定
+        vmo_Meisai.RecordPostion = e.RowIndex
+
         '送信月
         olbl_SosinTuki.Text = VB6.Format(vmo_Meisai.Fields("送信年").Value & "年" & vmo_Meisai.Fields("送信日").Value, "m")
         '送信日
@@ -249,11 +254,6 @@ Partial Friend Class FM_IRM10
         olbl_FuriTuki.Text = VB6.Format(vmo_Meisai.Fields("振込指定年").Value & "年" & vmo_Meisai.Fields("振込指定日").Value, "m")
         '振込指定日
         olbl_FuriBi.Text = VB6.Format(vmo_Meisai.Fields("振込指定年").Value & "年" & vmo_Meisai.Fields("振込指定日").Value, "d")
-
-        '行選択
-        odbg_Meisai.Rows(e.RowIndex).Selected = True
-        '現在位置へ設定
-        vmo_Meisai.RecordPostion = e.RowIndex
 
         'ログ
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
