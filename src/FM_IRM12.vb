@@ -237,7 +237,13 @@ Partial Friend Class FM_IRM12
 		'データベースオープン
 		Call pnfs_MakeQuery()
 		'Bindingクエリ設定
-		Call pnfs_AddMeisai()
+		Try
+			Call pnfs_AddMeisai()
+		Catch
+			vmo_rsGouMei.Close()
+			vmo_rsHokoku.Close()
+			Throw
+		End Try
 
 		With vmo_rsHokoku
 			' Defaults to "0" so a status missing from the grouped result shows zero; statuses
@@ -545,6 +551,9 @@ Partial Friend Class FM_IRM12
 #Region "Sub odbg_Meisai_RowEnter"
 	Private Sub odbg_Meisai_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles odbg_Meisai.RowEnter
 		TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
+		' Moves vmo_Meisai to the entered grid row so later reads of its fields match that row.
+		vmo_Meisai.RecordPostion = e.RowIndex
+
 		Me.olbl_SosinTuki.Text = VB6.Format(vmo_Meisai.Fields("送信年").Value & "年" & vmo_Meisai.Fields("送信日").Value, "m")
 		Me.olbl_SosinBi.Text = VB6.Format(vmo_Meisai.Fields("送信年").Value & "年" & vmo_Meisai.Fields("送信日").Value, "d")
 		Me.olbl_FuriTuki.Text = VB6.Format(vmo_Meisai.Fields("振込指定年").Value & "年" & vmo_Meisai.Fields("振込指定日").Value, "m")
@@ -552,9 +561,6 @@ Partial Friend Class FM_IRM12
 
 		'行選択
 		Me.odbg_Meisai.Rows(e.RowIndex).Selected = True
-
-		' Moves vmo_Meisai to the entered grid row so later reads of its fields match that row.
-		vmo_Meisai.RecordPostion = e.RowIndex
 
 		TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
 	End Sub
