@@ -766,6 +766,7 @@ PCBERR_BOTT:
                 lvo_KamokuRs.MoveFirst()
                 lvs_Kamoku = lvo_KamokuRs.Fields("内容").Value
             End If
+            lvo_KamokuRs.Close()
 
             '' トレイスログ
             RirekiInfo.OtherInfo = lvo_IrRs.Fields("当方センター確認コード").Value & "," & lvs_Kamoku & "," & Val(lvo_IrRs.Fields("口座番号").Value)
@@ -1230,7 +1231,7 @@ PCBERR_BOTT:
             If vgs_KamokuFlg = True Then
 
                 lvs_Save = "select * from 総振残高照合 where HEAD_ID = " & vms_HDNumber & " AND 金額種類コード = 3 "
-                lvs_Save = lvs_Save & "AND 銀行残高 <> NULL order by 日付 desc"
+                lvs_Save = lvs_Save & "AND 銀行残高 IS NOT NULL order by 日付 desc"
 
                 lvo_IrRs = vgo_IRDB.Execute(lvs_Save)
                 If lvo_IrRs.RecordCount <> 0 Then
@@ -1238,8 +1239,8 @@ PCBERR_BOTT:
                     lvo_IrRs.Fields("銀行残高").Value = Val(New String(vmu_FRECEIVETR.残高))
 
                     lvo_IrRs.Update()
-                    lvo_IrRs.Close()
                 End If
+                lvo_IrRs.Close()
 
 
             End If
