@@ -200,7 +200,7 @@ Friend Class FM_IRS07
         SQLstr = "select 仕向支店コード, 仕向支店名カナ, 口座番号, "
         SQLstr = SQLstr & "依頼人名カナ, 依頼人コード, CSらくらく科目.内容 AS 科目 "
         SQLstr = SQLstr & "from 総振らくらく送信ヘッダ "
-        SQLstr = SQLstr & "INNER JOIN CSらくらく科目 ON 総振らくらく送信ヘッダ.預金種目 = CSらくらく科目.コード "
+        SQLstr = SQLstr & "LEFT JOIN CSらくらく科目 ON 総振らくらく送信ヘッダ.預金種目 = CSらくらく科目.コード "
         ' This reads the row the recordset is positioned on, which RowEnter sets before calling
         ' here.
         SQLstr = SQLstr & "where 送信HEAD_ID = " & rec_SendData.Fields("送信HEAD_ID").Value
@@ -209,9 +209,9 @@ Friend Class FM_IRS07
 
         olbl_BranchCD.Text = rec.Fields("仕向支店コード").Value
         olbl_BranchName.Text = rec.Fields("仕向支店名カナ").Value
-        olbl_Kamoku.Text = rec.Fields("科目").Value
+        olbl_Kamoku.Text = IIf(IsDBNull(rec.Fields("科目").Value), "", rec.Fields("科目").Value)
         olbl_KouzaNo.Text = VB6.Format(rec.Fields("口座番号").Value, "")
-        ' Name and requester code may be DBNull and are shown as empty. The other fields are
+        ' Name, requester code and 科目 may be DBNull and are shown as empty. The other fields are
         ' assigned as read.
         olbl_IraiName.Text = IIf(IsDBNull(rec.Fields("依頼人名カナ").Value), "", rec.Fields("依頼人名カナ").Value)
         olbl_KaisyaCD.Text = IIf(IsDBNull(rec.Fields("依頼人コード").Value), "", rec.Fields("依頼人コード").Value)
