@@ -269,6 +269,8 @@ Friend Class FM_IRS09
                 ' Undoes the MoveNext above so the cursor is back on the day's code 1 row before
                 ' leaving.
                 rec_Zan.MovePrevious()
+                objDR2.Close()
+                objDR.Close()
 
                 TraceLog.DebugLog(vgs_UserID, "終了")
                 Exit Sub
@@ -292,6 +294,8 @@ Friend Class FM_IRS09
                     Call DispMsg(1004, "")
 
                     rec_Zan.MovePrevious()
+                    objDR2.Close()
+                    objDR.Close()
 
                     TraceLog.DebugLog(vgs_UserID, "終了")
                     Exit Sub
@@ -334,6 +338,7 @@ Friend Class FM_IRS09
                     '直前残高ファイルの同一日付データを削除して書き込む
                     pffs_TyokuzenWRT(udat_Now, uDatKensaku, uint_kensu, umny_Zan)
                 End If
+                objDR.Close()
 
                 '-----------------------------------------------------------------
 
@@ -487,6 +492,9 @@ Friend Class FM_IRS09
         strSQL = strSQL & " AND 金額種類コード <> 0"
         strSQL = strSQL & " order by HEAD_ID, 日付, 金額種類コード"
 
+        If rec_Zan IsNot Nothing Then
+            rec_Zan.Close()
+        End If
         rec_Zan = vgo_IRDB.Execute(strSQL)
         odat_Zan.DataSource = rec_Zan.DataSource
 
