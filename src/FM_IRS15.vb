@@ -189,6 +189,7 @@ Friend Class fm_irs15
         vgi_fileNo = FreeFile()
         ' OpenMode.Output creates the file or overwrites an existing one.
         FileOpen(vgi_fileNo, vms_Filename, OpenMode.Output)
+        Try
 
         ' 編集したレコードセットをオープン
         Dim vgs_IRW49SQL As String
@@ -318,13 +319,15 @@ Friend Class fm_irs15
             End If
 
             StrLine = StrLine & rs.Fields("預金種目").Value & ","
-            ' Only codes 1, 2 and 9 get a label here, with 9 labelled 別段. Any other code adds no
+            ' Only codes 1, 2, 4 and 9 get a label here, with 9 labelled 別段. Any other code adds no
             ' field, so the later columns of that line move one place left.
             Select Case rs.Fields("預金種目").Value
                 Case 1
                     StrLine = StrLine & "普通,"
                 Case 2
                     StrLine = StrLine & "当座,"
+                Case 4
+                    StrLine = StrLine & "貯蓄,"
                 Case 9
                     StrLine = StrLine & "別段,"
             End Select
@@ -431,6 +434,10 @@ Friend Class fm_irs15
         ' FileClose with no argument closes every file opened with FileOpen, not only vgi_fileNo.
         FileClose()
         pnfs_CreateCSV = 0
+        Catch
+            FileClose(vgi_fileNo)
+            Throw
+        End Try
 
         DebugLog(vgs_UserID, "終了")
 
