@@ -185,6 +185,7 @@ Friend Class FM_IRS06
             ' The list ends at the first negative entry. For example, the entries 5, 8, -1 link
             ' two rows and give a count of 2.
             Do While cdz_IRM.vgs_Tyusyutu(vml_I) >= 0
+                If vml_I > 0 Then vol_rec_DFmt.Close()
                 vms_SQL = "select DATA_ID, 送信HEAD_ID, 送信状態, 振込金額 "
                 vms_SQL = vms_SQL & "from 総振らくらくデータ where DATA_ID = " & cdz_IRM.vgs_Tyusyutu(vml_I)
                 vol_rec_DFmt = cdz_IRM.vgo_IRDB.Execute(vms_SQL)
@@ -311,6 +312,8 @@ Friend Class FM_IRS06
             If vol_I = MsgBoxResult.Yes Then
 
                 Call pnss_S21_Save()
+                TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
+                Exit Sub
 
             ElseIf vol_I = MsgBoxResult.Cancel Then
                 TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
