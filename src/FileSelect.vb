@@ -227,6 +227,7 @@ Module FileSelect
         wREC_MEISAI = vgo_DB.Execute(wSQLSTR)
         ' A code with no row returns "".
         If wREC_MEISAI.RecordCount = 0 Then
+            wREC_MEISAI.Close()
             DebugLog(vgs_UserID, "終了")
             Exit Function
         End If
@@ -349,6 +350,7 @@ Err_Proc:
         If wREC_MEISAI.RecordCount = 0 Then
             ' With no rows vgs_KamoTbl is left as it was.
             DispMsg(2122, "")
+            wREC_MEISAI.Close()
             DebugLog(vgs_UserID, "終了")
             Exit Sub
         End If
@@ -360,6 +362,7 @@ Err_Proc:
             vgs_KamoTbl(wREC_MEISAI.Fields("コード").Value) = wREC_MEISAI.Fields("内容").Value
             wREC_MEISAI.MoveNext()                                                      '<----------- 移動処理追加
         Next
+        wREC_MEISAI.Close()
         DebugLog(vgs_UserID, "終了")
     End Sub
 
@@ -663,10 +666,10 @@ Err_Proc:                                           'PC_2002.03.04　Ｓ        
 
                 wPos = wPos + wReadLen
 
-                ' Error trapping ends here. A failure after the read, such as a non-numeric kind
-                ' code converted to Integer, is not handled in this function and reaches the
-                ' caller.
-                On Error GoTo 0
+                ' Error trapping stays on here. A failure after the read, such as a non-numeric kind
+                ' code converted to Integer, goes to Err_Proc, which closes the file and returns
+                ' cgs_FILE_NG.
+                On Error GoTo Err_Proc
                 'シーケンスエラー発生位置を求める
                 vgs_SeqErrNo = vgs_SeqErrNo + 1
                 ' Every record gets the same line-end rule as the first record in
@@ -1153,6 +1156,8 @@ Err_Proc:
                 If wError = True Then
                     FileClose(wInFileNum)
                     FileClose(wOutFileNum)
+                Else
+                    FileClose(wInFileNum)
                 End If
                 pffs_EditKSI = 0
             End If
