@@ -995,7 +995,7 @@ Module FileSend
         bln_FormState = wForm.Enabled
 
         vgs_TuusinForm = wForm
-        ' Set back to 0 on the cancel path and at the normal end.
+        ' Set back to 0 on every exit path.
         vgs_TuusinFLG = 1 '1:通信開始
 
         pnfs_FileSend = cgs_SEND_Ok
@@ -1051,6 +1051,7 @@ Module FileSend
         If pnfs_FileSend = cgs_SEND_NOMAL Then
             pnfs_FileSend = cgs_SEND_NG
             wForm.Enabled = bln_FormState
+            vgs_TuusinFLG = 0 '0:通信 非通信
             '回収・くり戻し_ログ対応
             If vgs_TuusinForm.Name = "FM_GAM05" Then
                 RirekiInfo.ResultID = "9"    '結果ID
@@ -1071,6 +1072,7 @@ Module FileSend
             If Ret2 = 0 Then
                 pnfs_FileSend = cgs_SEND_NG
                 wForm.Enabled = bln_FormState
+                vgs_TuusinFLG = 0 '0:通信 非通信
                 '回収・くり戻し_ログ対応
                 If vgs_TuusinForm.Name = "FM_GAM05" Then
                     RirekiInfo.ResultID = "9"    '結果ID
@@ -1095,6 +1097,7 @@ Module FileSend
                 If Ret2 = 0 Then
                     pnfs_FileSend = cgs_SEND_NG
                     wForm.Enabled = bln_FormState
+                    vgs_TuusinFLG = 0 '0:通信 非通信
                     '回収・くり戻し_ログ対応
                     If vgs_TuusinForm.Name = "FM_GAM05" Then
                         RirekiInfo.ResultID = "9"    '結果ID
@@ -1116,6 +1119,7 @@ Module FileSend
                     If Ret2 = 0 Then
                         pnfs_FileSend = cgs_SEND_NG
                         wForm.Enabled = bln_FormState
+                        vgs_TuusinFLG = 0 '0:通信 非通信
                         If vgs_TuusinForm.Name = "FM_GAM05" Then
                             RirekiInfo.ResultID = "9"    '結果ID
                             Call pfss_RirekiJoho(RirekiInfo)
