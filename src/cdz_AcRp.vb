@@ -89,7 +89,7 @@ Module cdz_AcRp
 		' printing.
 		vgs_PrintErr = True
 		
-		Call DispMsg("予期せぬエラーが発生しました", vbOKOnly + vbCritical)
+		Call DispMsg(vrs_Msg, vbOKOnly + vbCritical)
 		
         Call DebugLog(vgs_UserID, "終了")
 		
