@@ -410,8 +410,11 @@ Module cdz_Common
 
                 w_So = FreeFile()
                 FileOpen(w_So, vgs_Path & "bsc.sts", OpenMode.Binary)           '2005.06.28 名称変更
-                Input(w_So, w_Rc)
-                FileClose(w_So)
+                Try
+                    Input(w_So, w_Rc)
+                Finally
+                    FileClose(w_So)
+                End Try
 
                 ' Input reads one comma- or line-delimited field, and only its first 8 ANSI bytes
                 ' are kept. FixedLengthString pads shorter values with spaces. A file holding
@@ -554,8 +557,11 @@ Module cdz_Common
 
                 w_So = FreeFile()
                 FileOpen(w_So, vgs_Path & "bsc.sts", OpenMode.Binary)           '2005.06.28 名称変更
-                Input(w_So, w_Rc)
-                FileClose(w_So)
+                Try
+                    Input(w_So, w_Rc)
+                Finally
+                    FileClose(w_So)
+                End Try
 
                 wSts.Value = AnsiLeftB(w_Rc, 8)
 
@@ -964,7 +970,7 @@ COMMIT:
         '===============================================================================
 DBError:
         ' Errors 3024 and 3078 log and show a message. Error 3051 shows a message and returns. Any
-        ' other error number leaves the Select and exits without a message or log.
+        ' other error number logs, shows its description and returns.
         Select Case Err.Number
 
             Case 3024                       ' データベースを開くことができません。
@@ -982,6 +988,11 @@ DBError:
                 TraceLog.ErrorLog(vgs_UserID, Err.Description)
                 MsgBox("テーブルを編集できません。", vbExclamation)
                 Resume COMMIT
+
+            Case Else
+                TraceLog.ErrorLog(vgs_UserID, Err.Description)
+                MsgBox(Err.Description, vbExclamation)
+                Resume CHANCEL
 
         End Select
 
@@ -1195,7 +1206,7 @@ CHANCEL:
 
 NOTINT:                  ' エラー時のジャンプ先
         Err.Clear()
-        vro_RetData = AnsiLeftB(vvs_DefVal, vrs_RetCode)
+        vro_RetData = vvs_DefVal
         pnfs_iniFileInfGet = vro_RetData
         TraceLog.ErrorLog(vgs_UserID, Err.Description)
 
@@ -1295,8 +1306,10 @@ NOTINT:                  ' エラー時のジャンプ先
             Return vrs_retcd                                                        'CHG 2007.09.14
         End If
         'ADD-START 2007.09.14
+        Call CloseHandle(wPI.hThread)
         If ChkMode = False Then
-            ' Returns 0 at once, without waiting and without closing the process or thread handle.
+            ' Returns 0 at once, without waiting, after closing the process handle.
+            Call CloseHandle(wPI.hProcess)
             TraceLog.DebugLog(vgs_UserID, "終了")
             Return vrs_retcd
         End If
@@ -1309,6 +1322,7 @@ NOTINT:                  ' エラー時のジャンプ先
             'WAIT失敗
             If w_CAS = WAIT_FAILED Then
                 vrs_retcd = 91
+                Call CloseHandle(wPI.hProcess)
                 TraceLog.DebugLog(vgs_UserID, "終了")
                 Return vrs_retcd
             End If
