@@ -205,6 +205,7 @@ Module cdz_GRM
         ' empty table before those Null sums are read into kingaku and kuchi.
         If w_record.RecordCount = 0 Then
             w_record.Close()
+            vtblWork.Close()
             TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
             Exit Sub
         End If
@@ -230,6 +231,10 @@ Module cdz_GRM
 
         Dim ICAR11 As New AR_IR008
         cdz_AcRp.pfss_PrintReport(ICAR11, vtblWork, "21", 0)
+        w_record.Close()
+        w_record = Nothing
+        vtblWork.Close()
+        vtblWork = Nothing
 
         Wk_Form.Enabled = IsEnabled
         Wk_Form.Cursor = System.Windows.Forms.Cursors.Default
@@ -239,6 +244,8 @@ Module cdz_GRM
         Exit Sub
 pfs_grm_Update_Err:
         TraceLog.ErrorLog(cdz_Common.vgs_UserID, Err.Description)
+        If Not w_record Is Nothing Then w_record.Close()
+        If Not vtblWork Is Nothing Then vtblWork.Close()
 
         Wk_Form.Enabled = IsEnabled
         Wk_Form.Cursor = System.Windows.Forms.Cursors.Default
@@ -408,8 +415,6 @@ pfs_grm_Update_Err:
 
         Dim vvi_Filenum As Integer
         Dim vvs_Rec As String
-        ' 200 data bytes plus CR and LF.
-        Dim vvv_Rec As New VB6.FixedLengthString(202)
 
         Try
             vvi_Filenum = FreeFile()
@@ -422,14 +427,13 @@ pfs_grm_Update_Err:
             vvs_Rec = vvs_Rec & vvu_Hokoku.YokinSyu & vvu_Hokoku.KozaNo & vvu_Hokoku.GoukeiKen & vvu_Hokoku.GoukeiKin & vvu_Hokoku.SudeGoukeiKen
             vvs_Rec = vvs_Rec & vvu_Hokoku.SudeGoukeiKin & vvu_Hokoku.TuikaGoukeiKen & vvu_Hokoku.TuikaGoukeiKin & vvu_Hokoku.HokokuJo
             vvs_Rec = vvs_Rec & vvu_Hokoku.OldAnsyu & vvu_Hokoku.NewAnsyo & vvu_Hokoku.Dumy
-            ' The record is cut to 200 bytes and CRLF is added, giving the 202 characters that
-            ' vvv_Rec and the FileOpen record length are sized for. Print adds no line end of its
+            ' The record is cut to 200 bytes and CRLF is added. Print adds no line end of its
             ' own, so this CRLF is the only record terminator.
-            vvv_Rec.Value = AnsiUtils.AnsiLeftB(vvs_Rec, 200) & vbCrLf
+            vvs_Rec = AnsiUtils.AnsiLeftB(vvs_Rec, 200) & vbCrLf
             ' OpenMode.Output replaces any existing file, so the file always holds exactly this
             ' one record.
             FileOpen(vvi_Filenum, vvs_Fnm, OpenMode.Output, OpenAccess.Write, OpenShare.Default, 202)
-            Print(vvi_Filenum, vvv_Rec.Value)
+            Print(vvi_Filenum, vvs_Rec)
             FileClose(vvi_Filenum)
 
             pffs_CngAnsyo = True
@@ -500,7 +504,7 @@ pfs_grm_Update_Err:
             ' always returns True.
             Do While .RecordCount > 0
                 .Delete()
-                .MoveFirst()
+                If .RecordCount > 0 Then .MoveFirst()
             Loop
         End With
         pffs_SyoninAllDelete = True
@@ -571,6 +575,7 @@ pfs_grm_Update_Err:
                     rs.MoveFirst()
                     wkStr = rs.Fields("内容").Value
                 End If
+                rs.Close()
 
                 ' RirekiInfo is passed ByRef and is filled before Update. If Update throws, the
                 ' caller's RirekiInfo has already been changed even though False is returned.
