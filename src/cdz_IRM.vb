@@ -122,8 +122,8 @@ Module cdz_IRM
 				pffs_MakeSortKey = LTrim(Mid(vrs_SrcText, Key2 + 1))
 			End If
 		Else
-			If IsDBNull(Mid(vrs_SrcText, 1, Key1 - 1)) Then
-				pffs_MakeSortKey = LTrim(Mid(vrs_SrcText, 1, Key1 - 1))
+			If Key1 = 1 Then
+				pffs_MakeSortKey = LTrim(Mid(vrs_SrcText, Key2 + 1))
 			Else
 				pffs_MakeSortKey = LTrim(Mid(vrs_SrcText, 1, Key1 - 1))
 			End If
@@ -1137,6 +1137,7 @@ pnss_DBExecIRRtn_2:
                         AR_IR005_Z = Nothing
 
                         VL_RS_D.Close()
+                        VL_RS_D = Nothing
                     End If
 
                     vl_check_id = vl_HeadID
@@ -1183,7 +1184,7 @@ pnss_DBExecIRRtn_2:
             End If
 
             VL_RS_H.Close()
-            VL_RS_D.Close()
+            If VL_RS_D IsNot Nothing Then VL_RS_D.Close()
 
             'フォームオン
             Wk_Form.Enabled = Wk_Enable
@@ -1512,6 +1513,7 @@ pfcls_Ir2_Err:
                             vl_RECORDSET_HEADER.Update()
 
                         End If
+                        rs.Close()
 
                         vl_RECORDSET_HEADER.MoveNext()
 
@@ -2348,7 +2350,7 @@ pfcls_Ir2_Err:
             FileClose(fno2)
             FileClose(fno)
 
-            If FileLen(vgs_IRDB) = vl_DBSize + 256 Then
+            If FileLen(FDBPATH) <> vl_DBSize + 256 Then
                 Kill(FDBPATH)
                 Call MessageService.DispMsg(1053, "")
             End If
