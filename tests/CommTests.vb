@@ -309,6 +309,11 @@ Public Class CommTests
         Inquire214("0325", "0321")
         Dim m10 As FM_IRM10 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM10
         Assert.IsTrue(m10.Visible)
+        ' the dates shown are those of the row entered: 03/26 and 03/22, then back on 03/25 and 03/21
+        Pick(m10.odbg_Meisai, 1)
+        Assert.AreEqual({"26", "22"}, {m10.olbl_FuriBi.Text, m10.olbl_SosinBi.Text})
+        Pick(m10.odbg_Meisai, 0)
+        Assert.AreEqual({"25", "21"}, {m10.olbl_FuriBi.Text, m10.olbl_SosinBi.Text})
         m10.otxt_Syonin.Text = "ABC123"
         m10.ocsc_Access_0.PerformClick()
         Application.DoEvents()

@@ -136,6 +136,22 @@ Public Class DetailListTests
     End Sub
 
     <Test>
+    Public Sub SearchForANameWithAQuoteFindsNoneAndKeepsTheRow()
+        Dim f As FM_IRM02 = OpenList()
+        Dim before As Integer = SelectedId(f)
+        WhenShown(Of FMZ_0006)(Sub(d)
+                                   d.ocbo_jyoken.SelectedIndex = 0
+                                   d.otxt_Pattern.Text = "ｱ'"
+                                   d.ocsc_ToolButton_0.PerformClick()
+                                   d.ocsc_ToolButton_3.PerformClick()
+                               End Sub)
+        f.ocsc_ToolButton_2.PerformClick()
+
+        Assert.AreEqual({7112}, MessageService.Shown.ToArray())
+        Assert.AreEqual(before, SelectedId(f))
+    End Sub
+
+    <Test>
     Public Sub SortIsSavedInTheHeaderAndShownAgain()
         Dim f As FM_IRM02 = OpenList()
         WhenShown(Of FMZ_0005)(Sub(d)
@@ -170,6 +186,27 @@ Public Class DetailListTests
         Assert.AreEqual(2, Count("総振らくらくデータ WHERE 送信HEAD_ID = 0 AND 送信状態 = 0"))
         Assert.AreEqual({"", "確認待ち", "確認待ち", ""}, f.odbg_Meisai_M2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("状態").Value).ToArray())
         Assert.IsTrue(f.ocsc_ToolButton_5.Visible)
+    End Sub
+
+    <Test>
+    Public Sub ExtractCancelledWithAnUnfinishedDateKeepsTheEntryOpen()
+        Dim f As FM_IRM02 = OpenList()
+        Pick(f.odbg_Meisai_M2, 1, 2)
+        Dim keptOpen As Boolean
+        WhenShown(Of FM_IRS06)(Sub(d)
+                                   d.otxt_ShiteiM.Text = "12"
+                                   d.otxt_FurikomiNaiyo.Text = "ﾃｽﾄ"
+                                   ' 取消, Yes to saving: the day is missing, so the entry stays for the user to finish
+                                   d.ocsc_ToolButton_1.PerformClick()
+                                   keptOpen = Not d.IsDisposed
+                                   d.otxt_ShiteiD.Text = "31"
+                                   d.ocsc_ToolButton_0.PerformClick()
+                               End Sub)
+        f.ocsc_ToolButton_4.PerformClick()
+
+        Assert.IsTrue(keptOpen)
+        Assert.AreEqual(4107, MessageService.Shown(0))
+        Assert.AreEqual("ﾃｽﾄ", Sql("らくらく", "SELECT ファイル内容 FROM 総振らくらく送信ヘッダ").Rows(0)(0))
     End Sub
 
     <Test>

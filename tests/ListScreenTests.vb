@@ -275,6 +275,24 @@ Public Class ListScreenTests
     End Sub
 
     <Test>
+    Public Sub ExportCsvLabelsASavingsAccountInItsOwnColumn()
+        Sql("らくらく", "UPDATE 総振らくらくヘッダ SET 預金種目 = 4 WHERE HEAD_ID = 1")
+        Dim m1 As FM_IRM01 = Start()
+        Pick(m1.odbg_Ichiran, 0)
+        WhenShown(Of FM_IRS03)(Sub(d3)
+                                   d3.oopt_Keisiki_1.Checked = True
+                                   WhenSaveShown(2, "savings.csv")
+                                   d3.ocsc_ToolButton_0.PerformClick()
+                                   d3.ocsc_ToolButton_1.PerformClick()
+                               End Sub)
+        m1.m_M1_Hozon.PerformClick()
+
+        Dim first As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "savings.csv"), ShiftJis)(0).Split(","c)
+        Assert.AreEqual({"4", "貯蓄", "0001234", "ｶ)ﾃｽﾄ"}, first.Skip(5).Take(4).ToArray())
+        Assert.AreEqual("ﾔﾏﾀﾞ", first(28))
+    End Sub
+
+    <Test>
     Public Sub ConfirmTogglesASendFileAndItsDetailsAndShowsItsPayees()
         Dim m1 As FM_IRM01 = Start()
         Pick(m1.odbg_Ichiran, 0)
@@ -301,6 +319,8 @@ Public Class ListScreenTests
         Assert.AreEqual({2L, 2L, 0L, 1L, 0L}, States("SELECT 送信状態 FROM 総振らくらくデータ ORDER BY DATA_ID"))
         Assert.AreEqual("確認解除(&N)", label)
         Assert.AreEqual("ﾔﾏﾀﾞ,ｽｽﾞｷ", payees)
+        ' back from the payee list the screen reloads, and the button still reads 確認解除
+        Assert.AreEqual("確認解除(&N)", m4.ossc_OK.Text)
         Assert.IsEmpty(MessageService.Shown)
     End Sub
 
