@@ -59,12 +59,12 @@ Public Class CommTests
 
     ' --- job 2: 新規受信 (service 217)
 
-    Private Shared Sub Answer217()
+    Private Shared Sub Answer217(Optional ByVal trailerBalance As Long = 82000)
         HostAnswer("000002170110", 200,
             "1" & "21" & "0" & "1234567890" & F("ｴｰﾋﾞｰｼｰ ｼｮｳｼﾞ", 40) & "0315" & "0009" & F("SMBC", 15) & "100" & F("HONTEN", 15) & "9" & "1234567" & Space(97),
             "21" & "1234567890" & "20240315" & "0001" & F("MIZUHO", 15) & "200" & F("SHITEN", 15) & "0314" & "1" & "7654321" & F("ﾀﾅｶ ﾀﾛｳ", 30) & F(15000, 10) & "0" & Space(20) & "7" & "0" & "01" & "1" & F(85000, 14) & "0" & Space(50),
             "22" & "20240316" & F(3000, 12) & "1" & F(82000, 14) & "0" & Space(111) & "1" & Space(50),
-            "8" & F(1, 6) & F(15000, 12) & F(0, 6) & F(0, 12) & F(1, 6) & F(3000, 12) & "1" & F(82000, 14) & F(3, 7) & Space(123),
+            "8" & F(1, 6) & F(15000, 12) & F(0, 6) & F(0, 12) & F(1, 6) & F(3000, 12) & "1" & F(trailerBalance, 14) & F(3, 7) & Space(123),
             "9" & Space(199))
     End Sub
 
@@ -97,6 +97,14 @@ Public Class CommTests
         Assert.AreEqual(1, Sql("らくらく", "SELECT * FROM 総振出金照合 WHERE 銀行出金金額 = 3000 AND シーケンス番号 <> 99").Rows.Count)
         Assert.AreEqual({"217 通信正常"}, CommLog())
         StringAssert.Contains("FM_IRS02" & vbTab & "110" & vbTab & "0", History())
+    End Sub
+
+    <Test>
+    Public Sub ReceiveKeepsTheTrailerBalanceOfABetsudanAccountOnItsLastDay()
+        Answer217(80000)
+        Receive("123456")
+
+        Assert.AreEqual("80000", CStr(CDec(Sql("らくらく", "SELECT 銀行残高 FROM 総振残高照合 WHERE 金額種類コード = 3 AND 日付 LIKE '2024-03-16%'").Rows(0)(0))))
     End Sub
 
     <Test>
@@ -302,6 +310,40 @@ Public Class CommTests
         Assert.AreEqual({"214 通信正常", "215 通信正常"}, CommLog())
         StringAssert.Contains("FM_IRM08" & vbTab & "130" & vbTab & "0", History())
         StringAssert.Contains("FM_IRM09" & vbTab & "140" & vbTab & "0", History())
+    End Sub
+
+    <Test>
+    Public Sub TotalsReportApprovalSendsNothingWhenItsReportCannotBeWritten()
+        Inquire214("", "")
+        ' FSEND cannot be written where a folder of that name stands
+        Directory.CreateDirectory(Path.Combine(Folder, "SYSTEMS", "FSEND"))
+        Dim m9 As FM_IRM09 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM09
+        m9.otxt_DataNo.Text = "1"
+        m9.otxt_Syonin.Text = "ABC123"
+        m9.ocsc_Access_0.PerformClick()
+        Application.DoEvents()
+
+        AssertNoApprovalSent("FM_IRM09")
+    End Sub
+
+    ''' <summary>The approval failed before its send: no 215 was asked of the transfer program, the report is unchanged.</summary>
+    Private Shared Sub AssertNoApprovalSent(ByVal screen As String)
+        StringAssert.DoesNotContain("000002150110", File.ReadAllText(Path.Combine(Folder, "SYSTEMS", "F020")))
+        Assert.AreEqual({"214 通信正常"}, CommLog())
+        Assert.AreEqual(0, CInt(Sql("MSWIN", "SELECT 報告状況 FROM 合計報告TBL WHERE 合計報告件数 = 2").Rows(0)(0)))
+        StringAssert.Contains(screen & vbTab & "140" & vbTab & "9", History())
+    End Sub
+
+    <Test>
+    Public Sub TotalsReportDetailApprovalSendsNothingWhenItsReportCannotBeWritten()
+        Inquire214("0325", "0321")
+        Directory.CreateDirectory(Path.Combine(Folder, "SYSTEMS", "FSEND"))
+        Dim m10 As FM_IRM10 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM10
+        m10.otxt_Syonin.Text = "ABC123"
+        m10.ocsc_Access_0.PerformClick()
+        Application.DoEvents()
+
+        AssertNoApprovalSent("FM_IRM10")
     End Sub
 
     <Test>

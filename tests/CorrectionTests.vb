@@ -73,6 +73,15 @@ Public Class CorrectionTests
     End Sub
 
     <Test>
+    Public Sub NameWithABracketedPrefixSortsByTheNameAfterIt()
+        Dim f As FM_IRM03 = Open(1, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 50000)
+        f.otxt_UketoriKN.Text = "(ｶ)ﾀﾅｶｼｮｳｼﾞ"
+        f.ocsc_ToolButton_0.PerformClick()
+
+        Assert.AreEqual({"(ｶ)ﾀﾅｶｼｮｳｼﾞ", "ﾀﾅｶｼｮｳｼﾞ"}, {Row(1)("受取人名カナ"), Row(1)("受取人名ソートカナ")})
+    End Sub
+
+    <Test>
     Public Sub RecallWithAccountPickerTakesThePickedAccount()
         Dim f As FM_IRM03 = Open(1, 1, "ﾔﾏﾀﾞ ﾀﾛｳ", 50000)
         Sql("MSWIN", "INSERT INTO 口座名義TBL (銀行コード, 銀行名カナ, 支店コード, 支店名カナ, 預金種目, 口座番号, 口座名義カナ) VALUES ('0009', 'ﾐﾂｲｽﾐﾄﾓ', '397', 'ｺｳｼﾞﾏﾁ', 2, '7777777', 'ｶ)ﾄﾘﾋｷｻｷ')")

@@ -227,6 +227,21 @@ Public Class DetailListTests
     End Sub
 
     <Test>
+    Public Sub SendDataListShowsAFileWhoseAccountTypeHasNoName()
+        Sql("らくらく", "INSERT INTO 総振らくらく送信ヘッダ (送信HEAD_ID, HEAD_ID, 送信状態, 仕向支店コード, 仕向支店名カナ, 預金種目, 口座番号, 取組日, 作成日, 送信件数, 合計金額) VALUES (10, 1, 1, '397', 'ｺｳｼﾞﾏﾁ', 3, '0001234', @p0, @p0, 1, 25000)", #1/10/2025#)
+        Dim f As FM_IRM02 = OpenList()
+        Dim shown As String() = Nothing
+        WhenShown(Of FM_IRS07)(Sub(d)
+                                   Pick(d.odbg_SendData, 0)
+                                   shown = {d.olbl_BranchCD.Text, d.olbl_Kamoku.Text, d.olbl_KouzaNo.Text}
+                                   d.ocsc_ToolButton_3.PerformClick()
+                               End Sub)
+        f.ocsc_ToolButton_5.PerformClick()
+
+        Assert.AreEqual({"397", "", "0001234"}, shown)
+    End Sub
+
+    <Test>
     Public Sub SendDataListDeletesASentFileAndReleasesAnother()
         ' 10: 確認待ち with detail 2; 11: 送信済 with detail 3 (listed first, newest 取組日)
         Dim ins As String = "INSERT INTO 総振らくらく送信ヘッダ (送信HEAD_ID, HEAD_ID, 送信状態, 仕向支店コード, 仕向支店名カナ, 預金種目, 口座番号, 取組日, 作成日, 送信件数, 合計金額) VALUES (@p0, 1, @p1, '397', 'ｺｳｼﾞﾏﾁ', 9, '0001234', @p2, @p2, 1, @p3)"
