@@ -218,6 +218,32 @@ Public Class CommTests
         StringAssert.Contains("FM_IRM05" & vbTab & "120" & vbTab & "0", History())
     End Sub
 
+    <Test>
+    Public Sub SendTakesTheCentersOfTheSelectedFileNotOfTheCurrentRow()
+        Sql("らくらく", "INSERT INTO 総振らくらくヘッダ (HEAD_ID, 当方センター確認コード, 銀行センター確認コード, ソート順Ｄ) VALUES (1, @p0, @p1, 0)", cs_Toho, cs_Bank)
+        Dim ins As String = "INSERT INTO 総振らくらく送信ヘッダ (送信HEAD_ID, HEAD_ID, 銀行センター確認コード, 当方センター確認コード, 送信状態, 依頼人コード, 依頼人名カナ, 仕向銀行コード, 仕向銀行名カナ, 仕向支店コード, 仕向支店名カナ, 口座番号, 預金種目, 取組日, 作成日, 送信件数, 合計金額) " &
+            "VALUES (@p0, 1, @p1, @p2, 2, '1234567890', 'ABC SHOJI', '0009', 'SMBC', '100', 'HONTEN', '1234567', 1, @p3, @p3, 0, 0)"
+        Sql("らくらく", ins, 1, cs_Bank, "99999999999999", New Date(2024, 3, 21))
+        Sql("らくらく", ins, 2, cs_Bank, cs_Toho, New Date(2024, 3, 21))
+        Dim m5 As New FM_IRM05
+        m5.Show()
+        Application.DoEvents()
+        ' the current row stays on file 1 while file 2 alone is selected, as a right-click leaves it
+        Pick(m5.odbg_Ichiran_M4, 0)
+        m5.odbg_Ichiran_M4.ClearSelection()
+        m5.odbg_Ichiran_M4.Rows(1).Selected = True
+        m5.otxt_TsuushinPass.Text = "123456"
+        m5.otxt_SoushinPass.Text = "654321"
+        m5.otxt_CycleCD.Text = "01"
+        WhenShown(Of FM_IRS12)(Sub(d) d.ocsc_OK.PerformClick())
+        m5.ocsc_ToolButton_0.PerformClick()
+        m5.Dispose()
+
+        Dim rec As String = File.ReadAllText(Path.Combine(Folder, "SYSTEMS", "F020"))
+        Assert.AreEqual({cs_Bank, cs_Toho}, {Mid(rec, 2, 14), Mid(rec, 16, 14)})
+        Assert.AreEqual({2L, 3L}, Sql("らくらく", "SELECT 送信状態 FROM 総振らくらく送信ヘッダ ORDER BY 送信HEAD_ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+    End Sub
+
     ' --- job 15: 照会 (FM_IRM06, services 213 and 212)
 
     <Test>
