@@ -386,7 +386,10 @@ Public Class CommTests
         m10.ocsc_Access_0.PerformClick()
         Application.DoEvents()
 
-        Assert.IsTrue(Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM12.Visible)
+        Dim m12 As FM_IRM12 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM12
+        Assert.IsTrue(m12.Visible)
+        Pick(m12.odbg_Meisai, 1)
+        Assert.AreEqual({"26", "22"}, {m12.olbl_FuriBi.Text, m12.olbl_SosinBi.Text})
         Assert.AreEqual(1, CInt(Sql("MSWIN", "SELECT 報告状況 FROM 合計報告TBL WHERE 合計報告件数 = 2").Rows(0)(0)))
         Assert.AreEqual(1, HostSent().Length)
         Assert.AreEqual({"214 通信正常", "215 通信正常"}, CommLog())
