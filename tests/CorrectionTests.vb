@@ -115,6 +115,13 @@ Public Class CorrectionTests
         Assert.AreEqual({1L, 30000L}, w.Rows(0).ItemArray)
         Dim z As DataTable = Sql("らくらく", "SELECT ＰＣ件数, ＰＣ残高 FROM 総振残高照合 WHERE HEAD_ID = 1 AND 日付 = '2024-03-05 00:00:00' AND 金額種類コード = 2")
         Assert.AreEqual({1L, -30000L}, z.Rows(0).ItemArray)
+
+        ' back to 再振込 while the day's bank balance is not known (Null): the manual day's rows go
+        Sql("らくらく", "UPDATE 総振残高照合 SET 銀行残高 = NULL WHERE 金額種類コード = 1")
+        f.ocbo_Teisei.SelectedIndex = 0
+        f.ocsc_ToolButton_0.PerformClick()
+        Assert.AreEqual(1L, Row(1)("訂正方法"))
+        Assert.AreEqual(0, Sql("らくらく", "SELECT * FROM 総振残高照合 WHERE 日付 = '2024-03-05 00:00:00' AND 金額種類コード <> 0").Rows.Count)
     End Sub
 
     <Test>
