@@ -208,13 +208,13 @@ Partial Friend Class FM_IRM03
 		
         TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
 
-        Dim vlc_ShiroKN As New VB6.FixedLengthString(15)
-		Dim vlc_HeadKN As New VB6.FixedLengthString(20)
+        Dim vlc_BranchKN As New VB6.FixedLengthString(15)
+		Dim vlc_BranchKJ As New VB6.FixedLengthString(20)
 		Dim vli_RetVal As Integer
 		
 		' The branch name comes back in a space-padded fixed-length buffer, hence the Trim.
 		' Results other than 0 or 1 leave the name text unchanged.
-		vli_RetVal = CDZ_BANK.pffs_BranchFind(otxt_BankCD.Text, otxt_BankKN.Text, otxt_BranchCD.Text, vlc_ShiroKN.Value, vlc_HeadKN.Value)
+		vli_RetVal = CDZ_BANK.pffs_BranchFind(otxt_BankCD.Text, otxt_BankKN.Text, otxt_BranchCD.Text, vlc_BranchKN.Value, vlc_BranchKJ.Value)
 		
 		'照会データがない時
 		Select Case vli_RetVal
@@ -223,7 +223,7 @@ Partial Friend Class FM_IRM03
 				otxt_BranchKN.Text = ""
 				
 			Case 1 
-				otxt_BranchKN.Text = Trim(vlc_ShiroKN.Value)
+				otxt_BranchKN.Text = Trim(vlc_BranchKN.Value)
 				
 				
 		End Select

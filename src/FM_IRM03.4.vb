@@ -275,8 +275,8 @@ Partial Friend Class FM_IRM03
         ' division by 0x10000 gives the 1/2/4 modifier mask. For example, Ctrl+Shift gives 0x30000
         ' and so 3.
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
-        Dim vntBankCD As New Compatibility.VB6.FixedLengthString(15)     ' 銀行コード
-        Dim vntBankKN As New Compatibility.VB6.FixedLengthString(20)     ' 銀行名カナ
+        Dim vntBankKN As New Compatibility.VB6.FixedLengthString(15)     ' 銀行名カナ
+        Dim vntBankKJ As New Compatibility.VB6.FixedLengthString(20)     ' 銀行名漢字
 
         '#################################
         ' * KeyProcess
@@ -299,7 +299,7 @@ Partial Friend Class FM_IRM03
             ' The lookup runs only at exactly 4 characters, and any other length leaves TabStop as
             ' it was. A unique match drops the kana box from the tab order because its name is
             ' known. No match or several matches keep it so the user can type there.
-            Select Case CDZ_BANK.pffs_BankFind(otxt_BankCD.Text, vntBankCD.Value, vntBankKN.Value)
+            Select Case CDZ_BANK.pffs_BankFind(otxt_BankCD.Text, vntBankKN.Value, vntBankKJ.Value)
 
                 Case 0              ' 該当入力なし
                     otxt_BankKN.TabStop = True              ' 銀行名カナ
@@ -339,8 +339,8 @@ Partial Friend Class FM_IRM03
         '#################################
         TraceLog.InfoLog(cdz_Common.vgs_UserID, "開始")
 
-        Dim vntBankCD As New Compatibility.VB6.FixedLengthString(15)     ' 銀行コード
-        Dim vntBankKN As New Compatibility.VB6.FixedLengthString(20)     ' 銀行名カナ
+        Dim vntBankKN As New Compatibility.VB6.FixedLengthString(15)     ' 銀行名カナ
+        Dim vntBankKJ As New Compatibility.VB6.FixedLengthString(20)     ' 銀行名漢字
 
         '#################################
         ' * 項目チェック(銀行コード)
@@ -363,7 +363,7 @@ Partial Friend Class FM_IRM03
             '********************************
             ' * 銀行名称のセット
             '********************************
-            Select Case CDZ_BANK.pffs_BankFind(otxt_BankCD.Text, vntBankCD.Value, vntBankKN.Value)
+            Select Case CDZ_BANK.pffs_BankFind(otxt_BankCD.Text, vntBankKN.Value, vntBankKJ.Value)
 
                 Case 0              ' 該当入力なし
                     otxt_BankKN.Text = ""
@@ -371,7 +371,7 @@ Partial Friend Class FM_IRM03
                 Case 1              ' 一意に特定
                     ' Fixed-length buffers hold space-padded text, so the result is trimmed before
                     ' it is shown.
-                    otxt_BankKN.Text = Trim(vntBankCD.Value)
+                    otxt_BankKN.Text = Trim(vntBankKN.Value)
 
                     '#################################
                     ' * LOG
@@ -594,8 +594,8 @@ Partial Friend Class FM_IRM03
         Dim KeyCode As Integer = eventArgs.KeyCode
         ' Modifier mask computed the same way as for the bank code: Shift 1, Ctrl 2, Alt 4.
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
-        Dim vntBranchCD As New Compatibility.VB6.FixedLengthString(15)     ' 支店コード
-        Dim vntBranchKN As New Compatibility.VB6.FixedLengthString(20)     ' 支店名カナ
+        Dim vntBranchKN As New Compatibility.VB6.FixedLengthString(15)     ' 支店名カナ
+        Dim vntBranchKJ As New Compatibility.VB6.FixedLengthString(20)     ' 支店名漢字
 
         '#################################
         ' * KeyProcess
@@ -617,7 +617,7 @@ Partial Friend Class FM_IRM03
             ' of 2 is not handled here, so TabStop keeps the value from Enter or from the previous
             ' keystroke.
             Select Case CDZ_BANK.pffs_BranchFind(otxt_BankCD.Text, otxt_BankKN.Text, _
-                                      otxt_BranchCD.Text, vntBranchCD.Value, vntBranchKN.Value)
+                                      otxt_BranchCD.Text, vntBranchKN.Value, vntBranchKJ.Value)
 
                 Case 0              ' 該当入力なし
                     otxt_BranchKN.TabStop = True            ' 支店名カナ
