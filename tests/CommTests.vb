@@ -57,7 +57,7 @@ Public Class CommTests
         Return names.Select(Function(n) CStr(r.Cells(n).FormattedValue)).ToArray()
     End Function
 
-    ' --- job 2: 新規受信 (service 217)
+    ' --- 新規受信 (service 217)
 
     Private Shared Sub Answer217(Optional ByVal trailerBalance As Long = 82000)
         HostAnswer("000002170110", 200,
@@ -153,7 +153,7 @@ Public Class CommTests
                         {Mid(rec, 1, 1), Mid(rec, 2, 14), Mid(rec, 16, 14), Mid(rec, 42, 6), Mid(rec, 84, 12), Mid(rec, 96, 6), Mid(rec, 102, 4), Mid(rec, 106, 34), Trim(Mid(rec, 168, 40)), Trim(Mid(rec, 208, 40))})
     End Sub
 
-    ' --- job 14: 確認 (FM_IRM04), 送信 (FM_IRM05, service 211)
+    ' --- 確認 (FM_IRM04), 送信 (FM_IRM05, service 211)
 
     <Test>
     Public Sub ConfirmAndSendCorrections()
@@ -244,7 +244,7 @@ Public Class CommTests
         Assert.AreEqual({2L, 3L}, Sql("らくらく", "SELECT 送信状態 FROM 総振らくらく送信ヘッダ ORDER BY 送信HEAD_ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
     End Sub
 
-    ' --- job 15: 照会 (FM_IRM06, services 213 and 212)
+    ' --- 照会 (FM_IRM06, services 213 and 212)
 
     <Test>
     Public Sub InquiryTotalsOnlyAndAllDetails()
@@ -289,7 +289,7 @@ Public Class CommTests
         StringAssert.Contains("FM_IRM06" & vbTab & "110" & vbTab & "0", History())
     End Sub
 
-    ' --- jobs 16 and 17: 合計報告照会 (FM_IRM08, service 214) and 承認 (service 215)
+    ' --- 合計報告照会 (FM_IRM08, service 214) and 承認 (service 215)
 
     ''' <summary>A 200-byte totals-report record (cdz_GRM.HOKOKU_HOST) as the host answers service 214.</summary>
     Private Shared Function Hokoku(ByVal furi As String, ByVal sosin As String, ByVal ken As Integer, ByVal kin As Decimal, ByVal jokyo As String) As String
