@@ -94,12 +94,12 @@ Module Kernel32
 
     ''' <summary>
     ''' CreateProcessA: starts lpApplicationName (or, without it, the first word of lpCommandLine) with the
-    ''' rest of the command line as its arguments, in lpCurrentDriectory or else the current folder. Under
+    ''' rest of the command line as its arguments, in lpCurrentDirectory or else the current folder. Under
     ''' Mono a .exe is run through the mono runtime. Fills lpProcessInformation with handles for
     ''' WaitForSingleObject and CloseHandle. Returns 0 when the program does not exist or cannot be started,
     ''' else 1. Security attributes, inheritance, creation flags, environment and start-up info are not used.
     ''' </summary>
-    Public Function CreateProcess(ByVal lpApplicationName As String, ByVal lpCommandLine As String, ByVal lpProcessAttributes As Integer, ByVal lpThreadAttributes As Integer, ByVal bInheritHandles As Integer, ByVal dwCreationFlags As Integer, ByVal lpEnvironment As Integer, ByVal lpCurrentDriectory As String, ByRef lpStartupInfo As STARTUPINFO, ByRef lpProcessInformation As PROCESS_INFORMATION) As Integer
+    Public Function CreateProcess(ByVal lpApplicationName As String, ByVal lpCommandLine As String, ByVal lpProcessAttributes As Integer, ByVal lpThreadAttributes As Integer, ByVal bInheritHandles As Integer, ByVal dwCreationFlags As Integer, ByVal lpEnvironment As Integer, ByVal lpCurrentDirectory As String, ByRef lpStartupInfo As STARTUPINFO, ByRef lpProcessInformation As PROCESS_INFORMATION) As Integer
         Dim program As String = lpApplicationName
         Dim args As String = If(lpCommandLine, "").Trim()
         ' The command line starts with the program, quoted or not; with no application name that is the program.
@@ -121,7 +121,7 @@ Module Kernel32
             psi.FileName = program
             psi.Arguments = args
         End If
-        If Not String.IsNullOrEmpty(lpCurrentDriectory) Then psi.WorkingDirectory = If(onMono, lpCurrentDriectory.Replace("\", "/"), lpCurrentDriectory)
+        If Not String.IsNullOrEmpty(lpCurrentDirectory) Then psi.WorkingDirectory = If(onMono, lpCurrentDirectory.Replace("\", "/"), lpCurrentDirectory)
         Dim proc As Process
         Try
             proc = Process.Start(psi)
