@@ -83,7 +83,7 @@ Module CommLog
 
                 ' wTotalLen counts the bytes already consumed, so the next record starts one past
                 ' it: after a 122-byte header, the next record is read from 123.
-                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, 122, sWk)
+                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, cgs_FILE_120CRLF, sWk)
                 wBuff = sWk
                 wTotalLen = wTotalLen + wReadLen
 
@@ -201,7 +201,7 @@ Module CommLog
             End If
             Do Until wFlag <> 99 And wFlag <> 98
 
-                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, 122, sWk)
+                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, cgs_FILE_120CRLF, sWk)
                 wBuff = sWk
                 wTotalLen = wTotalLen + wReadLen
 
@@ -325,7 +325,7 @@ Module CommLog
             End If
 
             Do Until wFlag <> 99 And wFlag <> 98
-                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, 252, sWk)
+                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, cgs_FILE_250CRLF, sWk)
                 wBuff = sWk
                 wTotalLen = wTotalLen + wReadLen
                 ' ---- レコード種別のスイッチ ----
@@ -412,7 +412,7 @@ Module CommLog
                 bFileData = FileUtils.FileGetBytes(wFileNo, wComm.Fsend_Path, wFileSize)
             End If
             Do Until wFlag <> 99 And wFlag <> 98
-                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, 202, sWk)
+                Dim wReadLen As Integer = FileUtils.AnsiInputBytes(wFileSize, bFileData, wTotalLen + 1, cgs_FILE_200CRLF, sWk)
                 wBuff = sWk
                 wTotalLen = wTotalLen + wReadLen
                 ' ---- レコード種別のスイッチ ----
@@ -497,7 +497,7 @@ Module CommLog
             bFileData = FileUtils.FileGetBytes(wFileNo, wComm.Fsend_Path, wFileSize)
 
             Dim wBuff As String
-            FileUtils.AnsiInputBytes(wFileSize, bFileData, 1, 202, sWk)
+            FileUtils.AnsiInputBytes(wFileSize, bFileData, 1, cgs_FILE_200CRLF, sWk)
             wBuff = sWk
 
             ' ---- レコード種別のスイッチ ----
@@ -545,7 +545,7 @@ Module CommLog
             bFileData = FileUtils.FileGetBytes(wFileNo, wComm.Fsend_Path, wFileSize)
 
             Dim wBuff As String
-            FileUtils.AnsiInputBytes(wFileSize, bFileData, 1, 202, sWk)
+            FileUtils.AnsiInputBytes(wFileSize, bFileData, 1, cgs_FILE_200CRLF, sWk)
             wBuff = sWk
 
             ' ---- レコード種別のスイッチ ----

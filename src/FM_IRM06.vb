@@ -181,7 +181,7 @@ Friend Class FM_IRM06
         vgo_MainDB.CommitTrans()
 
 		vla_FileNo = FreeFile()
-        FileOpen(vla_FileNo, vgs_Path + "FRECEIVE", OpenMode.Input,,,120)
+        FileOpen(vla_FileNo, vgs_Path + "FRECEIVE", OpenMode.Input,,,cgs_FILE_120)
 
 		vlo_RS = vgo_MainDB.Execute("SELECT * FROM Ｗ総振ＤTBL WHERE 1 = 0")
 

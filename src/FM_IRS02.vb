@@ -526,7 +526,7 @@ Partial Friend Class FM_IRS02
 
         ' In Input mode the 200 only sets the buffer size. Record boundaries come entirely from
         ' the per-field reads: 200 data characters plus two line-ending characters per record.
-        FileOpen(vli_FileNo, vgs_Path & "FRECEIVE", OpenMode.Input, , , 200)
+        FileOpen(vli_FileNo, vgs_Path & "FRECEIVE", OpenMode.Input, , , cgs_FILE_200)
 
         Do Until EOF(vli_FileNo)
 

@@ -788,7 +788,7 @@ Module FileSend
         Select Case wJoho.ServiceNum
             ' Services not listed keep the record length 120 set by pffs_MakeF020.
             Case cgs_SEND_214, cgs_SEND_215, cgs_SEND_216, cgs_SEND_217, cgs_SEND_224, cgs_SEND_225, cgs_SEND_226, cgs_SEND_227, cgs_SEND_234, cgs_SEND_235, cgs_SEND_236, cgs_SEND_254, cgs_SEND_255, cgs_SEND_256, cgs_SEND_271, cgs_SEND_272, cgs_SEND_273, cgs_SEND_291, cgs_SEND_292, cgs_SEND_293, cgs_SEND_294, cgs_SEND_295, cgs_SEND_296, cgs_SEND_297, cgs_SEND_298
-                wFildF020.レコード長 = 200
+                wFildF020.レコード長 = cgs_FILE_200
             Case cgs_SEND_261, cgs_SEND_262, cgs_SEND_263
                 wFildF020.レコード長 = 250
         End Select
@@ -799,7 +799,7 @@ Module FileSend
             ' it replaces the 250 set there with 200. Replace changes every "78" in the control
             ' file name, not only the first.
             wFildF020.制御ファイル名 = Replace(wFildF020.制御ファイル名, "78", "76")
-            wFildF020.レコード長 = 200
+            wFildF020.レコード長 = cgs_FILE_200
         End If
 
         If wID = "1" Then
@@ -924,7 +924,7 @@ Module FileSend
         F020.制御ファイル名 = SendJoho2.ControlFileName
 
         F020.送信暗証 = wJoho.PassWord2
-        F020.レコード長 = 120
+        F020.レコード長 = cgs_FILE_120
         F020.補助情報 = New String("0", 34)
         F020.ファイル制御拡張エリア = New String("0", 14)
         F020.受信ファイル名 = vgs_Path & cgs_SEND_FRECEIVE

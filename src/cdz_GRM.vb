@@ -429,10 +429,10 @@ pfs_grm_Update_Err:
             vvs_Rec = vvs_Rec & vvu_Hokoku.OldAnsyu & vvu_Hokoku.NewAnsyo & vvu_Hokoku.Dumy
             ' The record is cut to 200 bytes and CRLF is added. Print adds no line end of its
             ' own, so this CRLF is the only record terminator.
-            vvs_Rec = AnsiUtils.AnsiLeftB(vvs_Rec, 200) & vbCrLf
+            vvs_Rec = AnsiUtils.AnsiLeftB(vvs_Rec, cgs_FILE_200) & vbCrLf
             ' OpenMode.Output replaces any existing file, so the file always holds exactly this
             ' one record.
-            FileOpen(vvi_Filenum, vvs_Fnm, OpenMode.Output, OpenAccess.Write, OpenShare.Default, 202)
+            FileOpen(vvi_Filenum, vvs_Fnm, OpenMode.Output, OpenAccess.Write, OpenShare.Default, cgs_FILE_200CRLF)
             Print(vvi_Filenum, vvs_Rec)
             FileClose(vvi_Filenum)
 
