@@ -70,7 +70,6 @@ Partial Friend Class FM_IRM03
                     ' Moving away from 手作業 only removes the old reconciliation; nothing new is
                     ' written for 別段.
                     vli_HeadID = rec_JOHO.Fields("HEAD_ID").Value
-                    If IsDate(vms_Year & "/" & otxt_ShiteiM.Text & "/" & otxt_ShiteiD.Text) Then vldt_Furikomi = CDate(vms_Year & "/" & otxt_ShiteiM.Text & "/" & otxt_ShiteiD.Text)
                     vlc_FuriKingaku = vlo_Meisai.Fields("振込金額").Value
 
                     Call pnfs_TesagyoDel(vli_HeadID, vlo_Meisai.Fields("振込日").Value, vlc_FuriKingaku)
