@@ -251,21 +251,26 @@ Public Class ListScreenTests
         Assert.AreEqual({"FM_IRM01" & vbTab & "960" & vbTab & "0", "FM_IRM01" & vbTab & "960" & vbTab & "0"}, History().Select(Function(l) String.Join(vbTab, l.Split(CChar(vbTab)).Skip(2).Take(3))).ToArray())
     End Sub
 
-    <Test>
-    Public Sub ExportCsvWritesTheDetailsOfTheAccount()
+    ''' <summary>From FM_IRM01, 外部保存 of the first account as CSV into SYSTEMS\name; its lines split at the commas.</summary>
+    Private Function ExportCsv(ByVal name As String) As String()()
         Dim m1 As FM_IRM01 = Start()
         Pick(m1.odbg_Ichiran, 0)
         WhenShown(Of FM_IRS03)(Sub(d3)
                                    d3.oopt_Keisiki_1.Checked = True
-                                   WhenSaveShown(2, "account.csv")
+                                   WhenSaveShown(2, name)
                                    d3.ocsc_ToolButton_0.PerformClick()
                                    d3.ocsc_ToolButton_1.PerformClick()
                                End Sub)
         m1.m_M1_Hozon.PerformClick()
+        Return File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", name), ShiftJis).Select(Function(l) l.Split(","c)).ToArray()
+    End Function
+
+    <Test>
+    Public Sub ExportCsvWritesTheDetailsOfTheAccount()
+        Dim lines As String()() = ExportCsv("account.csv")
 
         Assert.AreEqual({6033}, MessageService.Shown.ToArray())
         ' the four details of account 1 in input order, not the cancelled one; each line: 21, the account, then the detail
-        Dim lines As String()() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "account.csv"), ShiftJis).Select(Function(l) l.Split(","c)).ToArray()
         Assert.AreEqual(4, lines.Length)
         Assert.AreEqual({"21", "0009", "ﾐﾂｲｽﾐﾄﾓ", "100", "ｼﾃﾝ", "1", "普通", "0001234", "ｶ)ﾃｽﾄ", "1234567890", "C000000001"}, lines(0).Take(11).ToArray())
         Assert.AreEqual({"ﾔﾏﾀﾞ", "ｽｽﾞｷ", "ｻﾄｳ", "ﾀﾅｶ"}, lines.Select(Function(l) l(28)).ToArray())
@@ -277,17 +282,8 @@ Public Class ListScreenTests
     <Test>
     Public Sub ExportCsvLabelsASavingsAccountInItsOwnColumn()
         Sql("らくらく", "UPDATE 総振らくらくヘッダ SET 預金種目 = 4 WHERE HEAD_ID = 1")
-        Dim m1 As FM_IRM01 = Start()
-        Pick(m1.odbg_Ichiran, 0)
-        WhenShown(Of FM_IRS03)(Sub(d3)
-                                   d3.oopt_Keisiki_1.Checked = True
-                                   WhenSaveShown(2, "savings.csv")
-                                   d3.ocsc_ToolButton_0.PerformClick()
-                                   d3.ocsc_ToolButton_1.PerformClick()
-                               End Sub)
-        m1.m_M1_Hozon.PerformClick()
+        Dim first As String() = ExportCsv("savings.csv")(0)
 
-        Dim first As String() = File.ReadAllLines(Path.Combine(Folder, "SYSTEMS", "savings.csv"), ShiftJis)(0).Split(","c)
         Assert.AreEqual({"4", "貯蓄", "0001234", "ｶ)ﾃｽﾄ"}, first.Skip(5).Take(4).ToArray())
         Assert.AreEqual("ﾔﾏﾀﾞ", first(28))
     End Sub
