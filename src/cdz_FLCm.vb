@@ -115,6 +115,7 @@ Module cdz_FLCm
 
             ' 項目の終わりを暫定で設定する
             pwki_K = vrs_LinePos + 1
+            vrs_WorkStr = ""
 
             ' If no quote-comma pair is found, the rest of the record becomes this field.
             Do While pwki_K <= Len(vrs_OneRecord)
@@ -124,8 +125,15 @@ Module cdz_FLCm
                 If Mid(vrs_OneRecord, pwki_K, 1) = Chr(34) Then   ' 34 ⇒ "
                     ' A quote only marks a possible closing quote. The field ends only on a comma
                     ' that comes straight after a quote, so commas inside the quotes are kept.
-                    ' Quote characters are not counted in vrs_Size.
-                    pwki_Quote = -1
+                    ' A doubled quote stands for one quote character in the value; other quote
+                    ' characters are not counted in vrs_Size.
+                    If pwki_Quote = -1 Then
+                        vrs_WorkStr = vrs_WorkStr & Chr(34)
+                        vrs_Size = vrs_Size + 1
+                        pwki_Quote = 0
+                    Else
+                        pwki_Quote = -1
+                    End If
 
                 Else
                     '文字が"以外の場合
@@ -138,6 +146,7 @@ Module cdz_FLCm
                     End If
 
                     pwki_Quote = 0
+                    vrs_WorkStr = vrs_WorkStr & Mid(vrs_OneRecord, pwki_K, 1)
                     vrs_Size = vrs_Size + 1
 
                 End If
@@ -146,8 +155,7 @@ Module cdz_FLCm
 
             Loop
 
-            ' 項目の値を取り出し
-            vrs_WorkStr = Mid(vrs_OneRecord, vrs_LinePos + 1, vrs_Size)
+            ' The value is built in the loop above.
             ' The +1 skips the comma. For "ab",12 the value is "ab", the size is 2 and the next
             ' start is 6.
             vrs_LinePos = pwki_K + 1
