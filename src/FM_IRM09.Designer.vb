@@ -544,7 +544,7 @@ Partial Class FM_IRM09
         Me.otxt_DataNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.otxt_DataNo.ForeColor = System.Drawing.SystemColors.WindowText
         Me.otxt_DataNo.Location = New System.Drawing.Point(176, 16)
-        Me.otxt_DataNo.MaxLength = 2
+        Me.otxt_DataNo.MaxLength = 3
         Me.otxt_DataNo.Name = "otxt_DataNo"
         Me.otxt_DataNo.Offset = New System.Drawing.Point(0, 0)
         Me.otxt_DataNo.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -198,10 +198,10 @@ Friend Class FM_IRM09
                 TraceLog.DebugLog(vgs_UserID, "終了")
                 Exit Function
             Else
-                ' Pads the entered number to the two-character form of 番号. For example, "1"
-                ' becomes "001" and is cut to "01". On a match, the recordset is left on that row,
-                ' and ocsc_Access_Click reads it.
-                Call vmo_Ichiran.Find(" 番号 = '" & Replace(AnsiUtils.AnsiRightB("00" & otxt_DataNo.Text, 2), "'", "''") & "'", 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
+                ' Pads the entered number to the form of 番号, at least two characters. For example,
+                ' "1" becomes "001" and is cut to "01"; "101" stays. On a match, the recordset is left
+                ' on that row, and ocsc_Access_Click reads it.
+                Call vmo_Ichiran.Find(" 番号 = '" & Replace(AnsiUtils.AnsiRightB("00" & otxt_DataNo.Text, Math.Max(2, Len(otxt_DataNo.Text))), "'", "''") & "'", 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
                 If vmo_Ichiran.EOF Then
                     Dim intMsgNo As Short = 9467
                     Call pfss_ErrMsg(intMsgNo)
@@ -653,9 +653,8 @@ Friend Class FM_IRM09
                     Datetxt = Datetxt & "and 委託者コード='" & Kaisya & "'"
                     Call rs.Find(Datetxt, 0, FTRLibrary.mdlEnum.SearchDirectionEnum.adSearchForward)
                     .AddNew(False)
-                    ' 番号 is two characters: 1 gives "01" and 12 gives "12". From 100 on, only the
-                    ' last two digits are kept, so 100 gives "00".
-                    .Fields("番号").Value = (Microsoft.VisualBasic.Right("00" & vms_Cnt, 2))
+                    ' 番号 is at least two characters: 1 gives "01", 12 gives "12" and 100 gives "100".
+                    .Fields("番号").Value = VB6.Format(vms_Cnt, "00")
                     ' Stored as formatted text: 1234567 gives "1,234,567".
                     .Fields("合計口数").Value = VB6.Format(vmo_rsGoukei.Fields("合計報告件数の合計").Value, "#,##0")
                     .Fields("合計金額").Value = VB6.Format(vmo_rsGoukei.Fields("合計報告金額の合計").Value, "#,##0")

@@ -297,9 +297,10 @@ Public Class CommTests
                & F(ken, 7) & F(kin, 15) & F(0, 7) & F(0, 15) & F(0, 7) & F(0, 15) & jokyo & Space(16)
     End Function
 
-    Private Sub Inquire214(ByVal furi As String, ByVal sosin As String)
+    Private Sub Inquire214(ByVal furi As String, ByVal sosin As String, ByVal ParamArray recs() As String)
         Sql("らくらく", "INSERT INTO 総振らくらくヘッダ (当方センター確認コード, 銀行センター確認コード, 依頼人コード, ソート順Ｄ) VALUES (@p0, @p1, '1234567890', 0)", cs_Toho, cs_Bank)
-        HostAnswer("000002140110", 200, Hokoku("0325", "0321", 2, 25000, "0"), Hokoku("0326", "0322", 1, 5000, "1"))
+        If recs.Length = 0 Then recs = {Hokoku("0325", "0321", 2, 25000, "0"), Hokoku("0326", "0322", 1, 5000, "1")}
+        HostAnswer("000002140110", 200, recs)
         Dim m8 As FM_IRM08 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM08
         m8.Show()
         Application.DoEvents()
@@ -313,7 +314,7 @@ Public Class CommTests
         m8.otxt_Ansyo.Text = "123456"
         m8.ocsc_Access_0.PerformClick()
         Application.DoEvents()
-        Assert.AreEqual(2, Sql("MSWIN", "SELECT * FROM 合計報告TBL").Rows.Count)
+        Assert.AreEqual(recs.Length, Sql("MSWIN", "SELECT * FROM 合計報告TBL").Rows.Count)
     End Sub
 
     <Test>
@@ -336,6 +337,19 @@ Public Class CommTests
         Assert.AreEqual({"214 通信正常", "215 通信正常"}, CommLog())
         StringAssert.Contains("FM_IRM08" & vbTab & "130" & vbTab & "0", History())
         StringAssert.Contains("FM_IRM09" & vbTab & "140" & vbTab & "0", History())
+    End Sub
+
+    <Test>
+    Public Sub TotalsReportApprovalOfTheHundredAndFirstGroupSendsThatGroup()
+        ' 101 groups, 振込指定日 01/01 to 04/17; the row picked fills 番号 and the approval finds that row
+        Inquire214("", "", Enumerable.Range(0, 101).Select(Function(i) Hokoku(Format(1 + i \ 28, "00") & Format(1 + i Mod 28, "00"), "0101", 1, 1000, "0")).ToArray())
+        Dim m9 As FM_IRM09 = Global.Fbw_IRKRK.My.MyProject.Forms.FM_IRM09
+        Pick(m9.odbg_Ichiran, 100)
+        m9.otxt_Syonin.Text = "ABC123"
+        m9.ocsc_Access_0.PerformClick()
+        Application.DoEvents()
+
+        StringAssert.StartsWith("1210" & "1234567890" & Today.Year & "0417" & Today.Year & "0101", File.ReadAllText(HostSent().Single()))
     End Sub
 
     <Test>
