@@ -12,7 +12,7 @@ Public Class PreviewForm
     End Sub
     Private Sub PreviewForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PCBank.FBWCommon.TraceLog.DebugLog(cdz_Common.vgs_UserID, "開始")
-
+        arvMain.Toolbar.ToolStrip.Items.Add(tsbSaveRdf)
         PCBank.FBWCommon.TraceLog.DebugLog(cdz_Common.vgs_UserID, "終了")
     End Sub
     Private Sub tsbExport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbExport.Click

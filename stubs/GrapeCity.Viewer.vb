@@ -1,5 +1,6 @@
 ' Stand-in for GrapeCity ActiveReports' Windows viewer (GrapeCity.ActiveReports.Viewer.Win.Viewer): a control that
-' shows a report document's pages as text and shows them again each time the report runs into that document.
+' shows a report document's pages as text and shows them again each time the report runs into that document,
+' under a tool strip that the caller adds its buttons to.
 ' The sidebar settings the designer makes are only held.
 Option Strict Off
 Option Explicit On
@@ -21,6 +22,10 @@ Namespace Global.GrapeCity.ActiveReports.Viewer.Win
         Public ReadOnly Property TocPanel As New SidebarPanel()
     End Class
 
+    Public Class ViewerToolbar
+        Public ReadOnly Property ToolStrip As New System.Windows.Forms.ToolStrip()
+    End Class
+
     Public Class Viewer
         Inherits System.Windows.Forms.UserControl
 
@@ -30,6 +35,7 @@ Namespace Global.GrapeCity.ActiveReports.Viewer.Win
         Public Property CurrentPage As Integer
         Public Property PreviewPages As Integer
         Public ReadOnly Property Sidebar As New ViewerSidebar()
+        Public ReadOnly Property Toolbar As New ViewerToolbar()
 
         Public Sub New()
             mo_Pages.Multiline = True
@@ -40,6 +46,7 @@ Namespace Global.GrapeCity.ActiveReports.Viewer.Win
             mo_Pages.Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9)
             mo_Pages.Dock = System.Windows.Forms.DockStyle.Fill
             Controls.Add(mo_Pages)
+            Controls.Add(Toolbar.ToolStrip)
             Dock = System.Windows.Forms.DockStyle.Fill
         End Sub
 

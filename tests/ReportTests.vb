@@ -257,6 +257,15 @@ Public Class ReportTests
             Assert.AreEqual(2, Regex.Matches(ws_Shown, "olbl_PageCount=\d/2 頁").Count)
             Assert.AreEqual(1, Regex.Matches(ws_Shown, "otxt_FurikomiKin=15,000円").Count)
             Assert.IsFalse(Directory.Exists(ms_Dir), "プレビューでは印刷しない")
+            ' ツールバーの「保存」で、表示中のドキュメントを名前を付けて保存する
+            Dim ws_File As String = Path.Combine(Folder, "preview.rdf")
+            If File.Exists(ws_File) Then File.Delete(ws_File)
+            WhenShown(Of Form)(Sub(d)
+                                   d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Items.Count = 0).Text = ws_File
+                                   d.AcceptButton.PerformClick()
+                               End Sub, Function(d) d.Text = "レポートドキュメントの保存")
+            wo_Form.Controls(0).Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().Single(Function(b) b.Text = "保存").PerformClick()
+            Assert.AreEqual(ws_Shown, File.ReadAllText(ws_File))
         Finally
             wo_Form.Close()
             cdz_Common.vgs_PreviewReport = False
